@@ -1,0 +1,5 @@
+Namespace Core.DeviceManagement.UpdateDevice
+Public Class FDummyForIPWorks
+
+End Class
+End Namespace
