@@ -34,7 +34,7 @@ Namespace PluginImpl
 
 #End Region
 
-        Public ReadOnly Property ActionId() As String Implements pluginInterface.IMyAction.ActionId
+        Public ReadOnly Property ActionId() As String Implements IMyAction.ActionId
             Get
                 ' Read from the current app context on each call, so ChangeAppContext changes the
                 ' value this returns.
@@ -42,21 +42,21 @@ Namespace PluginImpl
             End Get
         End Property
 
-        Public Sub ChangeAppContext(ByVal AppContext As Bean) Implements pluginInterface.IMyAction.ChangeAppContext
+        Public Sub ChangeAppContext(ByVal AppContext As Bean) Implements IMyAction.ChangeAppContext
             m_AppContext = AppContext
         End Sub
 
-        Public Sub ChangeWindowState(ByVal WindowState As String) Implements pluginInterface.IMyAction.ChangeWindowState
+        Public Sub ChangeWindowState(ByVal WindowState As String) Implements IMyAction.ChangeWindowState
         End Sub
 
-        Public Function ConfirmQuit() As Boolean Implements pluginInterface.IMyAction.ConfirmQuit
+        Public Function ConfirmQuit() As Boolean Implements IMyAction.ConfirmQuit
         End Function
 
-        Public Sub DoQuit() Implements pluginInterface.IMyAction.DoQuit
+        Public Sub DoQuit() Implements IMyAction.DoQuit
 
         End Sub
 
-        Public Function Execute(ByVal parent As System.Windows.Forms.Form) As Boolean Implements pluginInterface.IMyAction.Execute
+        Public Function Execute(ByVal parent As System.Windows.Forms.Form) As Boolean Implements IMyAction.Execute
             ' m_CanLoad comes only from the constructor argument.
             If Not m_CanLoad Then
                 m_ErrorMsg = CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.Message.Common.ErrorCannotOperateBatchMaintenance")
@@ -122,21 +122,21 @@ Namespace PluginImpl
 
         End Function
 
-        Public ReadOnly Property ExtensionId() As String Implements pluginInterface.IMyAction.ExtensionId
+        Public ReadOnly Property ExtensionId() As String Implements IMyAction.ExtensionId
             Get
                 Return m_AppContext.GetValueAsString("extensionid")
             End Get
         End Property
 
-        Public Function GetLastErrorLevel() As String Implements pluginInterface.IMyAction.GetLastErrorLevel
+        Public Function GetLastErrorLevel() As String Implements IMyAction.GetLastErrorLevel
             Return m_ErrorInfo
         End Function
 
-        Public Function GetLastErrorMessage() As String Implements pluginInterface.IMyAction.GetLastErrorMessage
+        Public Function GetLastErrorMessage() As String Implements IMyAction.GetLastErrorMessage
             Return m_ErrorMsg
         End Function
 
-        Public Function Init(ByVal AppContext As Bean, ByVal accessInfoBean As Bean) As Boolean Implements pluginInterface.IMyAction.Init
+        Public Function Init(ByVal AppContext As Bean, ByVal accessInfoBean As Bean) As Boolean Implements IMyAction.Init
             m_AppContext = AppContext
             m_AccessInfo = accessInfoBean
             m_actionid = m_AppContext.GetValueAsString("actionid")
@@ -152,7 +152,7 @@ Namespace PluginImpl
             Return True
         End Function
 
-        Public Function IsAlive() As Boolean Implements pluginInterface.IMyAction.IsAlive
+        Public Function IsAlive() As Boolean Implements IMyAction.IsAlive
             Return m_IsAlive
         End Function
 
@@ -161,13 +161,13 @@ Namespace PluginImpl
         Public Event OnDeviceInfoEditLock As EventHandler(Of EditLockEventArgs) Implements pluginEvent.DeviceInfo.OnDeviceInfoEditLock
         Public Event OnExit As EventHandler(Of DeviceAccessEventArgs) Implements pluginEvent.AppEvent.OnExit
 
-        Public ReadOnly Property PluginId() As String Implements pluginInterface.IMyAction.PluginId
+        Public ReadOnly Property PluginId() As String Implements IMyAction.PluginId
             Get
                 Return m_AppContext.GetValueAsString("pluginid")
             End Get
         End Property
 
-        Public ReadOnly Property TargetDeviceList() As System.Collections.Specialized.StringCollection Implements pluginInterface.IMyAction.TargetDeviceList
+        Public ReadOnly Property TargetDeviceList() As System.Collections.Specialized.StringCollection Implements IMyAction.TargetDeviceList
             Get
                 Return Nothing
             End Get

@@ -16,7 +16,7 @@ Partial Public Class CBulkCopyAction
     ''' </summary>
     Public Function Execute(ByVal parent As System.Windows.Forms.Form) As Boolean Implements IMyAction.Execute
         If m_CanLoad = False Then
-            m_ErrorMsg = Library.CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.Message.Common.ErrorCannotOperateBatchCopy")
+            m_ErrorMsg = Core.Library.CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.Message.Common.ErrorCannotOperateBatchCopy")
             m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
             Return False
         End If
@@ -44,7 +44,7 @@ Partial Public Class CBulkCopyAction
                     ' A device list with fewer than two devices that support the function gives
                     ' the same warning as an empty one.
                     If _newDevicesList Is Nothing OrElse _newDevicesList.Count < DEF_MIN_DEVICE Then
-                        m_ErrorMsg = Library.CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.Message.Common.ErrorCannotOperateBatchCopyDeviceNone")
+                        m_ErrorMsg = Core.Library.CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.Message.Common.ErrorCannotOperateBatchCopyDeviceNone")
                         m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
                         Return False
                     End If

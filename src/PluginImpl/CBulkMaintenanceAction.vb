@@ -38,10 +38,10 @@ Partial Public Class CBulkMaintenanceAction
     Private m_DeviceKeyList As Hashtable
     Private m_AccessHistoryBeanList As Hashtable
 
-  Public Event OnAccess As EventHandler(Of DeviceAccessEventArgs)
-  Public Event OnDeviceInfoChanged As EventHandler(Of DeviceInfoChangedEventArgs)
-  Public Event OnDeviceInfoEditLock As EventHandler(Of EditLockEventArgs)
-  Public Event OnExit As EventHandler(Of DeviceAccessEventArgs)
+  Public Event OnAccess As EventHandler(Of DeviceAccessEventArgs) Implements IMyAction.OnAccess
+  Public Event OnDeviceInfoChanged As EventHandler(Of DeviceInfoChangedEventArgs) Implements IMyAction.OnDeviceInfoChanged
+  Public Event OnDeviceInfoEditLock As EventHandler(Of EditLockEventArgs) Implements IMyAction.OnDeviceInfoEditLock
+  Public Event OnExit As EventHandler(Of DeviceAccessEventArgs) Implements IMyAction.OnExit
 
     Private disposedValue As Boolean = False        ' 重複する呼び出しを検出するには
 

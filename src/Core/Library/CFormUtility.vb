@@ -43,7 +43,7 @@ Namespace Core.Library
         ''' <remarks>リソース設定を行う場合、ControlのTagプロパティに設定を行えば
         ''' 発動する。</remarks>
         Public Shared Overloads Sub SetCommonFormStyle(ByVal frm As System.Windows.Forms.Form, _
-                         ByVal objToolTip As System.Windows.Forms.ToolTip)
+                         Optional ByVal objToolTip As System.Windows.Forms.ToolTip = Nothing)
             ' InitCulture runs inside setFormStyle1, before SetResource, so the culture it settles
             ' on is already in effect when resources are applied.
             setFormStyle1(frm)  '個別処理を呼ぶ
@@ -61,7 +61,7 @@ Namespace Core.Library
         ''' 発動する。</remarks>
         Public Shared Overloads Sub SetCommonFormStyle(ByVal frm As System.Windows.Forms.Form, _
                         ByVal objToolTip As System.Windows.Forms.ToolTip, _
-                            ByVal notToolTipControls() As System.Windows.Forms.Control)
+                            ByVal ParamArray notToolTipControls() As System.Windows.Forms.Control)
             setFormStyle1(frm)  '個別処理を呼ぶ
             setTextBoxStyle(frm.Controls) 'TextBoxに対する共通処理
             CResourceUtility.SetResource(frm, objToolTip, notToolTipControls)
@@ -437,7 +437,7 @@ Namespace Core.Library
         ''' 必須項目でない抜き出し項目に対してマークをつける
         ''' </summary>
         ''' <remarks></remarks>
-        Public Shared Sub AddColonMark(ByVal targetControls() As Control)
+        Public Shared Sub AddColonMark(ByVal ParamArray targetControls() As Control)
             Dim strCaptionText As String
             If targetControls Is Nothing Then
                 Exit Sub
@@ -465,7 +465,7 @@ Namespace Core.Library
         ''' <param name="_controls">対象となるコントロールコレクション</param>
         ''' <param name="excludeControls">除外するコントロール</param>
         ''' <remarks></remarks>
-        Public Shared Sub AddColonMark(ByVal _controls As Control.ControlCollection, ByVal excludeControls() As Control)
+        Public Shared Sub AddColonMark(ByVal _controls As Control.ControlCollection, ByVal ParamArray excludeControls() As Control)
             Dim strCaptionText As String
 
             If _controls Is Nothing Then

@@ -3,6 +3,7 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v3.Library.Sdk2Snmp
 Imports DRADEVIO.bt.psa.v3.Library.Sdk2Snmp.Setting
 Imports System.IO
+Imports DRADEVIO.bt.psa.v4.Core.Library
 
 Namespace Core.Main
 ''' <summary>

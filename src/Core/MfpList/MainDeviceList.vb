@@ -153,6 +153,36 @@ Public Class MainDeviceList
         m_DeviceManagementInfoCollection = CDeviceManagementInfoCollection.CreateInstance(CConst.DEVICE_LIST_PATH, True)
     End Sub
 
+    ''' <summary>
+    ''' Makes lstDevice a detail list with the column layout kept in AppGuiSetting.xml, sorted by a
+    ''' clicked column header.
+    ''' </summary>
+    Private Sub initListView()
+        '列定義の読み込み
+        initAppGuiSetting()
+        m_ListViewControl.ListView = lstDevice
+
+        lstDevice.View = View.Details
+        lstDevice.MultiSelect = False
+        lstDevice.FullRowSelect = True
+        lstDevice.HideSelection = False
+        lstDevice.HeaderStyle = ColumnHeaderStyle.Clickable
+
+        setColumnHeader()
+
+        AddHandler lstDevice.ColumnClick, AddressOf listView_ColumnClick
+    End Sub
+
+    ''' <summary>
+    ''' One column per displayed definition, in layout order, as SetViewItem fills the rows.
+    ''' </summary>
+    Private Sub setColumnHeader()
+        lstDevice.Columns.Clear()
+        For Each oColumnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection.GetDisplayColumnDefineCollection()
+            lstDevice.Columns.Add(oColumnDefine.Title, oColumnDefine.Width, oColumnDefine.TextAlign)
+        Next
+    End Sub
+
     Private Sub updateListView()
         ' BeginUpdate with EndUpdate keeps the list from redrawing once per added item.
         lstDevice.BeginUpdate()
@@ -270,6 +300,37 @@ Public Class MainDeviceList
         Me.m_SortColumn = e.Column
         Me.m_ListViewControl.SortColumn(Me.m_SortColumn)
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens the column setting dialog on the current layout. On OK the new layout is saved to
+    ''' AppGuiSetting.xml and the list is rebuilt with it.
+    ''' </summary>
+    Private Sub btnListviewOption_AcsD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim f As New Core.CommonForm.ListColumnSetting
+        Try
+            '現在の列幅を列定義に反映してから渡す
+            updateListViewControlData()
+            f.ListViewControl = m_ListViewControl
+            Call CFormUtility.SetChildFormPosition(Me, f)
+
+            If f.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+                Return
+            End If
+
+            m_ListViewControl = f.ListViewControl
+            Dim oAppGuiSetting As CAppGuiSetting = CAppGuiSetting.CreateInstance(CConst.GUI_FORM_SETTING_PATH)
+            oAppGuiSetting.DeviceListListSetting = m_ListViewControl.Copy()
+            oAppGuiSetting.Save()
+
+            ' The columns change, so the old sort column no longer applies.
+            m_SortColumn = -1
+            setColumnHeader()
+            updateListView()
+            updateButtonEnableDisable()
+        Finally
+            f.Dispose()
+        End Try
     End Sub
 
     '装置を選択する。
@@ -584,7 +645,22 @@ Public Class MainDeviceList
         m_ExternalAppInstalled(appIndex - 1) = True
 
         Select Case appName
-
+            Case "HDD Backup Utility"
+                appButton = btnAppBackup
+                contextMenuItem = mnuHDD
+                mainMenuItem = ctmBackupUtility_cmu
+            Case "Font Management Utility"
+                appButton = btnAppFont
+                contextMenuItem = mnuFONT
+                mainMenuItem = ctmFontDownload_cmu
+            Case "Copy Protection Utility"
+                appButton = btnAppCopy
+                contextMenuItem = mnuCPU
+                mainMenuItem = ctmCPU_cmu
+            Case "Log Management Utility"
+                appButton = btnAppLog
+                contextMenuItem = mnuLOG
+                mainMenuItem = ctmLMU_cmu
         End Select
 
         'ボタン名

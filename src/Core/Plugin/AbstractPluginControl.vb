@@ -2,6 +2,7 @@ Imports DRADEVIO.bt.psa.v2.Library.PluginSupportLib.PluginFile
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v2.Library.Combo
+Imports DRADEVIO.bt.psa.v4.Core.Library.ComboBoxLib
 
 Namespace Core.Plugin
 Public MustInherit Class AbstractPluginControl

@@ -38,6 +38,25 @@ Public Class FPluginVersionInfo
         Me.m_listViewControl.SortColumn(Me.m_SortColumn)
     End Sub
 
+    ''' <summary>
+    ''' Makes ltvDllVersion a detail list with the columns ReadPluginXml fills: name, model id, library
+    ''' and version. A clicked header sorts the list.
+    ''' </summary>
+    Private Sub initList()
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Version.FPluginVersionInfo.ltvDllVersion", 3)
+        Dim widths As Integer() = {180, 200, 120, 80}
+
+        m_listViewControl = New CListViewControl(ltvDllVersion)
+        ltvDllVersion.View = View.Details
+        ltvDllVersion.FullRowSelect = True
+        ltvDllVersion.HeaderStyle = ColumnHeaderStyle.Clickable
+        ltvDllVersion.Columns.Clear()
+        For i As Integer = 0 To titleList.Length - 1
+            ltvDllVersion.Columns.Add(titleList(i), widths(i), HorizontalAlignment.Left)
+        Next
+        AddHandler ltvDllVersion.ColumnClick, AddressOf listView_ColumnClick
+    End Sub
+
     Private Sub updateList()
         Dim value As String
         Try

@@ -1,8 +1,7 @@
 Namespace My.Resources
 
-    Friend Module Resources
+    Partial Friend Module Resources
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
 
         Friend ReadOnly Property DRADEVIO_bt_psa_v4_Core_Option_Template_FIPFilterTemplateList_lblTemplateList_Acs() As String
             Get

@@ -401,6 +401,35 @@ Partial Public Class AccessControlFileList
         btnEdit_AcsD.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Makes lstAccessList a detail list with one column for each value updateList writes, in that
+    ''' order: group, registered name, host address and the printer, fax and send permissions. A
+    ''' clicked header sorts the list.
+    ''' </summary>
+    Private Sub initListView()
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.DeviceManagement.AccessControl.AccessControlFileList.lstAccessList", 5)
+
+        m_ListViewControl = New CListViewControl(lstAccessList)
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("GroupName", titleList(0), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("RegisterName", titleList(1), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", titleList(2), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.PrinterFunction", titleList(3), 70, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.FaxFunction", titleList(4), 70, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.ImageSendFunction", titleList(5), 70, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+        lstAccessList.View = View.Details
+        lstAccessList.FullRowSelect = True
+        lstAccessList.HideSelection = False
+        lstAccessList.HeaderStyle = ColumnHeaderStyle.Clickable
+
+        lstAccessList.Columns.Clear()
+        For Each oColumnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection.GetDisplayColumnDefineCollection()
+            lstAccessList.Columns.Add(oColumnDefine.Title, oColumnDefine.Width, oColumnDefine.TextAlign)
+        Next
+
+        AddHandler lstAccessList.ColumnClick, AddressOf lstAccessList_ColumnClick
+    End Sub
+
     Private Sub lstAccessList_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
         m_ListViewControl.SortColumn(e.Column)
     End Sub

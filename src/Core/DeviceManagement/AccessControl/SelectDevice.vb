@@ -26,6 +26,9 @@ Partial Public Class SelectDevice
 
     Private m_SortColumn As Int32 = -1  ' ソートする列
 
+    ' 列の並び（updateListViewが書く値の順）
+    Private Shared ReadOnly COLUMN_NAMES As String() = {"Select", "GroupName", "RegisterName", "HostAddress", "ModelName"}
+
 #End Region
 
 #Region "コンストラクタ"
@@ -200,6 +203,74 @@ Partial Public Class SelectDevice
     End Function
 #End Region 'デバイス管理情報リストの読み込み
 #Region "リストビューの管理"
+    ''' <summary>
+    ''' Makes lstDevice a detail list with one column for each value updateListView writes, in that
+    ''' order: the choice mark, group, registered name, host address and model. A clicked header
+    ''' sorts the list.
+    ''' </summary>
+    Private Sub initListView()
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.DeviceManagement.AccessControl.SelectDevice.lstDevice", 4)
+
+        m_ListViewControl = New CListViewControl(lstDevice)
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("Select", titleList(0), 60, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("GroupName", titleList(1), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("RegisterName", titleList(2), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", titleList(3), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ModelName", titleList(4), 180, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+        lstDevice.View = View.Details
+        lstDevice.FullRowSelect = True
+        lstDevice.HideSelection = False
+        lstDevice.HeaderStyle = ColumnHeaderStyle.Clickable
+
+        setColumnHeader()
+
+        AddHandler lstDevice.ColumnClick, AddressOf listView_ColumnClick
+    End Sub
+
+    ''' <summary>
+    ''' The rows always hold the values in the order of COLUMN_NAMES, so every column is created in
+    ''' that order. The layout only moves a column (DisplayIndex) or hides it (width 0).
+    ''' </summary>
+    Private Sub setColumnHeader()
+        Dim defineCollection As CListViewColumnDefineCollection = m_ListViewControl.ListViewColumnDefineCollection
+
+        lstDevice.Columns.Clear()
+        For Each columnName As String In COLUMN_NAMES
+            Dim oColumnDefine As CListViewColumnDefine = defineCollection.ItemByColumnName(columnName)
+            lstDevice.Columns.Add(oColumnDefine.Title, If(oColumnDefine.Display, oColumnDefine.Width, 0), oColumnDefine.TextAlign)
+        Next
+        ' Placed from the first position on, so each move leaves the positions before it alone.
+        For position As Integer = 0 To defineCollection.Count - 1
+            lstDevice.Columns(Array.IndexOf(COLUMN_NAMES, defineCollection(position).ColumnName)).DisplayIndex = position
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Opens the column setting dialog on the current layout and applies the result on OK. The
+    ''' layout of this dialog is not saved.
+    ''' </summary>
+    Private Sub btnListviewOption_AcsD_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f As New Core.CommonForm.ListColumnSetting
+        Try
+            '現在の列幅を列定義に反映してから渡す
+            For i As Integer = 0 To COLUMN_NAMES.Length - 1
+                If lstDevice.Columns(i).Width > 0 Then
+                    m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName(COLUMN_NAMES(i)).Width = lstDevice.Columns(i).Width
+                End If
+            Next
+            f.ListViewControl = m_ListViewControl
+            Call CFormUtility.SetChildFormPosition(Me, f)
+
+            If f.ShowDialog(Me) = DialogResult.OK Then
+                m_ListViewControl = f.ListViewControl
+                setColumnHeader()
+            End If
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
     'カラムヘッダクリック（ソート）
     Private Sub listView_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs)
         m_ListViewControl.SortColumn(e.Column)

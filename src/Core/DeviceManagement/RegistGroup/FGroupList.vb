@@ -72,6 +72,40 @@ Partial Public Class FGroupList
         myInit()
     End Sub
 
+    ''' <summary>
+    ''' Loads the group list and shows it as numbered rows, the default group's number marked. A
+    ''' clicked header sorts the list.
+    ''' </summary>
+    Private Sub myInit()
+        CFormUtility.SetCommonFormStyle(Me, Me.ToolTip1)
+        CFormUtility.AddColonMark(Me.Controls, Nothing)
+
+        m_DefaultMark = CMessage.GetMessage(CMessage.EMessageID.DoDisplayMark)
+        m_RegistGroupList = CRegistGroupList.CreateInstance()
+
+        '0:No. 1:group name
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.DeviceManagement.RegistGroup.FGroupList.lstGroup", 1)
+        lstGroup.View = View.Details
+        lstGroup.FullRowSelect = True
+        lstGroup.HideSelection = False
+        lstGroup.HeaderStyle = ColumnHeaderStyle.Clickable
+        lstGroup.Columns.Clear()
+        lstGroup.Columns.Add(titleList(0), 50, HorizontalAlignment.Left)
+        lstGroup.Columns.Add(titleList(1), lstGroup.Width - 55, HorizontalAlignment.Left)
+        m_ListViewControl = New v2.Library.GUI.ListViewLibrary.CListViewControl(lstGroup)
+
+        AddHandler lstGroup.KeyUp, AddressOf lstGroup_KeyUp
+        AddHandler lstGroup.MouseUp, AddressOf lstGroup_MouseUp
+        AddHandler lstGroup.DoubleClick, AddressOf lstGroup_DoubleClick
+
+        updateList()
+        If lstGroup.Items.Count > 0 Then
+            lstGroup.Items(0).Selected = True
+            lstGroup.Items(0).Focused = True
+        End If
+        updateButtonEnableDisable()
+    End Sub
+
 #End Region
 
     Private Sub btnTempateEdit_AcsD_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnTempateEdit_AcsD.Click

@@ -45,6 +45,24 @@ Public Class FAutoIpSetting
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        'IPアドレスの入力チェック
+        Select Case DRADEVIO.bt.psa.v4.Library.Validate.CCheckUtil.IsIPAddress(Me.txtIPAddress.Text)
+            Case 1
+                CMessageBox.ShowError("Common.ErrorRequired")
+                Me.txtIPAddress.Focus()
+                Exit Sub
+            Case 2
+                CMessageBox.ShowError("Common.ErrorInput")
+                Me.txtIPAddress.Focus()
+                Exit Sub
+        End Select
+        '登録済み機器との重複チェック
+        If checkDuplicate(Me.txtIPAddress.Text) Then
+            CMessageBox.ShowError("Common.ErrorConflictedAddress")
+            Me.txtIPAddress.Focus()
+            Exit Sub
+        End If
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

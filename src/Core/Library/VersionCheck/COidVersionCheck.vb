@@ -315,7 +315,7 @@ Public Class COidVersionCheck
     End Function
 
     ''' <summary>処理対象デバイス</summary>
-    Public Property Device() As v2.DataObject.CDevice
+    Public Property Device() As v2.DataObject.CDevice Implements IComExecutable.Device
         Get
             Return m_Device
         End Get
@@ -325,7 +325,7 @@ Public Class COidVersionCheck
     End Property
 
 
-    Public Property DeviceManagementInfo As v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo
+    Public Property DeviceManagementInfo As v2.Plugin.InterfaceDefine.DeviceManagement.CDeviceManagementInfo Implements IComExecutable.DeviceManagementInfo
         Get
             Return m_DeviceManagementInfo
         End Get
@@ -334,7 +334,7 @@ Public Class COidVersionCheck
         End Set
     End Property
 
-    Public ReadOnly Property ExecuteResult() As Boolean
+    Public ReadOnly Property ExecuteResult() As Boolean Implements IComExecutable.ExecuteResult
         Get
             Return m_ExecuteResult
         End Get

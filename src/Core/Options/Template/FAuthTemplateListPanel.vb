@@ -16,8 +16,41 @@ Public Class FAuthTemplateListPanel
     Private m_ListViewControl As DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl
     Private m_DefaultMark As String
 
-    Private Sub myInit()
+    ''' <summary>
+    ''' Takes the template this panel shows, edits and saves. The rows are built when SetData runs
+    ''' myInit.
+    ''' </summary>
+    Public Sub InitControl(ByVal template As CTemplate)
+        m_AuthTemplate = template
+    End Sub
 
+    Private Sub myInit()
+        m_DefaultMark = CMessage.GetMessage(CMessage.EMessageID.DoDisplayMark)
+
+        '列定義(No.・テンプレート名・認証モード)
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FAuthTemplateList.lstAuthTemplate", 2)
+        m_ListViewControl = New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl(lstAuthTemplate)
+        With m_ListViewControl.ListViewColumnDefineCollection
+            .Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("No", titleList(0), 50, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+            .Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("TemplateName", titleList(1), 170, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+            .Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("AuthMode", titleList(2), 170, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+        End With
+
+        'リストビューの初期化
+        lstAuthTemplate.View = View.Details
+        lstAuthTemplate.FullRowSelect = True
+        lstAuthTemplate.MultiSelect = True
+        lstAuthTemplate.HideSelection = False
+        lstAuthTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
+        lstAuthTemplate.Columns.Clear()
+        For Each columnDefine As DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+            lstAuthTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+        Next
+
+        '一覧の作成
+        If m_AuthTemplate IsNot Nothing Then
+            UpdateList(False)
+        End If
     End Sub
 
     Private Sub lstAuthTemplate_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstAuthTemplate.ColumnClick

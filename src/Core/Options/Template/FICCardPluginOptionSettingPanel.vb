@@ -35,7 +35,33 @@ Namespace Core.Options.Template
         End Sub
 
         Private Sub myInit()
+            ' The context menu acts like the select button and follows its enabled state.
+            AddHandler mnuSelect_cmu.Click, Sub(sender As Object, e As EventArgs) btnSelect_AcsD.PerformClick()
+            AddHandler ContextMenuStrip1.Opening, Sub(sender As Object, e As System.ComponentModel.CancelEventArgs) mnuSelect_cmu.Enabled = btnSelect_AcsD.Enabled
+        End Sub
 
+        ''' <summary>
+        ''' Sets up the plug-in list: the selection mark, the plug-in ID and the card types it
+        ''' reads. Rows stay in AuthPluginList order (no sorting), because a row's Index is the
+        ''' plug-in's position in that list. Runs on every SetData, so the columns are rebuilt.
+        ''' </summary>
+        Private Sub InitControl()
+            m_ListViewControl = New CListViewControl(lstICCardPlugin)
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("Select", COLUM_ITEM_SELECT, 60, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("PluginName", COLUM_ITEM_PLUGINNAME, 160, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("CardType", COLUM_ITEM_CARDTYPE, 170, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+            With lstICCardPlugin
+                .View = View.Details
+                .FullRowSelect = True
+                .MultiSelect = False
+                .HideSelection = False
+                .HeaderStyle = ColumnHeaderStyle.Nonclickable
+                .Columns.Clear()
+                For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+                    .Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+                Next
+            End With
         End Sub
 
         Private Sub loadData()

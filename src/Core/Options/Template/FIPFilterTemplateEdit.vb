@@ -123,6 +123,36 @@ Public Class FIPFilterTemplateEdit
   End Sub
 
   ''' <summary>
+  ''' Sets the form style and the columns of both range lists (No., address range).
+  ''' </summary>
+  Private Sub myInit()
+    CFormUtility.SetCommonFormStyle(Me, ToolTip1)
+    ' Marks the name as required, matching the empty-name check in checkValidate.
+    CFormUtility.AddNECESSARY_MARK(lblTemplateName_Acs)
+    CFormUtility.AddColonMark(Me.Controls, Nothing)
+
+    m_ListViewControl1 = initRangeListView(Me.lstAdmissionRange, "Core.Options.Template.FIPFilterTemplateEdit.lstAdmissionRange")
+    m_ListViewControl2 = initRangeListView(Me.lstRejectionRange, "Core.Options.Template.FIPFilterTemplateEdit.lstRejectionRange")
+  End Sub
+
+  ''' <summary>
+  ''' Gives a range list its two columns. Rows are not sorted, because row i must stay
+  ''' AddressRangeList(i).
+  ''' </summary>
+  Private Function initRangeListView(ByVal target As ListView, ByVal resourceName As String) As v2.Library.GUI.ListViewLibrary.CListViewControl
+    Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList(resourceName, 1)
+    Dim control As New v2.Library.GUI.ListViewLibrary.CListViewControl(target)
+    control.ListViewColumnDefineCollection.Add(New v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("Index", titleList(0), 50, HorizontalAlignment.Left, v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+    control.ListViewColumnDefineCollection.Add(New v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("AddressRange", titleList(1), 340, HorizontalAlignment.Left, v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+
+    target.Columns.Clear()
+    For Each columnDefine As v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In control.ListViewColumnDefineCollection
+      target.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+    Next
+    Return control
+  End Function
+
+  ''' <summary>
   ''' Selection can change by key or mouse, so both events refresh the buttons.
   ''' </summary>
   Private Sub lstAdmissionRange_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstAdmissionRange.KeyUp

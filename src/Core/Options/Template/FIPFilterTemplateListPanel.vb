@@ -37,6 +37,36 @@ Public Class FIPFilterTemplateListPanel
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub myInit()
+        '列定義(No.・テンプレート名)
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FIPFilterTemplateList.lstTemplate", 1)
+        m_ListViewControl = New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl(lstTemplate)
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("No", titleList(0), 50, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("TemplateName", titleList(1), 340, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
+
+        'リストビューの初期化
+        lstTemplate.View = View.Details
+        lstTemplate.FullRowSelect = True
+        lstTemplate.MultiSelect = True
+        lstTemplate.HideSelection = False
+        lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
+        lstTemplate.Columns.Clear()
+        For Each columnDefine As DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+            lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+        Next
+
+        '一覧の作成
+        If m_Template IsNot Nothing Then
+            UpdateList(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 編集するテンプレートを設定する。一覧はロード時に作成する。
+    ''' </summary>
+    ''' <param name="template">テンプレート</param>
+    ''' <remarks></remarks>
+    Public Sub InitControl(ByVal template As DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template.CTemplate)
+        m_Template = template
     End Sub
 
     ''' <summary>

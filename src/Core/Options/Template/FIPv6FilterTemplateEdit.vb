@@ -140,6 +140,37 @@ Public Class FIPv6FilterTemplateEdit
     End Sub
 
     ''' <summary>
+    ''' Sets the form style and the columns of both range lists (No., address).
+    ''' </summary>
+    Private Sub myInit()
+        CFormUtility.SetCommonFormStyle(Me, Me.ToolTip1)
+        ' Marks the name as required, matching the empty-name check in checkValidate.
+        CFormUtility.AddNECESSARY_MARK(Me.lblTemplateName_Acs)
+        CFormUtility.AddColonMark(Me.Controls, Nothing)
+
+        ' The lists have the columns of the IPv4 dialog, so its titles are used.
+        Me.m_ListViewControl1 = Me.initRangeListView(Me.lstAdmissionRange, "Core.Options.Template.FIPFilterTemplateEdit.lstAdmissionRange")
+        Me.m_ListViewControl2 = Me.initRangeListView(Me.lstRejectionRange, "Core.Options.Template.FIPFilterTemplateEdit.lstRejectionRange")
+    End Sub
+
+    ''' <summary>
+    ''' Gives a range list its two columns. Rows are not sorted, because row i must stay
+    ''' AddressRangeList(i).
+    ''' </summary>
+    Private Function initRangeListView(ByVal target As ListView, ByVal resourceName As String) As CListViewControl
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList(resourceName, 1)
+        Dim oControl As New CListViewControl(target)
+        oControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("Index", titleList(0), 50, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        oControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("Address", titleList(1), 340, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+        target.Columns.Clear()
+        For Each oColumnDefine As CListViewColumnDefine In oControl.ListViewColumnDefineCollection
+            target.Columns.Add(oColumnDefine.Title, oColumnDefine.Width, oColumnDefine.TextAlign)
+        Next
+        Return oControl
+    End Function
+
+    ''' <summary>
     ''' Selection changes by key or mouse decide which buttons are usable.
     ''' </summary>
     Private Sub lstAdmissionRange_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstAdmissionRange.KeyUp

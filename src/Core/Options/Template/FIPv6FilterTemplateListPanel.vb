@@ -32,7 +32,36 @@ Public Class FIPv6FilterTemplateListPanel
         updateButtonEnableDisable()
 
     End Sub
+    ''' <summary>
+    ''' Takes the template this panel shows, edits and saves. The rows are built when the panel
+    ''' loads.
+    ''' </summary>
+    Public Sub InitControl(ByVal template As CTemplate)
+        m_Template = template
+    End Sub
+
     Private Sub myInit()
+        ' The columns are those of the IPv4 list (No., template name), so its titles are used.
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FIPFilterTemplateList.lstTemplate", 1)
+        m_ListViewControl = New CListViewControl(lstTemplate)
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("No", titleList(0), 50, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("TemplateName", titleList(1), 340, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+        'リストビューの初期化
+        lstTemplate.View = View.Details
+        lstTemplate.FullRowSelect = True
+        lstTemplate.MultiSelect = True
+        lstTemplate.HideSelection = False
+        lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
+        lstTemplate.Columns.Clear()
+        For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+            lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+        Next
+
+        '一覧の作成
+        If m_Template IsNot Nothing Then
+            UpdateList(False)
+        End If
     End Sub
     Private Sub lstTemplate_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles lstTemplate.ColumnClick
         m_ListViewControl.SortColumn(e.Column)

@@ -30,7 +30,51 @@ Public Class FTrackTemplateListPanel
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub myInit()
+        m_DefaultMark = CMessage.GetMessage(CMessage.EMessageID.DoDisplayMark)
 
+        '列定義(No.・テンプレート名・上限値・機能制限)
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FTrackTemplateList.lstTemplate", 3)
+        m_ListViewControl = New CListViewControl(Me.lstTemplate)
+        With m_ListViewControl.ListViewColumnDefineCollection
+            .Add(New CListViewColumnDefine("No", titleList(0), 40, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("TemplateName", titleList(1), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("Limit", titleList(2), 115, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("FunctionLimit", titleList(3), 110, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        End With
+
+        'リストビューの初期化
+        With Me.lstTemplate
+            .View = View.Details
+            .FullRowSelect = True
+            .MultiSelect = True
+            .HideSelection = False
+            .HeaderStyle = ColumnHeaderStyle.Clickable
+            .Columns.Clear()
+            For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+                .Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+            Next
+        End With
+
+        If Me.m_Template Is Nothing Then
+            Return
+        End If
+
+        ' Setting the check box raises CheckedChanged, which saves the same value back.
+        Me.chkTemplateAutoApply_Acs.Checked = Me.m_Template.TrackTemplateAutoApply
+
+        '一覧の作成
+        Me.updateList()
+    End Sub
+#End Region
+
+#Region "テンプレートの設定"
+    ''' <summary>
+    ''' Takes the template this panel shows, edits and saves. The rows are built when SetData runs
+    ''' myInit.
+    ''' </summary>
+    ''' <param name="template">UserAuthテンプレート</param>
+    Public Sub InitControl(ByVal template As tpl.CTemplate)
+        Me.m_Template = template
     End Sub
 #End Region
 

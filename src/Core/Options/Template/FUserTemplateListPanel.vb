@@ -21,7 +21,45 @@ Public Class FUserTemplateListPanel
     ''' </summary>
     Private m_DefaultMark As String
 
+    ''' <summary>
+    ''' Takes the template this panel shows, edits and saves. The rows are built when SetData runs
+    ''' myInit.
+    ''' </summary>
+    Public Sub InitControl(ByVal template As CTemplate)
+        m_Template = template
+    End Sub
+
     Private Sub myInit()
+        m_DefaultMark = CMessage.GetMessage(CMessage.EMessageID.DoDisplayMark)
+
+        '列定義(No.・テンプレート名・上限値・機能制限)
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FUserTemplateList.lstTemplate", 3)
+        m_ListViewControl = New CListViewControl(lstTemplate)
+        With m_ListViewControl.ListViewColumnDefineCollection
+            .Add(New CListViewColumnDefine("No", titleList(0), 40, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("TemplateName", titleList(1), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("Limit", titleList(2), 115, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+            .Add(New CListViewColumnDefine("FunctionLimit", titleList(3), 110, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        End With
+
+        'リストビューの初期化
+        lstTemplate.View = View.Details
+        lstTemplate.FullRowSelect = True
+        lstTemplate.MultiSelect = True
+        lstTemplate.HideSelection = False
+        lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
+        lstTemplate.Columns.Clear()
+        For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+            lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+        Next
+
+        If m_Template Is Nothing Then Exit Sub
+
+        ' Setting the check box raises CheckedChanged, which saves the same value back.
+        chkDefaultAutoApply_Acs.Checked = m_Template.UserTemplateAutoApply
+
+        '一覧の作成
+        updateList()
     End Sub
 
     Private Sub lstTemplate_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstTemplate.ColumnClick

@@ -19,8 +19,38 @@ Public Class FWeeklyTimerTemplateListPanel
         InitializeComponent()
     End Sub
 
-    Private Sub myInit()
+    ''' <summary>
+    ''' Takes the template this panel shows, edits and saves. The rows are built when the panel
+    ''' loads.
+    ''' </summary>
+    Public Sub InitControl(ByVal template As CTemplate)
+        m_Template = template
+    End Sub
 
+    Private Sub myInit()
+        m_DefaultMark = CMessage.GetMessage(CMessage.EMessageID.DoDisplayMark)
+
+        '列定義(No.・テンプレート名)
+        Dim titleList As String() = CResourceUtility.GetListViewColumnTitleList("Core.Option.Template.FWeeklyTimerTemplateList.lstTemplate", 1)
+        m_ListViewControl = New CListViewControl(Me.lstTemplate)
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("No", titleList(0), 50, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+        m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("TemplateName", titleList(1), 340, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+
+        'リストビューの初期化
+        Me.lstTemplate.View = View.Details
+        Me.lstTemplate.FullRowSelect = True
+        Me.lstTemplate.MultiSelect = True
+        Me.lstTemplate.HideSelection = False
+        Me.lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
+        Me.lstTemplate.Columns.Clear()
+        For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
+            Me.lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+        Next
+
+        '一覧の作成
+        If m_Template IsNot Nothing Then
+            Me.updateList(False)
+        End If
     End Sub
 
     Private Sub lstAuthTemplate_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstTemplate.ColumnClick

@@ -26,6 +26,15 @@ Public Class OverTimePanel
         m_OverTime = targetObject
     End Sub
 
+    ''' <summary>
+    ''' SetValue must be called before Load, because updateDisplay reads m_OverTime with no null
+    ''' check.
+    ''' </summary>
+    Private Sub OverTimePanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CFormUtility.AddColonMark(Me.Controls, Me.lblToolTip)
+        updateDisplay()
+    End Sub
+
     Private Sub updateDisplay()
         ' Enable holds a Boolean's text, written as "True" or "False" by the check handler.
         ' Setting Checked or Text here fires their change handlers, which write back and raise
