@@ -4,6 +4,9 @@ Imports DRADEVIO.bt.psa.v4.Core
 Imports DRADEVIO.bt.psa.v4.PluginImpl
 Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
 
+' The plug-in keeps its paths and records in shared state (CConst, DeviceList.bin): tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>The plug-in as the host drives it: Init, then the host's calls with its device beans.</summary>
 Public Class PluginAppTests
     Friend Shared Function Devices() As List(Of Bean)
