@@ -225,7 +225,7 @@ Public Class LoadMultiDeviceConfirmDialog
         Dim t_iRowIndex As Integer
         Dim t_oPair As psda.Core.DataContainer.BeanDefine.Bean
 
-        Using t_oEnum As List(Of psda.Core.DataContainer.BeanDefine.Bean).Enumerator = m_DeviceList.GetEnumerator()
+        Using t_oEnum As IEnumerator(Of psda.Core.DataContainer.BeanDefine.Bean) = m_DeviceList.GetEnumerator()
 
             While t_oEnum.MoveNext()
                 t_oPair = t_oEnum.Current
@@ -388,7 +388,7 @@ Public Class LoadMultiDeviceConfirmDialog
         Dim t_oTmpGrpInfo As CDeviceManagementInfo = Nothing
         Dim t_oBean As psda.Core.DataContainer.BeanDefine.Bean
 
-        Using t_oEnum As List(Of psda.Core.DataContainer.BeanDefine.Bean).Enumerator = Me.m_DeviceList.GetEnumerator
+        Using t_oEnum As IEnumerator(Of psda.Core.DataContainer.BeanDefine.Bean) = Me.m_DeviceList.GetEnumerator
 
             While t_oEnum.MoveNext
 

@@ -130,7 +130,7 @@ Public Class StandInMfpPlugin
         End Function
 
         Private Shared Sub AddButton(ByVal panel As FlowLayoutPanel, ByVal text As String, ByVal onClick As Action)
-            Dim button As New Button With {.Text = text, .AutoSize = True}
+            Dim button As New Button With {.Text = text, .Name = text, .AutoSize = True}
             AddHandler button.Click, Sub() onClick()
             panel.Controls.Add(button)
         End Sub

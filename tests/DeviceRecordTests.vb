@@ -1,0 +1,95 @@
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
+Imports DRADEVIO.bt.psa.v4.Core
+Imports DRADEVIO.bt.psda.Core.PluginAppInterface
+Imports DRADEVIO.bt.psda.pluginAction.PluginImpl
+Imports PluginTests.PluginAppTests
+
+''' <summary>Device records, load confirmation and the per-device editors (ConfirmSelectedDevice, AddressAndUser, Admin).</summary>
+Public Class DeviceRecordTests
+    ''' <summary>Answers the next modal dialog: answer gets the dialog once its loop runs.</summary>
+    Friend Shared Sub AnswerNextDialog(ByVal answer As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   answer(dialog)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Friend Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    Private Shared Function Records() As CDeviceManagementInfoCollection
+        Return CDeviceManagementInfoCollection.CreateInstance(CConst.DEVICE_LIST_PATH)
+    End Function
+
+    <Fact>
+    Public Sub RecordsFollowTheHostDevicesAcrossCalls()
+        File.Delete(CConst.DEVICE_LIST_PATH)
+        Dim plugin = StartPlugin()
+        plugin.GetAction("psdaextension", "about", Devices().Take(2).ToList(), Keys("1"))
+        Dim firstDataFile = CConst.DEVICE_DATA_FOLDER & Records().Single(Function(r) r.DeviceKey = "1").LocalFileName
+        Assert.True(File.Exists(firstDataFile))
+
+        plugin.GetAction("psdaextension", "about", Devices().Skip(1).ToList(), Keys("2"))
+
+        Assert.Equal({"2", "3"}, Records().Select(Function(r) r.DeviceKey).OrderBy(Function(k) k).ToArray())
+        Assert.False(File.Exists(firstDataFile))
+    End Sub
+
+    <Fact>
+    Public Sub DeviceThatNoManifestNamesIsRefused()
+        Dim hostDevices = Devices()
+        hostDevices(0).SetValue("sysObjectID", "1.3.6.1.4.1.99999.9.9")
+        AnswerNextDialog(Sub(dialog) dialog.DialogResult = DialogResult.OK)
+
+        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", hostDevices, Keys("1")))
+    End Sub
+
+    <Fact>
+    Public Sub LoadChoiceOfOneDeviceIsStored()
+        AnswerNextDialog(Sub(dialog)
+                             Find(Of CheckBox)(dialog, "chkAuthentication_Acs").Checked = False
+                             Find(Of Button)(dialog, "OK_Button").PerformClick()
+                         End Sub)
+
+        Assert.True(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", Devices(), Keys("1")))
+
+        Dim loads = Records().Single(Function(r) r.DeviceKey = "1").LoadConfigList
+        Assert.True(loads.ItemByFunction(EFunction.Address).DoLoad)
+        Assert.False(loads.ItemByFunction(EFunction.User).DoLoad)
+        Assert.False(loads.ItemByFunction(EFunction.Admin).DoLoad)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledLoadConfirmationGivesFalse()
+        AnswerNextDialog(Sub(dialog) Find(Of Button)(dialog, "Cancel_Button").PerformClick())
+
+        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "Admin", Devices(), Keys("1", "2")))
+    End Sub
+
+    <Fact>
+    Public Sub AdminEditorIsTheDevicePluginScreenForTheDevice()
+        Dim actions = StartPlugin().GetAction("psdaextension", "Admin", Devices(), Keys("2"))
+
+        Dim editor = Assert.IsAssignableFrom(Of pluginAction)(actions.Single())
+        Assert.Equal("2", editor.TargetDevice.GetValueAsString("Key"))
+    End Sub
+
+    <Fact>
+    Public Sub ChangeFromTheDeviceScreenIsSaved()
+        Dim editor = CType(StartPlugin().GetAction("psdaextension", "AddressAndUser", Devices(), Keys("1")).Single(), IMyAction)
+        Using owner As New Form
+            editor.Execute(owner)
+            Dim screen = owner.OwnedForms.Single()
+            Find(Of Button)(screen, "Save change").PerformClick()
+            screen.Close()
+        End Using
+
+        Assert.Equal("changed by the device screen", Records().Single(Function(r) r.DeviceKey = "1").SysLocation)
+    End Sub
+End Class
