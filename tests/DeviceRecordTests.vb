@@ -44,10 +44,14 @@ Public Class DeviceRecordTests
     <Fact>
     Public Sub DeviceThatNoManifestNamesIsRefused()
         Dim hostDevices = Devices()
-        hostDevices(0).SetValue("sysObjectID", "1.3.6.1.4.1.99999.9.9")
+        Dim unknown = CType(hostDevices(0).Copy(), DRADEVIO.bt.psda.Core.DataContainer.BeanDefine.Bean)
+        unknown.SetValue("Key", "9")
+        unknown.SetValue("MacAddress", "02:00:00:00:00:09")
+        unknown.SetValue("sysObjectID", "1.3.6.1.4.1.99999.9.9")
+        hostDevices.Add(unknown)
         AnswerNextDialog(Sub(dialog) dialog.DialogResult = DialogResult.OK)
 
-        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", hostDevices, Keys("1")))
+        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", hostDevices, Keys("9")))
     End Sub
 
     <Fact>
