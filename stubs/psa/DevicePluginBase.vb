@@ -52,11 +52,11 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine
         ''' <summary>The plug-in's own screen for the device (a host action).</summary>
         Public MustOverride Function GetDeviceInfoForm() As Object
         Public MustOverride Function CanOperateFunction(ByVal func As CEnumDefine.EFunction, ByVal sysOid As String) As Boolean
-        ''' <summary>Copies a device's data file (read with key) to dest (written with pluginKey).</summary>
         ''' <summary>The device held in a backup file (read with key), in the v2 data format.</summary>
         Public MustOverride Function ConvertToV2DataFormat(ByVal fileName As String, ByVal key As String) As DataObject.CDevice
         ''' <summary>Every device held in a backup file (read with key).</summary>
         Public MustOverride Function ConvertToAllDataFormat(ByVal fileName As String, ByVal key As String) As List(Of DataObject.CDevice)
+        ''' <summary>Writes a device's data file to dest: from a backup file (read with key) or, with no file, an empty one.</summary>
         Public MustOverride Function SaveLocalFile(ByVal fileName As String, ByVal key As String, ByVal dest As String, ByVal pluginKey As String) As Boolean
 
         Public Overridable Sub SetMarketAreaDataSource(ByVal combo As ComboBox)
