@@ -6,13 +6,10 @@ Imports DRADEVIO.bt.psa.v4.Core
 Imports DRADEVIO.bt.psa.v4.Core.Options.Template
 Imports DRADEVIO.bt.psa.v4.Core.Options.UI
 Imports DRADEVIO.bt.psa.v4.Core.Version
+Imports PluginTests.PluginAppTests
 
 ''' <summary>optionsetting2 (OpenSettingAdminForm and its template editors) and about (FPluginVersionInfo), shown modeless.</summary>
 Public Class AdminOptionTests
-    Private Shared Function Find(Of T As Control)(owner As Control, name As String) As T
-        Return DirectCast(owner.Controls.Find(name, True).Single(), T)
-    End Function
-
     ''' <summary>Runs body on the admin form with Template.xml put back afterwards.</summary>
     Private Shared Sub WithAdminForm(body As Action(Of OpenSettingAdminForm, String))
         PluginAppTests.StartPlugin()

@@ -7,22 +7,6 @@ Imports PluginTests.PluginAppTests
 
 ''' <summary>Device records, load confirmation and the per-device editors (ConfirmSelectedDevice, AddressAndUser, Admin).</summary>
 Public Class DeviceRecordTests
-    ''' <summary>Answers the next modal dialog: answer gets the dialog once its loop runs.</summary>
-    Friend Shared Sub AnswerNextDialog(ByVal answer As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
-                                   If dialog Is Nothing Then Return
-                                   timer.Dispose()
-                                   answer(dialog)
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Friend Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.Controls.Find(name, True).Single(), T)
-    End Function
-
     Private Shared Function Records() As CDeviceManagementInfoCollection
         Return CDeviceManagementInfoCollection.CreateInstance(CConst.DEVICE_LIST_PATH)
     End Function
@@ -49,19 +33,19 @@ Public Class DeviceRecordTests
         unknown.SetValue("MacAddress", "02:00:00:00:00:09")
         unknown.SetValue("sysObjectID", "1.3.6.1.4.1.99999.9.9")
         hostDevices.Add(unknown)
-        AnswerNextDialog(Sub(dialog) dialog.DialogResult = DialogResult.OK)
-
-        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", hostDevices, Keys("9")))
+        Using AnswerDialogs(Sub(dialog) dialog.DialogResult = DialogResult.OK)
+            Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", hostDevices, Keys("9")))
+        End Using
     End Sub
 
     <Fact>
     Public Sub LoadChoiceOfOneDeviceIsStored()
-        AnswerNextDialog(Sub(dialog)
-                             Find(Of CheckBox)(dialog, "chkAuthentication_Acs").Checked = False
-                             Find(Of Button)(dialog, "OK_Button").PerformClick()
-                         End Sub)
-
-        Assert.True(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", Devices(), Keys("1")))
+        Using AnswerDialogs(Sub(dialog)
+                                Find(Of CheckBox)(dialog, "chkAuthentication_Acs").Checked = False
+                                Find(Of Button)(dialog, "OK_Button").PerformClick()
+                            End Sub)
+            Assert.True(StartPlugin().ConfirmSelectedDevice("psdaextension", "AddressAndUser", Devices(), Keys("1")))
+        End Using
 
         Dim loads = Records().Single(Function(r) r.DeviceKey = "1").LoadConfigList
         Assert.True(loads.ItemByFunction(EFunction.Address).DoLoad)
@@ -71,9 +55,9 @@ Public Class DeviceRecordTests
 
     <Fact>
     Public Sub CancelledLoadConfirmationGivesFalse()
-        AnswerNextDialog(Sub(dialog) Find(Of Button)(dialog, "Cancel_Button").PerformClick())
-
-        Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "Admin", Devices(), Keys("1", "2")))
+        Using AnswerDialogs(Sub(dialog) Find(Of Button)(dialog, "Cancel_Button").PerformClick())
+            Assert.False(StartPlugin().ConfirmSelectedDevice("psdaextension", "Admin", Devices(), Keys("1", "2")))
+        End Using
     End Sub
 
     <Fact>

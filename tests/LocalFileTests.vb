@@ -1,3 +1,6 @@
+Imports DRADEVIO.bt.psda.Core.DataContainer.BeanDefine
+Imports DRADEVIO.bt.psda.Core.PluginAppInterface
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports System.Windows.Forms
 Imports DRADEVIO.bt.psa.v2.Library.FileUtility
 Imports DRADEVIO.bt.psa.v4.Core
@@ -9,44 +12,52 @@ Imports PluginTests.PluginAppTests
 
 ''' <summary>localfilesetting: the action, its two forms (shown non-modally) and the backup files they open.</summary>
 Public Class LocalFileTests
-    Private Shared Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
-        Return CType(form.Controls.Find(name, True).Single(), T)
-    End Function
+    <Fact>
+    Public Sub NewLocalDeviceEndsAsRecordWithItsLocalFile()
+        File.Delete(CConst.DEVICE_LIST_PATH)
+        Dim action = CType(StartPlugin().GetAction("psdaextension", "localfilesetting", Devices(), PluginAppTests.Keys()).Single(), IMyAction)
+        Dim announced As Bean = Nothing
+        AddHandler action.OnDeviceInfoChanged, Sub(sender, e)
+                                                   If e.DeviceInfo Is Nothing Then e.DeviceInfo = New Bean Else announced = CType(e.DeviceInfo, Bean)
+                                               End Sub
+        Dim context As New Bean
+        context.SetValue("actionid", "localfilesetting")
+        context.SetValue("RegistGroupListPath", Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml"))
+        action.Init(context, New Bean)
+        Using AnswerDialogs(Sub(choose) Find(Of Button)(choose, "btnOK").PerformClick(),
+                            Sub(regist)
+                                Find(Of TextBox)(regist, "txtRegisterName").Text = "Hand Device"
+                                Find(Of Button)(regist, "btnOK").PerformClick()
+                            End Sub,
+                            Sub(done) done.DialogResult = DialogResult.OK)
+            Using host As New Form
+                Assert.True(action.Execute(host), action.GetLastErrorMessage())
+            End Using
+        End Using
+
+        Dim record = CDeviceManagementInfoCollection.CreateInstance(CConst.DEVICE_LIST_PATH).Single(Function(r) r.IsLocalFileManagement)
+        Assert.Equal({"Hand Device", "Stand-in MFP 100"}, {record.RegisterName, record.ModelName})
+        Assert.True(File.Exists(CConst.DEVICE_DATA_FOLDER & record.LocalFileName))
+        Assert.Equal("Hand Device", announced.GetValueAsString("RegistrationName"))
+        Assert.True(CBool(announced.GetValue("IsLocalFileManagement")))
+    End Sub
 
     <Fact>
-    Public Sub NewLocalDeviceIsRegisteredAsLocalFileRecord()
-        File.Delete(CConst.DEVICE_LIST_PATH)
-        Dim actions = StartPlugin().GetAction("psdaextension", "localfilesetting", Devices(), PluginAppTests.Keys())
-        Dim action = Assert.IsType(Of CLocalFileSettingAction)(actions.Single())
-        Assert.Equal(3, action.DeviceManagementInfoList.Count)
-        Dim groups As New CRegistGroupList
-        groups.Add("Office")
-        groups.Add(New CRegistGroup("Lab") With {.IsDefault = True})
-        Dim groupFile = Path.GetTempFileName()
-        CXmlUtility.Save(groupFile, groups)
-        Try
-            Using choose As New FAppendLocalFileDevice, regist As New FAppendLocalFileDeviceRegist
-                choose.Show()
-                Find(Of Button)(choose, "btnOK").PerformClick()
-                Assert.Equal(DialogResult.OK, choose.DialogResult)
-                Assert.Equal("", choose.FileName)
-
-                regist.NewRegist = choose.NewRegist
-                regist.DeviceManagementInfo = choose.DeviceManagementInfo
-                regist.RegistGroupListPath = groupFile
-                regist.Show()
-                Find(Of TextBox)(regist, "txtRegisterName").Text = "Hand Device"
+    Public Sub EmptyRegistrationNameIsRefused()
+        StartPlugin()
+        Using choose As New FAppendLocalFileDevice, regist As New FAppendLocalFileDeviceRegist
+            choose.Show()
+            Find(Of Button)(choose, "btnOK").PerformClick()
+            regist.NewRegist = choose.NewRegist
+            regist.DeviceManagementInfo = choose.DeviceManagementInfo
+            regist.RegistGroupListPath = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml")
+            regist.Show()
+            Using AnswerDialogs(Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
                 Find(Of Button)(regist, "btnOK").PerformClick()
-
-                Dim record = regist.DeviceManagementInfo
-                Assert.True(record.IsLocalFileManagement)
-                Assert.Equal({"Hand Device", "Lab", "Stand-in MFP 100", "1.3.6.1.4.1.99999.1.100"},
-                             {record.RegisterName, record.GroupName, record.ModelName, record.SysObjectId})
-                Assert.Equal(4, record.LoadConfigList.Count)
             End Using
-        Finally
-            File.Delete(groupFile)
-        End Try
+
+            Assert.Equal(DialogResult.None, regist.DialogResult)
+        End Using
     End Sub
 
     <Fact>

@@ -27,6 +27,25 @@ Public Class PluginAppTests
         Return plugin
     End Function
 
+    ''' <summary>Answers the next modal dialogs in turn (each answer gets one dialog once its loop runs) until disposed.</summary>
+    Friend Shared Function AnswerDialogs(ParamArray answers As Action(Of Form)()) As IDisposable
+        Dim answered As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso Not answered.Contains(f))
+                                   If dialog Is Nothing Then Return
+                                   answered.Add(dialog)
+                                   If answered.Count = answers.Length Then timer.Stop()
+                                   answers(answered.Count - 1)(dialog)
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Friend Shared Function Find(Of T As Control)(ByVal form As Control, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
     <Fact>
     Public Sub AboutOnTwoDevicesWritesBothRecords()
         File.Delete(CConst.DEVICE_LIST_PATH)

@@ -218,11 +218,11 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
             Return CXmlUtility.Save(m_FilePath, Me)
         End Function
 
-        ''' <summary>Adds the record with the next free key index and returns its position.</summary>
+        ''' <summary>Appends the record, numbered with its position, and returns that position.</summary>
         Public Shadows Function Add(ByVal info As CDeviceManagementInfo) As Integer
-            If info.KeyIndex = 0 Then info.KeyIndex = If(Count = 0, 1, Me.Max(Function(i) i.KeyIndex) + 1)
+            info.KeyIndex = Count
             MyBase.Add(info)
-            Return Count - 1
+            Return info.KeyIndex
         End Function
 
         ''' <summary>Replaces the record with the same key index.</summary>
@@ -235,8 +235,9 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
             Return Find(Function(i) i.KeyIndex = keyIndex)
         End Function
 
+        ''' <summary>Removes the first record with the key index of the given one.</summary>
         Public Sub RemoveByKeyIndex(ByVal info As CDeviceManagementInfo)
-            RemoveAll(Function(i) i.KeyIndex = info.KeyIndex)
+            If info IsNot Nothing Then Remove(ItemByKeyIndex(info.KeyIndex))
         End Sub
 
         Public Sub ClearSelect1()
