@@ -48,7 +48,7 @@ Partial Public Class CBulkCopyAction
                         m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
                         Return False
                     End If
-                    cw = New PluginFunction.BulkCopyPlus.GUI.CWizardControl(Me.DeviceManagementInfoList, CConst.GUI_FORM_SETTING_PATH, New System.Windows.Forms.Form, appOpt)
+                    cw = New PluginFunction.BulkCopyPlus.GUI.CWizardControl(_newDevicesList, CConst.GUI_FORM_SETTING_PATH, New System.Windows.Forms.Form, appOpt)
                     ' Every handler added here is removed in the Finally block.
                     AddHandler cw.OnChangeDeviceManagementEvent, AddressOf OnChangeDeviceManagement
                     AddHandler cw.OnDeviceLockEvent, AddressOf OnSetDeviceLock
