@@ -141,11 +141,12 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
             Next
         End Sub
 
-        ''' <summary>One load entry for each of the functions Address, Admin, User and GuiSetting, in
-        ''' the order of their values, each marked with what the device plug-in can operate.</summary>
+        ''' <summary>One load entry for each device function, in the order of their values (the bulk
+        ''' actions look up BookConfig, BulkMaintenance, DateSetting, ...), each marked with what the
+        ''' device plug-in can operate.</summary>
         Public Sub InitLoadConfig(ByVal plugin As AbstractDevicePlugin, ByVal sysOid As String)
             LoadConfigList.Clear()
-            For Each func In {EFunction.Address, EFunction.Admin, EFunction.User, EFunction.GuiSetting}
+            For Each func In [Enum].GetValues(GetType(EFunction)).Cast(Of EFunction)().Distinct()
                 Dim config As New CLoadConfig(func)
                 config.CanOperate = plugin Is Nothing OrElse plugin.CanOperateFunction(func, sysOid)
                 config.NoAccess = AccessLimitOn AndAlso Not AccessPermissionList.ItemByFunction(func).HavePermission
@@ -218,9 +219,11 @@ Namespace DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
             Return CXmlUtility.Save(m_FilePath, Me)
         End Function
 
-        ''' <summary>Adds the record with the next free key index and returns its position.</summary>
+        ''' <summary>Adds the record and returns its position. A record without a key index (0) gets the
+        ''' next free one when 0 is taken. Reading the file goes through here too, so stored key
+        ''' indexes are kept.</summary>
         Public Shadows Function Add(ByVal info As CDeviceManagementInfo) As Integer
-            If info.KeyIndex = 0 Then info.KeyIndex = If(Count = 0, 1, Me.Max(Function(i) i.KeyIndex) + 1)
+            If info.KeyIndex = 0 AndAlso Exists(Function(i) i.KeyIndex = 0) Then info.KeyIndex = Me.Max(Function(i) i.KeyIndex) + 1
             MyBase.Add(info)
             Return Count - 1
         End Function
