@@ -153,7 +153,7 @@ Partial Class FTrackTemplateEdit
         Me.TabControl1.Location = New System.Drawing.Point(10, 38)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(572, 359)
+        Me.TabControl1.Size = New System.Drawing.Size(572, 325)
         Me.TabControl1.TabIndex = 5
         '
         'TabPage1
