@@ -161,11 +161,16 @@ Public Class OptionSettingTests
     End Sub
 
     <Fact>
-    Public Sub UserTemplateLimitSwitchedOnStartsAtOneAndReachesBothForms()
+    Public Sub UserTemplateLimitStartsAtOneRefusesZeroAndReachesBothForms()
         Using edit As New FUserTemplateEdit With {.UserTemplate = New CUserSettingTemplate With {.TemplateName = "Limited"}}
             edit.Show()
             Find(edit, "chkLimitColor_Acs").Checked = True
             Assert.Equal("1", Find(edit, "txtColorPrintLimit").Text)
+            Find(edit, "txtColorPrintLimit").Text = "0"
+            Using PluginAppTests.AnswerDialogs(Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
+                Click(edit, "btnOK")
+            End Using
+            Assert.Equal(DialogResult.None, edit.DialogResult)
             Find(edit, "txtColorPrintLimit").Text = "500"
             Click(edit, "btnOK")
 
