@@ -101,7 +101,12 @@ Public Module HostProgram
         Return device
     End Function
 
+    ''' <summary>Plays an older version left on this machine: its registry value names the folder beside the host
+    ''' that holds its device list (OldVersion/Systemdata/Data/DeviceList.bin). Then runs the import hook.</summary>
     Private Sub RunImport()
+        Using key = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\DRADEVIO\PSDAV2")
+            key.SetValue("OldVersionPath", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "OldVersion") & Path.DirectorySeparatorChar)
+        End Using
         Dim plugin As New CPluginAppImpl
         plugin.Init(AppContext("import", "devicelistimportExtension"))
         Dim hook = plugin.GetDeviceImportHook("devicelistimportExtension", "")
