@@ -49,7 +49,8 @@ Public Class StandInMfpPlugin
 
     Public Overrides Function CanOperateFunction(ByVal func As CEnumDefine.EFunction, ByVal sysOid As String) As Boolean
         Dim functions As String() = Nothing
-        Return m_Functions.TryGetValue(sysOid, functions) AndAlso Array.IndexOf(functions, func.ToString()) >= 0
+        ' Compared by value: several names of EFunction share one.
+        Return m_Functions.TryGetValue(sysOid, functions) AndAlso functions.Any(Function(name) [Enum].Parse(GetType(CEnumDefine.EFunction), name).Equals(func))
     End Function
 
     Public Overrides Function GetDeviceInfoForm() As Object
