@@ -1,5 +1,6 @@
 Imports System.Threading
 Imports System.Windows.Forms
+Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.CEnumDefine
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.Detail
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.RegistGroup
@@ -58,6 +59,52 @@ Public Class AccessControlFileEdit
         ' If no group is marked default, index 0 is selected. If several are, the last one wins.
         cmbGroupName.SelectedIndex = defaultGroupIndex
     End Sub
+
+    ''' <summary>
+    ''' Fills the group and model lists, then shows the entry set through AccessControlInfo.
+    ''' </summary>
+    Private Sub AccessControlFileEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        CFormUtility.SetCommonFormStyle(Me, ToolTip1)
+        CFormUtility.AddColonMark(Me.Controls, Nothing)
+
+        m_RegistGroupList = CRegistGroupList.CreateInstance()
+        iniGroupCombobox()
+        Plugin.AbstractPluginControl.CreateInstance().SetSysOidDataSource(cmbModelName)
+
+        updateDisplay(True)
+    End Sub
+
+    ''' <summary>
+    ''' toGUI True shows m_DeviceManagementInfo in the boxes; False writes the boxes back into it.
+    ''' The model is written back only when one is chosen in the list.
+    ''' </summary>
+    Private Sub updateDisplay(ByVal toGUI As Boolean)
+        With m_DeviceManagementInfo
+            If toGUI Then
+                If .SysObjectId <> "" Then cmbModelName.SelectedValue = .SysObjectId
+                txtIP.Text = .HostAddress
+                If .GroupName <> "" Then cmbGroupName.Text = .GroupName
+                txtRegisterName.Text = .RegisterName
+                txtAdminPassword.Text = .AdminInfo.Password
+                txtAdminPasswordConfirm.Text = .AdminInfo.Password
+                chkAdminMode_Acs.Checked = .AccessPermissionList.ItemByFunction(EFunction.ADMINISTRATOR).HavePermission
+                chkAuthentication_Acs.Checked = .AccessPermissionList.ItemByFunction(EFunction.AUTHENTICATION).HavePermission
+                chkAddress_Acs.Checked = .AccessPermissionList.ItemByFunction(EFunction.Address).HavePermission
+            Else
+                If cmbModelName.SelectedIndex > -1 Then
+                    .SysObjectId = Convert.ToString(cmbModelName.SelectedValue)
+                    .ModelName = cmbModelName.Text
+                End If
+                .HostAddress = txtIP.Text
+                .GroupName = cmbGroupName.Text
+                .RegisterName = txtRegisterName.Text
+                .AdminInfo.Password = txtAdminPassword.Text
+                .AccessPermissionList.ItemByFunction(EFunction.ADMINISTRATOR).HavePermission = chkAdminMode_Acs.Checked
+                .AccessPermissionList.ItemByFunction(EFunction.AUTHENTICATION).HavePermission = chkAuthentication_Acs.Checked
+                .AccessPermissionList.ItemByFunction(EFunction.Address).HavePermission = chkAddress_Acs.Checked
+            End If
+        End With
+    End Sub
     ''' <summary>
     ''' プロパティ：Local変数のm_DeviceManagementInfo
     ''' </summary>
@@ -79,6 +126,9 @@ Public Class AccessControlFileEdit
     ''' this handler sets None.
     ''' </summary>
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+
+        ' 画面の入力内容をアクセス制御情報に反映する
+        updateDisplay(False)
 
         ' アクセス制御詳細ダイアログの入力値チェック
         If Not checkValidate() Then
@@ -110,8 +160,8 @@ Public Class AccessControlFileEdit
             Return False
         End If
 
-        ' The address checks read m_DeviceManagementInfo, not txtIP.Text. They see what the setter
-        ' or the detail dialog last stored.
+        ' The address checks read m_DeviceManagementInfo, which btnNext_Click has just filled from
+        ' the boxes.
         If checkDuplicate(m_DeviceManagementInfo.HostAddress) Then
             CMessageBox.ShowError("Common.ErrorConflictedAddress")
             txtIP.Focus()
