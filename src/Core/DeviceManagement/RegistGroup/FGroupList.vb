@@ -118,6 +118,11 @@ Partial Public Class FGroupList
         fEditGroup.RegistGroup = registGroup
 
         If fEditGroup.ShowDialog(Me) = DialogResult.OK Then
+            ' A name that another group already has is refused.
+            If Not fEditGroup.RegistGroup.GroupName.Equals(registGroup.GroupName) AndAlso m_RegistGroupList.Contains(fEditGroup.RegistGroup.GroupName) Then
+                CMessageBox.ShowError("Common.ErrorInput")
+                Exit Sub
+            End If
             ' The dialog's group is copied back into the list and saved at once.
             m_RegistGroupList(intIndex) = fEditGroup.RegistGroup.Copy
             m_RegistGroupList.Save()
@@ -137,6 +142,11 @@ Partial Public Class FGroupList
         fEditGroup.RegistGroup = registGroup
 
         If fEditGroup.ShowDialog(Me) = DialogResult.OK Then
+            ' A name that a group already has is refused.
+            If m_RegistGroupList.Contains(fEditGroup.RegistGroup.GroupName) Then
+                CMessageBox.ShowError("Common.ErrorInput")
+                Exit Sub
+            End If
             m_RegistGroupList.Add(fEditGroup.RegistGroup)
             m_RegistGroupList.Save()
 
@@ -179,11 +189,14 @@ Partial Public Class FGroupList
             Exit Sub
         End If
 
-        ' Walks from the last selected position back to the first, so each removal leaves the
-        ' positions still to be removed unshifted.
-        For intCount As Integer = lstGroup.SelectedIndices.Count - 1 To 0 Step -1
-            intIndex = lstGroup.SelectedIndices(intCount)
-            m_RegistGroupList.RemoveAt(intIndex)
+        ' The rows' Tags give the list indices, which a SortedList orders; removing from the
+        ' highest index down leaves the indices still to be removed unshifted.
+        Dim delIndices As New SortedList
+        For Each listItem As ListViewItem In lstGroup.SelectedItems
+            delIndices.Add(listItem.Tag, listItem.Tag)
+        Next
+        For intCount As Integer = delIndices.Count - 1 To 0 Step -1
+            m_RegistGroupList.RemoveAt(Convert.ToInt32(delIndices.GetByIndex(intCount)))
         Next
 
         ' Deletions are not saved here; they reach storage through the save on Close or a later
@@ -256,7 +269,7 @@ Partial Public Class FGroupList
     Private Function isSelectedDefault() As Boolean
         Dim intIndex As Integer
         For intCount As Integer = 0 To lstGroup.SelectedIndices.Count - 1
-            intIndex = lstGroup.SelectedIndices(intCount)
+            intIndex = Convert.ToInt32(lstGroup.SelectedItems(intCount).Tag)
             If m_RegistGroupList(intIndex).IsDefault Then
                 Return True
             End If
