@@ -32,12 +32,12 @@ Namespace Core.Option.PasswordLock
 
         Private Sub OK(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
             Dim objSetting As New CProtectSetting()
-            ' The close requested by DialogResult runs after this handler returns, so bolUnlockOK
-            ' is already True when Closing fires.
+            ' bolUnlockOK is set before DialogResult, because setting DialogResult may raise
+            ' Closing at once (Mono does), and Closing cancels while it is False.
             If objSetting.checkPassword(Me.txtPassword.Text) = True Then
+                bolUnlockOK = True
                 Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.lblMessage.Visible = False
-                bolUnlockOK = True
             Else
                 Me.lblMessage.Visible = True
                 Me.txtPassword.Focus()
