@@ -308,7 +308,7 @@ Public Class COidVersionCheck
                                  ByRef outOapPasswordMismatch As Boolean, ByRef outSysOID As String, ByRef outMAC As String) As Boolean
         Dim boolRet As Boolean
         outOapPasswordMismatch = False
-        boolRet = True
+        boolRet = False
 
 
         Return boolRet
