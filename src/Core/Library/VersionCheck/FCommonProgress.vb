@@ -94,8 +94,7 @@ Public Class FCommonProgress
 			End If
 
 			Try
-				Me.DialogResult = DialogResult.Yes
-				Me.Close()
+				Me.Invoke(New OnCloseEventDelegate(AddressOf InvokeClose))
 			Catch ex As Exception
 				Me.DialogResult = DialogResult.Yes
 				Me.Close()
@@ -110,8 +109,7 @@ Public Class FCommonProgress
 				End Try
 			End If
 			Try
-				Me.DialogResult = DialogResult.Yes
-				Me.Close()
+				Me.Invoke(New OnCloseEventDelegate(AddressOf InvokeClose))
 			Catch ex As Exception
 				Me.DialogResult = DialogResult.Yes
 				Me.Close()
