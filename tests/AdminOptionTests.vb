@@ -1,5 +1,4 @@
 Imports System.Text.RegularExpressions
-Imports System.Threading
 Imports System.Windows.Forms
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 Imports DRADEVIO.bt.psa.v4.Core
@@ -12,9 +11,9 @@ Imports PluginTests.PluginAppTests
 Public Class AdminOptionTests
     ''' <summary>Runs body on the admin form with Template.xml put back afterwards.</summary>
     Private Shared Sub WithAdminForm(body As Action(Of OpenSettingAdminForm, String))
-        PluginAppTests.StartPlugin()
+        ' As the host opens optionsetting2: the action's preparation puts the template file in place.
+        PluginAppTests.StartPlugin().GetAction("psdaextension", "optionsetting2", PluginAppTests.Devices(), PluginAppTests.Keys("1"))
         Dim file = CConst.TEMPLATE_DATA_FILE_NAME
-        SpinWait.SpinUntil(Function() IO.File.Exists(file), 5000)
         Dim original = IO.File.ReadAllBytes(file)
         Try
             Using form As New OpenSettingAdminForm
