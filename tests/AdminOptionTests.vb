@@ -1,4 +1,3 @@
-Imports System.Text.RegularExpressions
 Imports System.Windows.Forms
 Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
 Imports DRADEVIO.bt.psa.v4.Core
@@ -73,14 +72,20 @@ Public Class AdminOptionTests
     <Fact>
     Public Sub IpRangeEditRefusesBadAddressAndStoresGoodOne()
         PluginAppTests.StartPlugin()
-        Assert.False(Regex.IsMatch("192.168.1.256", CConst.REGEXP_IP_ADDRESS))
         Dim template As New CIPFilteringTemplate
         template.Init(CConst.IP_FILTER_INI_COUNT)
         Using edit As New FIPFilterRangeEdit
             edit.FilteringAddressRange = template.Template.Admission.AddressRangeList(0)
             edit.Show()
-            Find(Of TextBox)(edit, "txtStartIP").Text = "10.0.0.1"
+            Find(Of TextBox)(edit, "txtStartIP").Text = "192.168.1.256"
             Find(Of TextBox)(edit, "txtEndIP").Text = "10.0.0.9"
+            Using AnswerDialogs(Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
+                Find(Of Button)(edit, "btnOk").PerformClick()
+            End Using
+            Assert.Equal(DialogResult.None, edit.DialogResult)
+            Assert.NotEqual("10.0.0.9", edit.FilteringAddressRange.EndAddress)
+
+            Find(Of TextBox)(edit, "txtStartIP").Text = "10.0.0.1"
             Find(Of Button)(edit, "btnOk").PerformClick()
 
             Assert.Equal(DialogResult.OK, edit.DialogResult)

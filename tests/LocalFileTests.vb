@@ -17,9 +17,14 @@ Public Class LocalFileTests
         File.Delete(CConst.DEVICE_LIST_PATH)
         Dim action = CType(StartPlugin().GetAction("psdaextension", "localfilesetting", Devices(), PluginAppTests.Keys()).Single(), IMyAction)
         Dim announced As Bean = Nothing
-        AddHandler action.OnDeviceInfoChanged, Sub(sender, e)
-                                                   If e.DeviceInfo Is Nothing Then e.DeviceInfo = New Bean Else announced = CType(e.DeviceInfo, Bean)
-                                               End Sub
+        AddHandler action.OnDeviceInfoChanged,
+            Sub(sender, e)
+                If e.DeviceInfo IsNot Nothing Then announced = CType(e.DeviceInfo, Bean) : Return
+                ' A new device bean as the host's, with OpenAPI and SNMP parts.
+                e.DeviceInfo = New Bean
+                CType(e.DeviceInfo, Bean).SetValue("OpenAPI", New Bean)
+                CType(e.DeviceInfo, Bean).SetValue("SNMP", New Bean)
+            End Sub
         Dim context As New Bean
         context.SetValue("actionid", "localfilesetting")
         context.SetValue("RegistGroupListPath", Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".xml"))
@@ -40,6 +45,7 @@ Public Class LocalFileTests
         Assert.True(File.Exists(CConst.DEVICE_DATA_FOLDER & record.LocalFileName))
         Assert.Equal("Hand Device", announced.GetValueAsString("RegistrationName"))
         Assert.True(CBool(announced.GetValue("IsLocalFileManagement")))
+        Assert.Equal(Of Object)(record.OpenApiInfo.Port, announced.GetValueAsBean("OpenAPI").GetValue("OpenApiPort"))
     End Sub
 
     <Fact>

@@ -21,61 +21,70 @@ Public Class ScreenRuleTests
 
     <Fact>
     Public Sub ProtectPasswordIsCheckedAndChangedWithTheOldOne()
-        KeepingProtectKey(Sub()
-                              Dim setting As New CProtectSetting With {.UseProtect = True, .Password = "abcd"}
-                              setting.Save()
-                              Assert.True(New CProtectSetting().checkPassword("abcd"))
-                              Assert.False(New CProtectSetting().checkPassword("abce"))
+        KeepingProtectKey(
+            Sub()
+                Dim setting As New CProtectSetting With {.UseProtect = True, .Password = "abcd"}
+                setting.Save()
+                Assert.True(New CProtectSetting().checkPassword("abcd"))
+                Assert.False(New CProtectSetting().checkPassword("abce"))
 
-                              Using f As New FProtectChangePassword
-                                  Ctl(f, "txtOldPassword").Text = "abcd"
-                                  Ctl(f, "txtNewPassword").Text = "wxyz"
-                                  Ctl(f, "txtRetypePassword").Text = "wxyz"
-                                  Handle(f, "btnOK_Click")
-                                  Assert.Equal(DialogResult.OK, f.DialogResult)
-                              End Using
-                              Dim changed As New CProtectSetting
-                              Assert.True(changed.checkPassword("wxyz"))
-                              Assert.False(changed.checkPassword("abcd"))
-                          End Sub)
+                Using f As New FProtectChangePassword
+                    Ctl(f, "txtOldPassword").Text = "abcd"
+                    Ctl(f, "txtNewPassword").Text = "wxyz"
+                    Ctl(f, "txtRetypePassword").Text = "wxyz"
+                    Handle(f, "btnOK_Click")
+                    Assert.Equal(DialogResult.OK, f.DialogResult)
+                End Using
+                Dim changed As New CProtectSetting
+                Assert.True(changed.checkPassword("wxyz"))
+                Assert.False(changed.checkPassword("abcd"))
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub GroupIsAddedRefusedAgainAndDeleted()
-        KeepingFile(GroupFile, Sub()
-                                   File.Delete(GroupFile)
-                                   Dim groups = CRegistGroupList.CreateInstance()
-                                   groups.Add("Sales")
-                                   groups.Save()
+        KeepingFile(GroupFile,
+            Sub()
+                File.Delete(GroupFile)
+                Dim nameSales As Action(Of Form) = Sub(edit)
+                                                       PluginAppTests.Find(Of TextBox)(edit, "txtRegistGroupName").Text = "Sales"
+                                                       PluginAppTests.Find(Of Button)(edit, "btnOK").PerformClick()
+                                                   End Sub
+                ' The second "Sales" is refused with an error box.
+                Using f As New FGroupList, answers = PluginAppTests.AnswerDialogs(nameSales, nameSales, Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
+                    f.Show()
+                    Handle(f, "btnTempateAdd_AcsD_Click")
+                    Handle(f, "btnTempateAdd_AcsD_Click")
+                End Using
 
-                                   Dim saved = CRegistGroupList.CreateInstance()
-                                   Assert.True(saved.Contains("Sales"))
-                                   Assert.True(saved.Contains(""))
-                                   Assert.False(saved.Contains("Lab"))
-                                   saved.RemoveAt(1)
-                                   saved.Save()
-                                   Assert.Equal({"Default Group"}, CRegistGroupList.CreateInstance().Cast(Of CRegistGroup).Select(Function(g) g.GroupName).ToArray())
-                               End Sub)
+                Dim saved = CRegistGroupList.CreateInstance()
+                Assert.Equal(2, saved.Count)
+                Assert.True(saved.Contains(""))
+                saved.RemoveAt(1)
+                saved.Save()
+                Assert.Equal({"Default Group"}, CRegistGroupList.CreateInstance().Cast(Of CRegistGroup).Select(Function(g) g.GroupName).ToArray())
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub SortedGroupListJudgesTheChosenGroupNotItsRow()
-        KeepingFile(GroupFile, Sub()
-                                   File.Delete(GroupFile)
-                                   Dim groups = CRegistGroupList.CreateInstance()
-                                   groups.Add("Aaa")
-                                   groups.Save()
-                                   Using f As New FGroupList
-                                       f.Show()
-                                       Dim list = DirectCast(Ctl(f, "lstGroup"), ListView)
-                                       Handle(f, "lstTemplate_ColumnClick", list, New ColumnClickEventArgs(1))
-                                       Assert.Equal("Aaa", list.Items(0).SubItems(1).Text)
-                                       list.SelectedItems.Clear()
-                                       list.Items(0).Selected = True
-                                       Handle(f, "lstGroup_MouseUp", list, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-                                       Assert.True(Ctl(f, "btnTempateRemove_Acs").Enabled)
-                                   End Using
-                               End Sub)
+        KeepingFile(GroupFile,
+            Sub()
+                File.Delete(GroupFile)
+                Dim groups = CRegistGroupList.CreateInstance()
+                groups.Add("Aaa")
+                groups.Save()
+                Using f As New FGroupList
+                    f.Show()
+                    Dim list = DirectCast(Ctl(f, "lstGroup"), ListView)
+                    Handle(f, "lstTemplate_ColumnClick", list, New ColumnClickEventArgs(1))
+                    Assert.Equal("Aaa", list.Items(0).SubItems(1).Text)
+                    list.SelectedItems.Clear()
+                    list.Items(0).Selected = True
+                    Handle(f, "lstGroup_MouseUp", list, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                    Assert.True(Ctl(f, "btnTempateRemove_Acs").Enabled)
+                End Using
+            End Sub)
     End Sub
 
     <Fact>
@@ -107,23 +116,24 @@ Public Class ScreenRuleTests
         Dim madeLaunchers = Not Directory.Exists(launchers)
         Directory.CreateDirectory(launchers)
         Try
-            KeepingFile(CConst.GUI_FORM_SETTING_PATH, Sub()
-                                                          File.Delete(CConst.GUI_FORM_SETTING_PATH)
-                                                          Using first As New MainDeviceList
-                                                              first.Show()
-                                                              DirectCast(Ctl(first, "lstDevice"), ListView).Columns(1).Width = 77
-                                                              first.Close()
-                                                          End Using
-                                                          Dim saved = CAppGuiSetting.CreateInstance(CConst.GUI_FORM_SETTING_PATH).DeviceListListSetting
-                                                          Assert.Equal(77, saved.ListViewColumnDefineCollection.ItemByColumnName("RegisterName").Width)
+            KeepingFile(CConst.GUI_FORM_SETTING_PATH,
+                Sub()
+                    File.Delete(CConst.GUI_FORM_SETTING_PATH)
+                    Using first As New MainDeviceList
+                        first.Show()
+                        DirectCast(Ctl(first, "lstDevice"), ListView).Columns(1).Width = 77
+                        first.Close()
+                    End Using
+                    Dim saved = CAppGuiSetting.CreateInstance(CConst.GUI_FORM_SETTING_PATH).DeviceListListSetting
+                    Assert.Equal(77, saved.ListViewColumnDefineCollection.ItemByColumnName("RegisterName").Width)
 
-                                                          Using again As New MainDeviceList
-                                                              again.Show()
-                                                              Dim columns = DirectCast(Ctl(again, "lstDevice"), ListView).Columns
-                                                              Assert.Equal(9, columns.Count)
-                                                              Assert.Equal(77, columns(1).Width)
-                                                          End Using
-                                                      End Sub)
+                    Using again As New MainDeviceList
+                        again.Show()
+                        Dim columns = DirectCast(Ctl(again, "lstDevice"), ListView).Columns
+                        Assert.Equal(9, columns.Count)
+                        Assert.Equal(77, columns(1).Width)
+                    End Using
+                End Sub)
         Finally
             If madeLaunchers Then Directory.Delete(launchers)
         End Try

@@ -1276,40 +1276,42 @@ Public Class CPluginAppImpl
             AppContext.SetValue("AdministratorPassword", oDeviceManagementInfo.AdminInfo.Password)
             AppContext.SetValue("IsAdminPasswordSaved", oDeviceManagementInfo.AdminInfo.SavePassword)
             ''
-            AppContext.SetValue("SslOn", oDeviceManagementInfo.OpenApiInfo.SSLOn)
-            AppContext.SetValue("OpenApiPort", oDeviceManagementInfo.OpenApiInfo.Port)
-            AppContext.SetValue("OpenApiSslPort", oDeviceManagementInfo.OpenApiInfo.SslPort)
+            Dim sysContext As Bean = AppContext.GetValueAsBean("OpenAPI")
+            sysContext.SetValue("SslOn", oDeviceManagementInfo.OpenApiInfo.SSLOn)
+            sysContext.SetValue("OpenApiPort", oDeviceManagementInfo.OpenApiInfo.Port)
+            sysContext.SetValue("OpenApiSslPort", oDeviceManagementInfo.OpenApiInfo.SslPort)
 
             If oDeviceManagementInfo.OpenApiInfo.OpenApiUserName Is Nothing Then
                 oDeviceManagementInfo.OpenApiInfo.OpenApiUserName = ""
             End If
-            AppContext.SetValue("OpenApiLoginName", oDeviceManagementInfo.OpenApiInfo.OpenApiUserName)
+            sysContext.SetValue("OpenApiLoginName", oDeviceManagementInfo.OpenApiInfo.OpenApiUserName)
             If oDeviceManagementInfo.OpenApiInfo.OpenApiPassword Is Nothing Then
                 oDeviceManagementInfo.OpenApiInfo.OpenApiPassword = ""
             End If
-            AppContext.SetValue("OpenApiPassword", oDeviceManagementInfo.OpenApiInfo.OpenApiPassword)
+            sysContext.SetValue("OpenApiPassword", oDeviceManagementInfo.OpenApiInfo.OpenApiPassword)
 
-            AppContext.SetValue("IsOpenApiPasswordSaved", oDeviceManagementInfo.OpenApiInfo.SaveOpenApiUserPassword)
+            sysContext.SetValue("IsOpenApiPasswordSaved", oDeviceManagementInfo.OpenApiInfo.SaveOpenApiUserPassword)
 
             If oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiUri Is Nothing Then
                 oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiUri = ""
             End If
-            AppContext.SetValue("OpenApiUri", oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiUri)
+            sysContext.SetValue("OpenApiUri", oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiUri)
 
             If oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiSslUri Is Nothing Then
                 oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiSslUri = ""
             End If
-            AppContext.SetValue("OpenApiSslUri", oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiSslUri)
+            sysContext.SetValue("OpenApiSslUri", oDeviceManagementInfo.OpenApiInfo.KMNetHttpdOpenAPiSslUri)
 
-            AppContext.SetValue("OpenApiVersionList", oDeviceManagementInfo.OpenApiInfo.OpenApiVersionList)
+            sysContext.SetValue("OpenApiVersionList", oDeviceManagementInfo.OpenApiInfo.OpenApiVersionList)
 
 
-            AppContext.SetValue("SnmpReadCommunityName", oDeviceManagementInfo.SnmpInfo.CommunityName)
-            AppContext.SetValue("IsSearchedSnmpV3", oDeviceManagementInfo.SnmpInfo.SearchedV3)
+            sysContext = AppContext.GetValueAsBean("SNMP")
+            sysContext.SetValue("SnmpReadCommunityName", oDeviceManagementInfo.SnmpInfo.CommunityName)
+            sysContext.SetValue("IsSearchedSnmpV3", oDeviceManagementInfo.SnmpInfo.SearchedV3)
 
-            AppContext.SetValue("SnmpV3DiscoveryUserName", oDeviceManagementInfo.SnmpInfo.UserName)
+            sysContext.SetValue("SnmpV3DiscoveryUserName", oDeviceManagementInfo.SnmpInfo.UserName)
 
-            AppContext.SetValue("SnmpUdpPort", oDeviceManagementInfo.SnmpInfo.Port)
+            sysContext.SetValue("SnmpUdpPort", oDeviceManagementInfo.SnmpInfo.Port)
             AppContext.SetValue("IsLocalFileManagement", oDeviceManagementInfo.IsLocalFileManagement)
 
             AppContext.SetValue("IsAccessLimitEnable", oDeviceManagementInfo.AccessLimitOn)

@@ -57,7 +57,11 @@ Public Module HostProgram
         Dim selectedDevices = m_Devices.Where(Function(d) selected.Contains(d.GetValueAsString("Key"))).ToList()
 
         Dim hook = plugin.GetTargetDeviceHook(If(actionId = "Admin", "istargetdevicehookextension_Admin", "istargetdevicehookextension_AuthandAddress"), "")
-        If hook IsNot Nothing Then Log("IsTarget: " & hook.IsTarget(selectedDevices))
+        If hook IsNot Nothing Then
+            Dim isTarget = hook.IsTarget(selectedDevices)
+            Log("IsTarget: " & isTarget)
+            If Not isTarget Then Return
+        End If
 
         If Not plugin.ConfirmSelectedDevice(extensionId, actionId, m_Devices, selected) Then
             Log("ConfirmSelectedDevice: False")

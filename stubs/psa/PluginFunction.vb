@@ -32,8 +32,6 @@ Namespace DRADEVIO.bt.psa.PluginFunction
         Protected Sub New(ByVal title As String, ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String,
                           ByVal appOption As CAppOption, Optional ByVal owner As Form = Nothing)
             Me.DeviceManagementInfoList = If(deviceList, New CDeviceManagementInfoCollection)
-            Me.FormSettingPath = formSettingPath
-            Me.AppOptionData = appOption
             m_Owner = owner
 
             Text = title & " (stand-in)"
@@ -63,8 +61,6 @@ Namespace DRADEVIO.bt.psa.PluginFunction
         End Sub
 
         Public ReadOnly Property DeviceManagementInfoList As CDeviceManagementInfoCollection
-        Public ReadOnly Property FormSettingPath As String
-        Public ReadOnly Property AppOptionData As CAppOption
 
         ''' <summary>Shows the wizard and returns when it is closed.</summary>
         Public Sub Execute()

@@ -10,14 +10,10 @@ Namespace nsoftware.IPWorks
     Public Enum SnmpmgrSNMPVersions
         snmpverV1
         snmpverV2c
-        snmpverV3
     End Enum
 
     Public Enum SnmpmgrObjTypes
         otNull
-        otOctetString
-        otObjectId
-        otInteger
     End Enum
 
     ''' <summary>What a failed request throws.</summary>
@@ -31,8 +27,6 @@ Namespace nsoftware.IPWorks
     Public Class SnmpmgrResponseEventArgs
         Inherits EventArgs
         Public Property ErrorStatus As Integer
-        Public Property ErrorIndex As Integer
-        Public Property ErrorDescription As String = String.Empty
     End Class
 
     Public Delegate Sub SnmpmgrResponseEventHandler(ByVal sender As Object, ByVal e As SnmpmgrResponseEventArgs)
@@ -202,31 +196,11 @@ Namespace DRADEVIO.PSA.OpenAPI
             NSoftware
         End Enum
 
-        Private ReadOnly m_Certificates As New List(Of X509Certificate)
-
-        ''' <param name="proxyHost">Proxy host (the caller passes Nothing), kept only.</param>
-        ''' <param name="proxyPort">Proxy port, kept only.</param>
-        ''' <param name="proxyOption">Further proxy value, kept only.</param>
+        ''' <summary>Takes the device's address, port, proxy, user, password and SSL use; nothing is sent, so none is kept.</summary>
         Public Sub New(ByVal hostAddress As String, ByVal port As Integer, ByVal proxyHost As String, ByVal proxyPort As Integer, ByVal proxyOption As Integer,
                        ByVal userName As String, ByVal password As String, ByVal useSsl As Boolean)
-            Me.HostAddress = hostAddress
-            Me.Port = port
-            Me.ProxyHost = proxyHost
-            Me.ProxyPort = proxyPort
-            Me.ProxyOption = proxyOption
-            Me.UserName = userName
-            Me.Password = password
-            Me.UseSsl = useSsl
         End Sub
 
-        Public ReadOnly Property HostAddress As String
-        Public ReadOnly Property Port As Integer
-        Public ReadOnly Property ProxyHost As String
-        Public ReadOnly Property ProxyPort As Integer
-        Public ReadOnly Property ProxyOption As Integer
-        Public ReadOnly Property UserName As String
-        Public ReadOnly Property Password As String
-        Public ReadOnly Property UseSsl As Boolean
         ''' <summary>Milliseconds.</summary>
         Public Property TimeOut As Integer
         Public Property RetryCount As Integer
@@ -240,8 +214,8 @@ Namespace DRADEVIO.PSA.OpenAPI
             Return Nothing
         End Function
 
+        ''' <summary>Trusts a certificate for later calls; as none reaches a device, none is kept.</summary>
         Public Sub AddCertificate(ByVal certificate As X509Certificate)
-            m_Certificates.Add(certificate)
         End Sub
 
         Public Function GetDeviceInfo(ByVal request As service.CAppReqGetDeviceInfo) As service.CAppResGetDeviceInfo

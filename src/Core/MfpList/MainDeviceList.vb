@@ -319,9 +319,6 @@ Public Class MainDeviceList
             End If
 
             m_ListViewControl = f.ListViewControl
-            Dim oAppGuiSetting As CAppGuiSetting = CAppGuiSetting.CreateInstance(CConst.GUI_FORM_SETTING_PATH)
-            oAppGuiSetting.DeviceListListSetting = m_ListViewControl.Copy()
-            oAppGuiSetting.Save()
 
             ' The columns change, so the old sort column no longer applies.
             m_SortColumn = -1

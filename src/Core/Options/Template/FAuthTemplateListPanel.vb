@@ -48,9 +48,7 @@ Public Class FAuthTemplateListPanel
         Next
 
         '一覧の作成
-        If m_AuthTemplate IsNot Nothing Then
-            UpdateList(False)
-        End If
+        UpdateList(False)
     End Sub
 
     Private Sub lstAuthTemplate_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstAuthTemplate.ColumnClick

@@ -55,9 +55,7 @@ Public Class FIPFilterTemplateListPanel
         Next
 
         '一覧の作成
-        If m_Template IsNot Nothing Then
-            UpdateList(False)
-        End If
+        UpdateList(False)
     End Sub
 
     ''' <summary>

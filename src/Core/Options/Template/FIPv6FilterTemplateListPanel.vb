@@ -59,9 +59,7 @@ Public Class FIPv6FilterTemplateListPanel
         Next
 
         '一覧の作成
-        If m_Template IsNot Nothing Then
-            UpdateList(False)
-        End If
+        UpdateList(False)
     End Sub
     Private Sub lstTemplate_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles lstTemplate.ColumnClick
         m_ListViewControl.SortColumn(e.Column)

@@ -55,10 +55,6 @@ Public Class FTrackTemplateListPanel
             Next
         End With
 
-        If Me.m_Template Is Nothing Then
-            Return
-        End If
-
         ' Setting the check box raises CheckedChanged, which saves the same value back.
         Me.chkTemplateAutoApply_Acs.Checked = Me.m_Template.TrackTemplateAutoApply
 

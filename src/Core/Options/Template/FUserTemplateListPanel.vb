@@ -53,8 +53,6 @@ Public Class FUserTemplateListPanel
             lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
         Next
 
-        If m_Template Is Nothing Then Exit Sub
-
         ' Setting the check box raises CheckedChanged, which saves the same value back.
         chkDefaultAutoApply_Acs.Checked = m_Template.UserTemplateAutoApply
 

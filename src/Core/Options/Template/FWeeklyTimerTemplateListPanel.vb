@@ -48,9 +48,7 @@ Public Class FWeeklyTimerTemplateListPanel
         Next
 
         '一覧の作成
-        If m_Template IsNot Nothing Then
-            Me.updateList(False)
-        End If
+        Me.updateList(False)
     End Sub
 
     Private Sub lstAuthTemplate_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstTemplate.ColumnClick

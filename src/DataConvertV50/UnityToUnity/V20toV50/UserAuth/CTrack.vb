@@ -19,10 +19,6 @@ Namespace DataConvertV50.UnityToUnity.V20toV50.UserAuth
         ''' <param name="source">older setting (read only)</param>
         ''' <param name="target">V50 setting to fill</param>
         Public Shared Sub ConvertTrackSetting(ByVal source As V20.CTrackSetting, ByVal target As V50.CTrackSetting)
-            If source Is Nothing OrElse target Is Nothing Then
-                Return
-            End If
-
             ' Counters and permissions
             CUser.CopyPrintCounter(source.ColorPrint, target.ColorPrint)
             CUser.CopyPrintCounter(source.BwPrint, target.BwPrint)

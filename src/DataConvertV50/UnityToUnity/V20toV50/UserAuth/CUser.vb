@@ -23,10 +23,6 @@ Namespace DataConvertV50.UnityToUnity.V20toV50.UserAuth
         ''' <param name="target">V50 setting to fill</param>
         ''' <param name="appOption">conversion options; Nothing converts "permitted" to "All"</param>
         Public Shared Sub ConvertAuthUserSetting(ByVal source As V20.CAuthUserSetting, ByVal target As V50.CAuthUserSetting, ByVal appOption As CAppOption)
-            If source Is Nothing OrElse target Is Nothing Then
-                Return
-            End If
-
             Dim trueIsColor As Boolean = True
             If appOption IsNot Nothing Then
                 trueIsColor = appOption.BulkFunctionConvertTrueIsColor
