@@ -29,8 +29,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction
         Private ReadOnly btnOK As New Button
         Private ReadOnly btnCancel As New Button
 
-        Protected Sub New(ByVal title As String, ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String,
-                          ByVal appOption As CAppOption, Optional ByVal owner As Form = Nothing)
+        Protected Sub New(ByVal title As String, ByVal deviceList As CDeviceManagementInfoCollection, Optional ByVal owner As Form = Nothing)
             Me.DeviceManagementInfoList = If(deviceList, New CDeviceManagementInfoCollection)
             m_Owner = owner
 
@@ -107,7 +106,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkCopyPlus.GUI
         Public Event OnGetPlugin(ByVal targetInfo As CDeviceManagementInfo, ByRef plugin As AbstractDevicePlugin)
 
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal parent As Form, ByVal appOption As CAppOption)
-            MyBase.New("BulkCopyPlus wizard", deviceList, formSettingPath, appOption, parent)
+            MyBase.New("BulkCopyPlus wizard", deviceList, parent)
         End Sub
 
         Protected Overrides Sub HandOnRequest(ByVal targetInfo As CDeviceManagementInfo)
@@ -127,9 +126,8 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkMaintenance.Wizard
 
         Private ReadOnly m_ImportItem As EImportItem
 
-        Protected Sub New(ByVal title As String, ByVal importItem As EImportItem, ByVal deviceList As CDeviceManagementInfoCollection,
-                          ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New(title, deviceList, formSettingPath, appOption)
+        Protected Sub New(ByVal title As String, ByVal importItem As EImportItem, ByVal deviceList As CDeviceManagementInfoCollection)
+            MyBase.New(title, deviceList)
             m_ImportItem = importItem
         End Sub
 
@@ -148,7 +146,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkMaintenance.Wizard.abbr
     Public Class CAbbrMaintenanceWizard
         Inherits CWizard
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("Address list maintenance wizard", EImportItem.Address, deviceList, formSettingPath, appOption)
+            MyBase.New("Address list maintenance wizard", EImportItem.Address, deviceList)
         End Sub
     End Class
 End Namespace
@@ -157,7 +155,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkMaintenance.Wizard.user
     Public Class CUserMaintenanceWizard
         Inherits CWizard
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("User list maintenance wizard", EImportItem.User, deviceList, formSettingPath, appOption)
+            MyBase.New("User list maintenance wizard", EImportItem.User, deviceList)
         End Sub
     End Class
 End Namespace
@@ -166,7 +164,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkMaintenance.Wizard.track
     Public Class CTrackMaintenanceWizard
         Inherits CWizard
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("Track list maintenance wizard", EImportItem.Unit, deviceList, formSettingPath, appOption)
+            MyBase.New("Track list maintenance wizard", EImportItem.Unit, deviceList)
         End Sub
     End Class
 End Namespace
@@ -175,7 +173,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkConfigFileSetting.GUI
     Public Class CWizardControl
         Inherits CWizardStandInForm
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("Bulk config file wizard", deviceList, formSettingPath, appOption)
+            MyBase.New("Bulk config file wizard", deviceList)
         End Sub
     End Class
 End Namespace
@@ -184,7 +182,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.BulkRootCertificateSetting.GUI
     Public Class CWizardControl
         Inherits CWizardStandInForm
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("Bulk root certificate wizard", deviceList, formSettingPath, appOption)
+            MyBase.New("Bulk root certificate wizard", deviceList)
         End Sub
     End Class
 End Namespace
@@ -196,8 +194,8 @@ Namespace DRADEVIO.bt.psa.PluginFunction.MultiDateSetting.UI.Wizard
 
         Public Shadows Event OnDeviceAccessEvent(ByVal targetInfo As CDeviceManagementInfo, ByVal isEnd As Boolean, ByVal status As Integer, ByVal message As String)
 
-        Protected Sub New(ByVal title As String, ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New(title, deviceList, formSettingPath, appOption)
+        Protected Sub New(ByVal title As String, ByVal deviceList As CDeviceManagementInfoCollection)
+            MyBase.New(title, deviceList)
         End Sub
 
         Protected Overrides Sub RaiseDeviceAccess(ByVal targetInfo As CDeviceManagementInfo, ByVal isEnd As Boolean, ByVal status As Integer, ByVal message As String)
@@ -208,7 +206,7 @@ Namespace DRADEVIO.bt.psa.PluginFunction.MultiDateSetting.UI.Wizard
     Public Class CDateSettingMain
         Inherits CWizardControl
         Public Sub New(ByVal deviceList As CDeviceManagementInfoCollection, ByVal formSettingPath As String, ByVal appOption As CAppOption)
-            MyBase.New("Multi date setting wizard", deviceList, formSettingPath, appOption)
+            MyBase.New("Multi date setting wizard", deviceList)
         End Sub
     End Class
 End Namespace
