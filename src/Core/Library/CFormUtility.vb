@@ -311,6 +311,22 @@ Namespace Core.Library
         End Sub
 
         ''' <summary>
+        ''' Sets up a template list: details view, full-row multi-select, clickable headers and one column
+        ''' per column define of control.
+        ''' </summary>
+        Public Shared Sub InitTemplateListView(ByVal target As ListView, ByVal control As v2.Library.GUI.ListViewLibrary.CListViewControl)
+            target.View = View.Details
+            target.FullRowSelect = True
+            target.MultiSelect = True
+            target.HideSelection = False
+            target.HeaderStyle = ColumnHeaderStyle.Clickable
+            target.Columns.Clear()
+            For Each columnDefine As v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In control.ListViewColumnDefineCollection
+                target.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
+            Next
+        End Sub
+
+        ''' <summary>
         ''' ヘルプ用リンクをクリックした場合に発生
         ''' </summary>
         ''' <param name="sender">発信オブジェクト</param>

@@ -37,15 +37,7 @@ Public Class FAuthTemplateListPanel
         End With
 
         'リストビューの初期化
-        lstAuthTemplate.View = View.Details
-        lstAuthTemplate.FullRowSelect = True
-        lstAuthTemplate.MultiSelect = True
-        lstAuthTemplate.HideSelection = False
-        lstAuthTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
-        lstAuthTemplate.Columns.Clear()
-        For Each columnDefine As DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
-            lstAuthTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
-        Next
+        CFormUtility.InitTemplateListView(lstAuthTemplate, m_ListViewControl)
 
         '一覧の作成
         UpdateList(False)

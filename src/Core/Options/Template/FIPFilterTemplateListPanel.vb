@@ -44,15 +44,7 @@ Public Class FIPFilterTemplateListPanel
         m_ListViewControl.ListViewColumnDefineCollection.Add(New DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine("TemplateName", titleList(1), 340, HorizontalAlignment.Left, DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewControl.EComparerMode.Text))
 
         'リストビューの初期化
-        lstTemplate.View = View.Details
-        lstTemplate.FullRowSelect = True
-        lstTemplate.MultiSelect = True
-        lstTemplate.HideSelection = False
-        lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
-        lstTemplate.Columns.Clear()
-        For Each columnDefine As DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary.CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
-            lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
-        Next
+        CFormUtility.InitTemplateListView(lstTemplate, m_ListViewControl)
 
         '一覧の作成
         UpdateList(False)

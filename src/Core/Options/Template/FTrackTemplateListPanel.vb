@@ -43,17 +43,7 @@ Public Class FTrackTemplateListPanel
         End With
 
         'リストビューの初期化
-        With Me.lstTemplate
-            .View = View.Details
-            .FullRowSelect = True
-            .MultiSelect = True
-            .HideSelection = False
-            .HeaderStyle = ColumnHeaderStyle.Clickable
-            .Columns.Clear()
-            For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
-                .Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
-            Next
-        End With
+        CFormUtility.InitTemplateListView(Me.lstTemplate, m_ListViewControl)
 
         ' Setting the check box raises CheckedChanged, which saves the same value back.
         Me.chkTemplateAutoApply_Acs.Checked = Me.m_Template.TrackTemplateAutoApply

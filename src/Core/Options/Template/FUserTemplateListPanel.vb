@@ -43,15 +43,7 @@ Public Class FUserTemplateListPanel
         End With
 
         'リストビューの初期化
-        lstTemplate.View = View.Details
-        lstTemplate.FullRowSelect = True
-        lstTemplate.MultiSelect = True
-        lstTemplate.HideSelection = False
-        lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
-        lstTemplate.Columns.Clear()
-        For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
-            lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
-        Next
+        CFormUtility.InitTemplateListView(lstTemplate, m_ListViewControl)
 
         ' Setting the check box raises CheckedChanged, which saves the same value back.
         chkDefaultAutoApply_Acs.Checked = m_Template.UserTemplateAutoApply

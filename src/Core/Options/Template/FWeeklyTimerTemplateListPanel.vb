@@ -37,15 +37,7 @@ Public Class FWeeklyTimerTemplateListPanel
         m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("TemplateName", titleList(1), 340, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
 
         'リストビューの初期化
-        Me.lstTemplate.View = View.Details
-        Me.lstTemplate.FullRowSelect = True
-        Me.lstTemplate.MultiSelect = True
-        Me.lstTemplate.HideSelection = False
-        Me.lstTemplate.HeaderStyle = ColumnHeaderStyle.Clickable
-        Me.lstTemplate.Columns.Clear()
-        For Each columnDefine As CListViewColumnDefine In m_ListViewControl.ListViewColumnDefineCollection
-            Me.lstTemplate.Columns.Add(columnDefine.Title, columnDefine.Width, columnDefine.TextAlign)
-        Next
+        CFormUtility.InitTemplateListView(Me.lstTemplate, m_ListViewControl)
 
         '一覧の作成
         Me.updateList(False)
