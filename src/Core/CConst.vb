@@ -277,16 +277,15 @@ Namespace Core
             ' overwrites SYSTEM_FOLDER_NM. The source is APP_PATH\plugins\PSDA\runtime\Systemdata.
             Dim dataSourceSYSTEM_FOLDER_NM As String = String.Format(SYSTEM_FOLDER_NM, PLUGINS_PATH)
             SYSTEM_FOLDER_NM = String.Format(SYSTEM_FOLDER_NM, dataFolder)
-            ' Bundled system data is copied only when the Systemdata folder does not exist yet.
-            ' The folder is created before the copy starts, so any later run skips the copy even
-            ' if some files are missing.
+            ' Bundled system data is copied only when the Systemdata folder does not exist yet;
+            ' chkFolder fills in files missing later.
             If System.IO.Directory.Exists(SYSTEM_FOLDER_NM) = False Then
                 System.IO.Directory.CreateDirectory(SYSTEM_FOLDER_NM)
-                Dim objCopyFunc As New CCopyFunc
-                ' The copy runs on a background thread, and this constructor returns without
-                ' waiting for it. Files under Systemdata may not be present yet when CConst is
-                ' first used.
-                objCopyFunc.CopyDirectoryEx(dataSourceSYSTEM_FOLDER_NM, SYSTEM_FOLDER_NM)
+                ' The copy runs on this thread, so files under Systemdata are present once this
+                ' constructor returns.
+                If System.IO.Directory.Exists(dataSourceSYSTEM_FOLDER_NM) Then
+                    CopyDirectory(dataSourceSYSTEM_FOLDER_NM, SYSTEM_FOLDER_NM)
+                End If
             End If
 
             DEVICE_DATA_FOLDER = String.Format(DEVICE_DATA_FOLDER, dataFolder)
