@@ -21,6 +21,7 @@ Public Class FCommonProgress
     Private Const PROGRESS_VALUE As Integer = 10
 
     Dim myTaskEnd As Boolean = False
+    Dim myTaskFailed As Boolean = False
 
     Dim m_ProcessingTime As Integer = 30
 
@@ -66,7 +67,11 @@ Public Class FCommonProgress
         startDelegate = _proc
     End Sub
     Private Sub executeStart()
-        startDelegate.Invoke()
+        Try
+            startDelegate.Invoke()
+        Catch ex As Exception
+            myTaskFailed = True
+        End Try
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -91,6 +96,11 @@ Public Class FCommonProgress
             End If
 
             Me.DialogResult = Windows.Forms.DialogResult.Yes
+            Me.Close()
+
+        ElseIf myTaskFailed = True Then
+
+            Me.DialogResult = Windows.Forms.DialogResult.Abort
             Me.Close()
 
         ElseIf Me.ProgressBar1.Value < Me.ProgressBar1.Maximum Then
