@@ -218,18 +218,19 @@ Public Class AccessControlFileEdit
 
     Private Sub btnDetailSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetailSetting_AcsD.Click
         ' 詳細設定ダイアログを呼び出す
-        Dim dlg As New FCommunicationSetting
-        dlg.DeviceManagementInfoData = m_DeviceManagementInfo.Copy
-        dlg.StartPosition = FormStartPosition.CenterParent
-        CFormUtility.SetChildFormPosition(Me, dlg)
+        Using dlg As New FCommunicationSetting
+            dlg.DeviceManagementInfoData = m_DeviceManagementInfo.Copy
+            dlg.StartPosition = FormStartPosition.CenterParent
+            CFormUtility.SetChildFormPosition(Me, dlg)
 
-        ' On Cancel, m_DeviceManagementInfo stays as it was. Any other result replaces it with the
-        ' object the detail dialog returns.
-        If dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.Cancel Then
-            Return
-        End If
+            ' On Cancel, m_DeviceManagementInfo stays as it was. Any other result replaces it with
+            ' the object the detail dialog returns.
+            If dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.Cancel Then
+                Return
+            End If
 
-        m_DeviceManagementInfo = dlg.DeviceManagementInfoData
+            m_DeviceManagementInfo = dlg.DeviceManagementInfoData
+        End Using
 
     End Sub
 
