@@ -153,6 +153,8 @@ Partial Public Class AccessControlFileList
             Return True
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         Finally
             f.Dispose()
             f = Nothing
@@ -245,6 +247,7 @@ Partial Public Class AccessControlFileList
             updateButtonEnableDisable()
 
         Catch ex As Exception
+            CMessageBox.ShowError("Common.ErrorCannotSaveFile")
         Finally
 
         End Try
@@ -294,6 +297,7 @@ Partial Public Class AccessControlFileList
             Next
 
         Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             f.Dispose()
             f = Nothing
