@@ -72,7 +72,6 @@ Public Class FInputCryptoKeyWithConfirm
             '必須入力をチェックする
             Me.txtEditPassword.Focus()
             CMessageBox.ShowError("Common.ErrorRequired")
-            CMessageBox.ShowConfirm("Common.ErrorRequired")
             Me.DialogResult = System.Windows.Forms.DialogResult.None
         ElseIf Not Me.txtEditPassword.Text.Equals(Me.txtEditPasswordConfirm.Text) Then
             'パスワード不一致
