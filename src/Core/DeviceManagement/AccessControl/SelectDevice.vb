@@ -149,14 +149,16 @@ Partial Public Class SelectDevice
             deviceNum = Convert.ToInt32(listItem.Tag)
 
             'リストビュー内部の情報を更新
-            If m_DeviceManagementInfoCollection(deviceNum).IsSelected1 Then
-                count += 1
-            End If
             listItem.Text = getLabel(m_DeviceManagementInfoCollection(deviceNum))
         Next
 
-        ' Only the highlighted rows are counted, so OK follows whether any highlighted device is
-        ' chosen.
+        For i As Int32 = 0 To m_DeviceManagementInfoCollection.Count - 1
+            If m_DeviceManagementInfoCollection(i).IsSelected1 Then
+                count += 1
+            End If
+        Next
+
+        ' Every device in the list is counted, so OK follows whether any device is chosen.
         If count = 0 Then
             btnOK.Enabled = False
         Else
