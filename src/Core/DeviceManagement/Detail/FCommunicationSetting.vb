@@ -49,7 +49,6 @@ Public Class FCommunicationSetting
         m_DeviceManagementInfo.OpenApiInfo.SaveOpenApiUserPassword = chkSavePassword_Acs.Checked
         m_DeviceManagementInfo.OpenApiInfo.OpenApiUserName = txtOpenApiUserName.Text
         m_DeviceManagementInfo.OpenApiInfo.OpenApiPassword = txtOpenApiPassword.Text
-        m_DeviceManagementInfo.OpenApiInfo.OpenApiPassword = txtOpenApiPasswordConfirm.Text
     End Sub
 
     Private Sub updateControlEnable()
@@ -92,7 +91,7 @@ Public Class FCommunicationSetting
             Return True
         End If
         '数値チェック
-        If Not IsNumeric(setValue) Then
+        If Not Integer.TryParse(setValue, Nothing) Then
             txtOpenApiPort.Focus()
             CMessageBox.ShowError("Common.ErrorInput")
             Return True
@@ -116,7 +115,7 @@ Public Class FCommunicationSetting
             Return True
         End If
         '数値チェック
-        If Not IsNumeric(setValue) Then
+        If Not Integer.TryParse(setValue, Nothing) Then
             txtOpenAPISslPort.Focus()
             CMessageBox.ShowError("Common.ErrorInput")
             Return True
