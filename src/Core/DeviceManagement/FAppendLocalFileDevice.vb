@@ -124,18 +124,21 @@ Public Class FAppendLocalFileDevice
         dlgOpen.Dispose()
         dlgOpen = Nothing
 
-        ' The key is cleared first and set again only after the backup has been accepted.
+        ' The key and file name are cleared first and set again only after the backup has been accepted.
         m_CryptoKey = ""
+        txtFileName_No.Text = ""
         iDlg = New AccessControl.FInputCryptoKey(AccessControl.FInputCryptoKey.FileExtension.bin)
         result = iDlg.ShowDialog(Me)
 
         If result <> DialogResult.OK Then
 
+            iDlg.Dispose()
             Return
 
         End If
 
         cryptoKey = iDlg.Key
+        iDlg.Dispose()
 
         If updatetDeviceManagementInfo _
          (fileName, _
