@@ -309,15 +309,16 @@ Public Class FAppendLocalFileDeviceRegist
 
     Private Sub btnDetailSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim objCommunicationSetting As FCommunicationSetting = New FCommunicationSetting()
+        Using objCommunicationSetting As FCommunicationSetting = New FCommunicationSetting()
 
-        objCommunicationSetting.DeviceManagementInfoData = m_DeviceManagementInfo
-        objCommunicationSetting.StartPosition = FormStartPosition.CenterParent
-        ' The shared info is replaced only when the sub-dialog is not cancelled.
-        If (objCommunicationSetting.ShowDialog(Me) = DialogResult.Cancel) Then
-            Return
-        End If
-        m_DeviceManagementInfo = objCommunicationSetting.DeviceManagementInfoData
+            objCommunicationSetting.DeviceManagementInfoData = m_DeviceManagementInfo
+            objCommunicationSetting.StartPosition = FormStartPosition.CenterParent
+            ' The shared info is replaced only when the sub-dialog is not cancelled.
+            If (objCommunicationSetting.ShowDialog(Me) = DialogResult.Cancel) Then
+                Return
+            End If
+            m_DeviceManagementInfo = objCommunicationSetting.DeviceManagementInfoData
+        End Using
 
 
     End Sub
