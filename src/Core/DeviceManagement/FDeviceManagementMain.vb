@@ -29,32 +29,37 @@ Namespace Core.DeviceManagement
                 m_ListViewControl = guiSetting.DeviceRegistListSetting.Copy()
             End If
 
-            ' With no saved columns, build the default layout of eleven columns, using title
-            ' indices 0 to 10.
+            ' With no saved columns, build the default layout of eleven columns. TypeOfNetwork,
+            ' removed below, shares title 2 with SysName, so the ten shown columns take titles 0 to 9.
             If (m_ListViewControl Is Nothing) OrElse (m_ListViewControl.ListViewColumnDefineCollection Is Nothing OrElse m_ListViewControl.ListViewColumnDefineCollection.Count = 0) Then
+                If (m_ListViewControl Is Nothing OrElse m_ListViewControl.ListViewColumnDefineCollection Is Nothing) Then
+                    m_ListViewControl = New CListViewControl()
+                End If
                 m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("GroupName", columnTitleList(0), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
                 m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("RegisterName", columnTitleList(1), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
                 m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("TypeOfNetwork", columnTitleList(2), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SysName", columnTitleList(3), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", columnTitleList(4), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SslCommunicateOn", columnTitleList(5), 40, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ModelName", columnTitleList(6), 180, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AdminFunction", columnTitleList(7), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AuthenticationFunction", columnTitleList(8), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AddressFunction", columnTitleList(9), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
-                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ShowOnList", columnTitleList(10), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SysName", columnTitleList(2), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", columnTitleList(3), 120, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SslCommunicateOn", columnTitleList(4), 40, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ModelName", columnTitleList(5), 180, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AdminFunction", columnTitleList(6), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AuthenticationFunction", columnTitleList(7), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("AccessPermission.AddressFunction", columnTitleList(8), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
+                m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ShowOnList", columnTitleList(9), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
 
                 ' The full layout, TypeOfNetwork included, is saved before the removal below. The
                 ' removal changes only the in-memory control, not the settings file.
-                guiSetting.DeviceRegistListSetting = m_ListViewControl.Copy()
-                guiSetting.Save()
+                If (Not guiSetting Is Nothing) Then
+                    guiSetting.DeviceRegistListSetting = m_ListViewControl.Copy()
+                    guiSetting.Save()
+                End If
                 guiSetting = Nothing
                 'Remove TypeOfNetwork Column
                 m_ListViewControl.ListViewColumnDefineCollection.RemoveAt(2)
             Else
                 ' Titles are refreshed from resources on every call, so a saved layout shows
-                ' current text. These indices skip TypeOfNetwork, so SysName takes title 2 here
-                ' but title 3 in the default branch.
+                ' current text. These indices skip TypeOfNetwork, so SysName takes title 2, as in
+                ' the default branch.
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("GroupName").Title = columnTitleList(0)
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("RegisterName").Title = columnTitleList(1)
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("SysName").Title = columnTitleList(2)
