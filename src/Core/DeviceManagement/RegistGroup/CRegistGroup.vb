@@ -107,9 +107,9 @@ Namespace Core.DeviceManagement.RegistGroup
             Dim defaultGroupInfo As New CRegistGroupList
 
             Dim groupPath As String = CConst.DEVICE_DATA_FOLDER & CRegistGroupList.FILE_NAME
-            ' The copy overwrites, and the older file is left in place. So while it exists, every
-            ' call replaces RegistGroup.xml with it.
-            If System.IO.File.Exists(DEVICELIST_FILE_PATH) Then
+            ' The older file is copied only while RegistGroup.xml does not exist yet, and the older
+            ' file is left in place.
+            If System.IO.File.Exists(DEVICELIST_FILE_PATH) AndAlso Not System.IO.File.Exists(groupPath) Then
                 System.IO.File.Copy(DEVICELIST_FILE_PATH, groupPath, True)
             End If
 
