@@ -77,6 +77,8 @@ Public Class LocalFileTests
 
             Assert.Equal("1.3.6.1.4.1.99999.1.200", CCommonBackupContainer.LoadFromFileWithAES(file, "key-one").MfpDataList(0).Header.SysObjectId)
             Assert.Null(CCommonBackupContainer.LoadFromFileWithAES(file, "key-two"))
+            ' The failed load has let go of the file.
+            IO.File.Open(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         Finally
             IO.File.Delete(file)
         End Try

@@ -82,7 +82,7 @@ Public Class CCommonBackupContainer
     Public Shared Function LoadFromFileWithAES(ByVal _FileName As String, ByVal rijnKey() As Byte, Optional ByVal doNormalize As Boolean = False) As CCommonBackupContainer
         Dim xReader As XmlTextReader
         Dim xSerializer As XmlSerializer
-        Dim cryptoStream As CryptoStream
+        Dim cryptoStream As CryptoStream = Nothing
         Dim backupContainer As CCommonBackupContainer = Nothing
 
         Try
@@ -149,6 +149,16 @@ Public Class CCommonBackupContainer
             ' from an unrecognized format.
             Return Nothing
         Finally
+            ' With a wrong key the last block cannot be decrypted, so the first Close throws before
+            ' it closes the file. The stream then counts as finished, and the second Close
+            ' releases the file, so Nothing is still returned.
+            If cryptoStream IsNot Nothing Then
+                Try
+                    cryptoStream.Close()
+                Catch ex As Exception
+                    cryptoStream.Close()
+                End Try
+            End If
             cryptoStream = Nothing
         End Try
 
