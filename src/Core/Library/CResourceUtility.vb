@@ -185,7 +185,8 @@ Public Class CResourceUtility
 
 			' テキスト設定対象外コントロールでない場合のみ
 			If (mySetTextControlNameList.Contains(_ctrl.GetType.FullName) AndAlso _
-					 Not _ctrl.Name.EndsWith(NOT_TARGET_SUFFIX)) Then
+					 Not _ctrl.Name.EndsWith(NOT_TARGET_SUFFIX) AndAlso _
+					 Not targetNameArray.Contains(_ctrl.Name)) Then
 				_ctrl.Text = GetResource(_ctrl, _RootName)
 			End If
 
@@ -402,7 +403,8 @@ Public Class CResourceUtility
 
 			' テキスト設定対象外コントロール出ない場合のみ
 			If (mySetTextControlNameList.Contains(_ctrl.GetType.FullName) AndAlso _
-					 Not _ctrl.Name.EndsWith(NOT_TARGET_SUFFIX)) Then
+					 Not _ctrl.Name.EndsWith(NOT_TARGET_SUFFIX) AndAlso _
+					 Not targetNameArray.Contains(_ctrl.Name)) Then
 				_ctrl.Text = GetResource(_ctrl, _RootName)
 			End If
 
@@ -560,13 +562,13 @@ Public Class CResourceUtility
 		Try
 			'メインアセンブリよりリソースファイルを取得して値を取得
 			'common/pluginライブラリではリソースファイル中に.が含まれないように修正 2008.11
-			_ResourceValue = My.Resources.Resources.ResourceManager.GetString(getNormalizedNamespace(strResourceCode))
-		Catch ex As Exception
-			' Any lookup exception returns the key itself, which is not blank. GetResource then
-			' shows the raw key without the "_" marker.
-			_ResourceValue = strResourceCode
+			_ResourceValue = My.Resources.Resources.ResourceManager.GetString(getNormalizedNamespace(strResourceCode), objCultureInfo)
 		Catch ex As MissingManifestResourceException
 			_ResourceValue = ""
+		Catch ex As Exception
+			' Any other lookup exception returns the key itself, which is not blank. GetResource then
+			' shows the raw key without the "_" marker.
+			_ResourceValue = strResourceCode
 		End Try
 
 		Return _ResourceValue
