@@ -74,7 +74,7 @@ Public Class CFileImportBridge
             ' バイナリファイルの場合
 
             ' AES 復号キーを入力する
-            Dim inputCryptoKeyForm As New FInputCryptoKey(FInputCryptoKey.FileExtension.bin)
+            Using inputCryptoKeyForm As New FInputCryptoKey(FInputCryptoKey.FileExtension.bin)
             Dim CommonBackupContainer As CCommonBackupContainer
 
             ' Cancelling the key dialog is reported as SettingsFileNotFoundError.
@@ -205,6 +205,7 @@ Public Class CFileImportBridge
 
                 Return False
             End If
+            End Using
 
         End If
 
