@@ -27,8 +27,7 @@ Public Class FileReader
 	 ByRef strFileLineData() As String, _
 	 ByRef oResult As CResult) As Boolean
 		Try
-			Dim ofd As OpenFileDialog
-			ofd = New OpenFileDialog
+			Using ofd As New OpenFileDialog
 			ofd.Filter = getFilter(blnLdif)
 
 			'ファイル選択
@@ -71,6 +70,7 @@ Public Class FileReader
 			End If
 			oResult.Status = EStatus.UnSelected
 			Return False
+			End Using
 		Catch ioEx As System.IO.IOException
 			oResult.Status = EStatus.AccessMismatch
 			Return False
