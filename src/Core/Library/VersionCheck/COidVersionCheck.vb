@@ -63,6 +63,7 @@ Public Class COidVersionCheck
                 formInfo.DeviceManagementInfoData = m_DeviceManagementInfo.Copy()
                 If formInfo.ShowDialog(m_Parent) = DialogResult.OK Then
                     m_DeviceManagementInfo = formInfo.DeviceManagementInfoData
+                    formInfo.Dispose()
                     progressResume()
                     If GetSysOidV1(m_DeviceManagementInfo, False, outOapPasswordMismatch, outSysOid, outMac) Then
                         m_DeviceManagementInfo.MacAddress = outMac
@@ -71,6 +72,8 @@ Public Class COidVersionCheck
                         Return
                     End If
                 Else
+                    formInfo.Dispose()
+                    progressResume()
                     Return
                 End If
             End If
@@ -88,6 +91,7 @@ Public Class COidVersionCheck
                 formInfo.DeviceManagementInfoData = m_DeviceManagementInfo.Copy()
                 If formInfo.ShowDialog(m_Parent) = DialogResult.OK Then
                     m_DeviceManagementInfo = formInfo.DeviceManagementInfoData
+                    formInfo.Dispose()
                     progressResume()
                     If GetSysOidV1(m_DeviceManagementInfo, True, outOapPasswordMismatch, outSysOid, outMac) Then
                         m_DeviceManagementInfo.MacAddress = outMac
@@ -96,6 +100,8 @@ Public Class COidVersionCheck
                         Return
                     End If
                 Else
+                    formInfo.Dispose()
+                    progressResume()
                     Return
                 End If
             End If
@@ -114,6 +120,7 @@ Public Class COidVersionCheck
                 formInfo.DeviceManagementInfoData = m_DeviceManagementInfo.Copy()
                 If formInfo.ShowDialog(m_Parent) = DialogResult.OK Then
                     m_DeviceManagementInfo = formInfo.DeviceManagementInfoData
+                    formInfo.Dispose()
                     progressResume()
                     If GetSysOidV2(m_DeviceManagementInfo, outOapPasswordMismatch, outSysOid, outMac) Then
                         m_DeviceManagementInfo.MacAddress = outMac
@@ -122,6 +129,8 @@ Public Class COidVersionCheck
                         Return
                     End If
                 Else
+                    formInfo.Dispose()
+                    progressResume()
                     Return
                 End If
             End If
@@ -187,7 +196,10 @@ Public Class COidVersionCheck
         If Not ("".Equals(m_MibSysOID)) AndAlso Not ("".Equals(m_MibMacAddress)) Then
             outSysOID = m_MibSysOID
             outMac = m_MibMacAddress
-            _DeviceManagementInfo.SnmpInfo.CommunityName = DEFAULT_COMMUNITY
+            If _DeviceManagementInfo.SnmpInfo.CommunityName Is Nothing OrElse _
+                "".Equals(_DeviceManagementInfo.SnmpInfo.CommunityName) Then
+                _DeviceManagementInfo.SnmpInfo.CommunityName = DEFAULT_COMMUNITY
+            End If
             Return True
         End If
         Return False
