@@ -23,6 +23,7 @@ Public Class FCommonProgress
 	Private m_StartTimer As System.Threading.Timer
 	Private m_ProcessingTime As Integer = 30
 	Private m_NextProgressValue As Integer
+	Private myClosing As Boolean = False
 
 
 #End Region
@@ -80,7 +81,17 @@ Public Class FCommonProgress
 	End Sub
 
 	Private Sub progressByTimer(ByVal sender As Object)
+		If Me.InvokeRequired Then
+			Try
+				Me.BeginInvoke(New System.Threading.TimerCallback(AddressOf progressByTimer), sender)
+			Catch ex As InvalidOperationException
+			End Try
+			Return
+		End If
+		If Me.myClosing OrElse Me.IsDisposed Then Return
 		If Me.myThread Is Nothing OrElse (Not Me.myThread.IsAlive AndAlso Me.myTaskEnd) Then
+			Me.myClosing = True
+			m_ProgressTimer.Change(-1, -1)
 			Dim remainder As Integer = Me.ProgressBar1.Maximum - Me.ProgressBar1.Value
 			If remainder > Me.ProgressBar1.Maximum * 0.1 Then
 				Dim sp As Double = remainder / 100
@@ -101,6 +112,8 @@ Public Class FCommonProgress
 			Finally
 			End Try
 		ElseIf Me.myTaskEnd Then
+			Me.myClosing = True
+			m_ProgressTimer.Change(-1, -1)
 			If Me.myThread IsNot Nothing Then
 				Try
 					Me.myThread.Abort()
@@ -125,6 +138,14 @@ Public Class FCommonProgress
 	Private Sub InvokeClose()
 		Me.DialogResult = DialogResult.Yes
 		Me.Close()
+	End Sub
+	Private Sub FCommonProgress_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+		If m_ProgressTimer IsNot Nothing Then
+			m_ProgressTimer.Dispose()
+		End If
+		If m_StartTimer IsNot Nothing Then
+			m_StartTimer.Dispose()
+		End If
 	End Sub
 	Private Sub OnNextProgress(ByVal percent As Double)
 		Me.m_NextProgressValue = CInt(Me.ProgressBar1.Maximum * percent / 100)
