@@ -12,9 +12,10 @@ Public Class CImportDeviceList
 
 	Public Shared Function Load(Optional ByVal isV3 As Boolean = False) As CDeviceManagementInfoCollection
 		Dim collection As CDeviceManagementInfoCollection = Nothing
+		Dim subKey As RegistryKey = Nothing
 		Try
 			Dim key As RegistryKey = Registry.LocalMachine
-			Dim subKey As RegistryKey = key.OpenSubKey(REG_KEY)
+			subKey = key.OpenSubKey(REG_KEY)
 			If subKey Is Nothing Then Return Nothing
 
 			Dim path As String = ""
@@ -49,6 +50,8 @@ Public Class CImportDeviceList
 			Next index
 		Catch ex As Exception
 			Return Nothing
+		Finally
+			If subKey IsNot Nothing Then subKey.Close()
 		End Try
 		Return collection
 	End Function
