@@ -7,6 +7,7 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.Core
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.AccessControl
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.RegistGroup
+Imports DRADEVIO.bt.psa.v4.Core.Library
 Imports DRADEVIO.bt.psa.v4.Core.Library.VersionCheck
 Imports DRADEVIO.bt.psa.v4.Core.Main.Protect
 Imports DRADEVIO.bt.psa.v4.Core.MfpList
@@ -112,6 +113,8 @@ Public Class ScreenRuleTests
     <Fact>
     Public Sub ColumnLayoutIsSavedAndReadBack()
         ' MainDeviceList's Load reads the launcher folder that an installation has beside the program.
+        ' The plug-in's device messages title the host address with Col3, on every start.
+        Dim hostTitle = CResourceUtility.GetResource("DRADEVIO.bt.psa.v4.Core.MfpList.MainDeviceList.lstDevice.Col3")
         Dim launchers = Path.Combine(Application.StartupPath, "ExtLaunch")
         Dim madeLaunchers = Not Directory.Exists(launchers)
         Directory.CreateDirectory(launchers)
@@ -121,6 +124,7 @@ Public Class ScreenRuleTests
                     File.Delete(CConst.GUI_FORM_SETTING_PATH)
                     Using first As New MainDeviceList
                         first.Show()
+                        Assert.Equal(hostTitle, DirectCast(Ctl(first, "lstDevice"), ListView).Columns(3).Text)
                         DirectCast(Ctl(first, "lstDevice"), ListView).Columns(1).Width = 77
                         first.Close()
                     End Using
@@ -132,6 +136,7 @@ Public Class ScreenRuleTests
                         Dim columns = DirectCast(Ctl(again, "lstDevice"), ListView).Columns
                         Assert.Equal(9, columns.Count)
                         Assert.Equal(77, columns(1).Width)
+                        Assert.Equal(hostTitle, columns(3).Text)
                     End Using
                 End Sub)
         Finally

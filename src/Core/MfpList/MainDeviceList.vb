@@ -146,6 +146,7 @@ Public Class MainDeviceList
     Public Sub ReloadDeviceManagementInfoList()
         loadDeviceManagementInfoList()
         updateListView()
+        updateButtonEnableDisable()
     End Sub
 
     '装置情報の読み込み
@@ -606,12 +607,12 @@ Public Class MainDeviceList
         Dim bAdditionalUtil As Boolean
         Dim bLogMan As Boolean
 
-        ' All four flags start False, so every menu item below is disabled and gets no Click
-        ' handler, while the buttons are enabled and later narrowed by updateButtonEnableDisable.
-        bBackup = False
-        bFontUtil = False
-        bAdditionalUtil = False
-        bLogMan = False
+        ' All four flags start True, so every menu item below gets its Click handler, and the
+        ' buttons and menus are later narrowed by updateButtonEnableDisable and the popups.
+        bBackup = True
+        bFontUtil = True
+        bAdditionalUtil = True
+        bLogMan = True
 
         For Each oApp As IExternalAppLauncher In m_appList
             oApp.Installed()
@@ -748,6 +749,9 @@ Public Class MainDeviceList
             m_ListViewControl.ListViewColumnDefineCollection Is Nothing OrElse _
             m_ListViewControl.ListViewColumnDefineCollection.Count = 0 Then
 
+            If m_ListViewControl Is Nothing OrElse m_ListViewControl.ListViewColumnDefineCollection Is Nothing Then
+                m_ListViewControl = New CListViewControl
+            End If
             '列の追加
             'デバイス一覧GroupName
             m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("GroupName", listTitleList(0), 90, _
@@ -759,38 +763,40 @@ Public Class MainDeviceList
             m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("TypeOfNetwork", listTitleList(2), 90, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
             'デバイス一覧SysName
-            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SysName", listTitleList(3), 90, _
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SysName", listTitleList(2), 90, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
             'デバイス一覧HostAddress
-            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", listTitleList(4), 120, _
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("HostAddress", listTitleList(3), 120, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
             'デバイス一覧SSL通信（SslCommunicateOn）カラムを追加する
-            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SslCommunicateOn", listTitleList(5), 40, _
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("SslCommunicateOn", listTitleList(4), 40, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             'デバイス一覧ModelName
-            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ModelName", listTitleList(6), 180, _
+            m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ModelName", listTitleList(5), 180, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             '管理者機能列定義
             m_ListViewControl.ListViewColumnDefineCollection.Add( _
-                New CListViewColumnDefine("AccessPermission.AdminFunction", listTitleList(7), 90, _
+                New CListViewColumnDefine("AccessPermission.AdminFunction", listTitleList(6), 90, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             '認証機能列定義
             m_ListViewControl.ListViewColumnDefineCollection.Add( _
-                New CListViewColumnDefine("AccessPermission.AuthenticationFunction", listTitleList(8), 90, _
+                New CListViewColumnDefine("AccessPermission.AuthenticationFunction", listTitleList(7), 90, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             'アドレス機能列定義
             m_ListViewControl.ListViewColumnDefineCollection.Add( _
-                New CListViewColumnDefine("AccessPermission.AddressFunction", listTitleList(9), 90, _
+                New CListViewColumnDefine("AccessPermission.AddressFunction", listTitleList(8), 90, _
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             ' The full ten-column default, TypeOfNetwork included, is saved before that column is
             ' removed from the in-memory copy, so this session shows nine columns.
-            oAppGuiSetting.DeviceListListSetting = m_ListViewControl.Copy()
-            oAppGuiSetting.Save()
+            If oAppGuiSetting IsNot Nothing Then
+                oAppGuiSetting.DeviceListListSetting = m_ListViewControl.Copy()
+                oAppGuiSetting.Save()
+            End If
             oAppGuiSetting = Nothing
 
             'デバイス一覧連続情報（TypeOfNetwork）カラムを削除する（000834対応）
