@@ -66,7 +66,6 @@ Public Class FAuthTemplateEdit
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        updateData()
         If Not checkValidate() Then
             ' btnOK has DialogResult OK, so without resetting it to None the dialog would close
             ' even though the name is missing.
@@ -74,6 +73,7 @@ Public Class FAuthTemplateEdit
             Exit Sub
         End If
 
+        updateData()
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
