@@ -44,10 +44,15 @@ Public Class FAuthTemplateListPanel
     End Sub
 
     Private Sub lstAuthTemplate_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lstAuthTemplate.ColumnClick
-        ' Sorting reorders the rows only. The handlers below use a row's index as the template's
-        ' index in AuthSettingTemplateList.
+        ' Sorting reorders the rows only. The handlers below find a row's template index in
+        ' AuthSettingTemplateList through the row's Tag.
         m_ListViewControl.SortColumn(e.Column)
     End Sub
+
+    '行に対応するテンプレートのインデックスを取得する
+    Private Function GetTemplateIndex(ByVal rowIndex As Integer) As Integer
+        Return CInt(lstAuthTemplate.Items(rowIndex).Tag)
+    End Function
 
     '一覧を更新する
     Private Sub UpdateList(Optional ByVal bolKeepSelected As Boolean = True)
@@ -59,10 +64,10 @@ Public Class FAuthTemplateListPanel
         'そちらのインスタンスが書き換わってしまい呼び出し元(本フォーム)のインスタンスは書き換わらないため
         'このため、順序は渡し元で管理する必要がある
         Dim lngSelectedIndex As Integer = -1
-        ' SelectedIndices is in ascending order, so only the lowest selected row is remembered and
-        ' restored.
+        ' SelectedIndices is in ascending order, so only the lowest selected row's template is
+        ' remembered, and its row in list order is restored.
         If (lstAuthTemplate.SelectedIndices.Count > 0) Then
-            lngSelectedIndex = lstAuthTemplate.SelectedIndices(0)
+            lngSelectedIndex = GetTemplateIndex(lstAuthTemplate.SelectedIndices(0))
         End If
 
         lstAuthTemplate.BeginUpdate()
@@ -78,6 +83,7 @@ Public Class FAuthTemplateListPanel
             Else
                 lvItem = lstAuthTemplate.Items.Add((i + 1).ToString)
             End If
+            lvItem.Tag = i
             '項目名称
             lvItem.SubItems.Add(m_AuthTemplate.AuthSettingTemplateList.Item(i).TemplateName)
             '認証種別
@@ -104,13 +110,14 @@ Public Class FAuthTemplateListPanel
     'デフォルト設定だけの更新
     Private Sub updateDafault()
         Dim i As Integer
-        ' Only the first column is rewritten. This relies on the rows still matching the list one
-        ' to one, as UpdateList leaves them.
-        For i = 0 To m_AuthTemplate.AuthSettingTemplateList.Count - 1
-            If (i = m_AuthTemplate.AuthSettingTemplateList.DefaultIndex) Then
-                lstAuthTemplate.Items.Item(i).SubItems.Item(0).Text = Convert.ToString(i + 1) + m_DefaultMark
+        ' Only the first column is rewritten. Each row's template index is read from its Tag.
+        Dim idx As Integer
+        For i = 0 To lstAuthTemplate.Items.Count - 1
+            idx = GetTemplateIndex(i)
+            If (idx = m_AuthTemplate.AuthSettingTemplateList.DefaultIndex) Then
+                lstAuthTemplate.Items.Item(i).SubItems.Item(0).Text = Convert.ToString(idx + 1) + m_DefaultMark
             Else
-                lstAuthTemplate.Items.Item(i).SubItems.Item(0).Text = Convert.ToString(i + 1)
+                lstAuthTemplate.Items.Item(i).SubItems.Item(0).Text = Convert.ToString(idx + 1)
             End If
         Next
     End Sub
@@ -123,7 +130,7 @@ Public Class FAuthTemplateListPanel
 
         Dim frmEdit As New FAuthTemplateEdit
 
-        Dim lngIndex As Integer = lstAuthTemplate.SelectedIndices(0)
+        Dim lngIndex As Integer = GetTemplateIndex(lstAuthTemplate.SelectedIndices(0))
 
         ' The dialog gets a copy, so Cancel leaves the stored template unchanged.
         frmEdit.AuthSettingTemplate = m_AuthTemplate.AuthSettingTemplateList.Item(lngIndex).Copy
@@ -192,7 +199,7 @@ Public Class FAuthTemplateListPanel
             Exit Sub
         End If
 
-        Dim lngIndex As Integer = lstAuthTemplate.SelectedIndices(0)
+        Dim lngIndex As Integer = GetTemplateIndex(lstAuthTemplate.SelectedIndices(0))
         m_AuthTemplate.AuthSettingTemplateList.DefaultIndex = lngIndex
 
         '保存
@@ -258,7 +265,7 @@ Public Class FAuthTemplateListPanel
         ' This is true when any selected row is the default, not just the first.
         For i = 0 To lstAuthTemplate.SelectedIndices.Count - 1
             'デフォルト設定
-            If m_AuthTemplate.AuthSettingTemplateList.DefaultIndex = lstAuthTemplate.SelectedIndices(i) Then
+            If m_AuthTemplate.AuthSettingTemplateList.DefaultIndex = GetTemplateIndex(lstAuthTemplate.SelectedIndices(i)) Then
                 Return True
             End If
         Next
@@ -275,7 +282,7 @@ Public Class FAuthTemplateListPanel
         Dim i As Integer
 
         For i = 0 To lstAuthTemplate.SelectedIndices.Count - 1
-            If m_AuthTemplate.AuthSettingTemplateList.Item(lstAuthTemplate.SelectedIndices(i)).IsSystemTemplate Then
+            If m_AuthTemplate.AuthSettingTemplateList.Item(GetTemplateIndex(lstAuthTemplate.SelectedIndices(i))).IsSystemTemplate Then
                 Return True
             End If
         Next
@@ -305,8 +312,13 @@ Public Class FAuthTemplateListPanel
         Dim index As Integer
         ' Indices are taken from the ListView before the model changes. The rows are rebuilt only
         ' after saving.
-        For lnt As Integer = CInt(lstAuthTemplate.SelectedIndices.Count) - 1 To 0 Step -1
-            index = lstAuthTemplate.SelectedIndices(lnt)
+        Dim indices(CInt(lstAuthTemplate.SelectedIndices.Count) - 1) As Integer
+        For lnt As Integer = 0 To indices.Length - 1
+            indices(lnt) = GetTemplateIndex(lstAuthTemplate.SelectedIndices(lnt))
+        Next
+        Array.Sort(indices)
+        For lnt As Integer = indices.Length - 1 To 0 Step -1
+            index = indices(lnt)
             m_AuthTemplate.AuthSettingTemplateList.RemoveAt(index)
         Next
 
