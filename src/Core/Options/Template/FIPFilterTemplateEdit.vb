@@ -188,10 +188,12 @@ Public Class FIPFilterTemplateEdit
     myForm.FilteringAddressRange = addressRange
     ' On any result but OK, the list entry is not replaced and the lists are not redrawn.
     If myForm.ShowDialog(Me) <> DialogResult.OK Then
+      myForm.Dispose()
       Return
     End If
 
     Me.m_IPFilteringTemplate.Template.Admission.AddressRangeList(selectedIndex) = myForm.FilteringAddressRange
+    myForm.Dispose()
 
     ' Saved before updateDisplay, which clears both lists and so loses their selection.
     Dim admission As Integer() = Me.GetSelectedIndex(lstAdmissionRange)
@@ -308,10 +310,12 @@ Public Class FIPFilterTemplateEdit
     Dim myForm As New FIPFilterRangeEdit
     myForm.FilteringAddressRange = addressRange
     If myForm.ShowDialog(Me) <> DialogResult.OK Then
+      myForm.Dispose()
       Return
     End If
 
     Me.m_IPFilteringTemplate.Template.Rejection.AddressRangeList(selectedIndex) = myForm.FilteringAddressRange
+    myForm.Dispose()
 
     Dim admission As Integer() = Me.GetSelectedIndex(lstAdmissionRange)
     Dim rejection As Integer() = Me.GetSelectedIndex(lstRejectionRange)
