@@ -109,9 +109,12 @@ Public Class FIPv6FilterRangeEdit
     ''' </summary>
     ''' <param name="addr">文字列</param>
     Private Function IsIPv6(ByVal addr As String) As Boolean
-        ' Only the characters are checked, not the structure: "fe80::1/64" passes, and so do
-        ' "::::" and an empty box.
+        ' Only the characters are checked, not the structure: "fe80::1/64" passes, while an
+        ' empty box or one with no hex digit (other than "::") does not.
         If System.Text.RegularExpressions.Regex.IsMatch(addr, "^[0-9a-fA-F:/]*$") = False Then
+            Return False
+        End If
+        If String.IsNullOrEmpty(addr) OrElse Not System.Text.RegularExpressions.Regex.IsMatch(addr, "[0-9a-fA-F]|^::$") Then
             Return False
         End If
         Return True
