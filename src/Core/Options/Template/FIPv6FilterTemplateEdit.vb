@@ -59,7 +59,7 @@ Public Class FIPv6FilterTemplateEdit
             oItem = Me.lstAdmissionRange.Items.Add(Convert.ToString(iNo))
             sStartData = Me.m_IPFilteringTemplate.Template.Admission.AddressRangeList(iIndex).StartAddress
             sEndData = Me.m_IPFilteringTemplate.Template.Admission.AddressRangeList(iIndex).EndAddress
-            oItem.SubItems.Add(sStartData)
+            oItem.SubItems.Add(String.Format("{0} - {1}", sStartData, sEndData))
         Next
 
         Me.lstRejectionRange.Items.Clear()
@@ -70,7 +70,7 @@ Public Class FIPv6FilterTemplateEdit
             oItem = Me.lstRejectionRange.Items.Add(Convert.ToString(iNo))
             sStartData = Me.m_IPFilteringTemplate.Template.Rejection.AddressRangeList(iIndex).StartAddress
             sEndData = Me.m_IPFilteringTemplate.Template.Rejection.AddressRangeList(iIndex).EndAddress
-            oItem.SubItems.Add(sStartData)
+            oItem.SubItems.Add(String.Format("{0} - {1}", sStartData, sEndData))
         Next
 
     End Sub
@@ -212,11 +212,13 @@ Public Class FIPv6FilterTemplateEdit
         oFrm.FilteringAddressRange = oAddressRange
 
         If oFrm.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+            oFrm.Dispose()
             Return
         End If
 
         ' The range returned by the editor replaces the list entry.
         Me.m_IPFilteringTemplate.Template.Admission.AddressRangeList(iSelctedIndex) = oFrm.FilteringAddressRange
+        oFrm.Dispose()
 
         ' Both lists lose their selection in updateDisplay, so it is captured first.
         iSelectedIndices = Me.GetSelectedIndex(lstAdmissionRange)
@@ -335,10 +337,12 @@ Public Class FIPv6FilterTemplateEdit
         oFrm.FilteringAddressRange = oAddressRange
 
         If oFrm.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then
+            oFrm.Dispose()
             Return
         End If
 
         Me.m_IPFilteringTemplate.Template.Rejection.AddressRangeList(iSelctedIndex) = oFrm.FilteringAddressRange
+        oFrm.Dispose()
 
         iSelectedIndices = Me.GetSelectedIndex(lstAdmissionRange)
         iRejectSelectedIndices = Me.GetSelectedIndex(lstRejectionRange)
