@@ -428,10 +428,10 @@ Namespace Core.Options.Template
                     Me.dgvFunctionLimit.Rows(12).Cells(1).Value = Me.ConvertValueForO2GUI(htTitle(ITEM_EnableFileDownload), .EnableFileDownload)    '13
                     Me.dgvFunctionLimit.Rows(13).Cells(1).Value = Me.ConvertValueForO2GUI(htTitle(ITEM_ScanAddressManualInput), .EnableAddressManualInput)    '14
 
-                    ' This comparison is case-sensitive, unlike ConvertValueForO2GUI. Upload and
+                    ' Uses the same mapping as the grid row, so any value shown as off counts. Upload and
                     ' download rows are locked and grayed while the web browser is off, matching
                     ' dataGridViewComboBox_SelectedIndexChanged.
-                    If (.EnableWebBrowser = "Off") Then
+                    If (Me.ConvertValueForO2GUI(htTitle(ITEM_EnableWebBrowser), .EnableWebBrowser) = 1) Then
                         dgvFunctionLimit.Rows(11).ReadOnly = True
                         dgvFunctionLimit.Rows(11).DefaultCellStyle.ForeColor = Color.Gray
                         dgvFunctionLimit.Rows(11).DefaultCellStyle.SelectionForeColor = Color.Gray
@@ -870,6 +870,7 @@ Namespace Core.Options.Template
                 If (cBox.CurrentCell.OwningColumn.Name = "colInst") Then
 
                     dataGridViewComboBox = DirectCast(e.Control, DataGridViewComboBoxEditingControl)
+                    RemoveHandler dataGridViewComboBox.SelectedIndexChanged, AddressOf dataGridViewComboBox_SelectedIndexChanged
 
                     ' Reacts as soon as the selection changes, rather than when the cell is left,
                     ' so the upload and download rows lock and unlock immediately.
