@@ -68,7 +68,7 @@ Public Class FUserTemplateListPanel
         If nextSelectIndex > -1 Then
             backupSelectedIndex = nextSelectIndex
         ElseIf lstTemplate.SelectedIndices.Count > 0 Then
-            backupSelectedIndex = lstTemplate.SelectedIndices.Item(0)
+            backupSelectedIndex = CInt(lstTemplate.SelectedItems(0).Tag)
         End If
 
         If m_Template.UserTemplateListV50 Is Nothing Then
@@ -106,6 +106,7 @@ Public Class FUserTemplateListPanel
             Else
                 listItem = lstTemplate.Items.Add((i + 1).ToString())
             End If
+            listItem.Tag = i
             listItem.SubItems.Add(m_Template.UserTemplateList.Item(i).TemplateName)
             '制限データ作成、設定
             listItem.SubItems.Add(getLimitDisplayExpression(m_Template.UserTemplateList.Item(i)))
@@ -297,7 +298,7 @@ Public Class FUserTemplateListPanel
 
         If lstTemplate.SelectedIndices.Count = 0 Then Exit Sub
 
-        index = lstTemplate.SelectedIndices(0)
+        index = CInt(lstTemplate.SelectedItems(0).Tag)
 
         Dim frmUserEdit As New FUserTemplateEdit
         ' The dialog edits a copy, so cancelling leaves the stored template unchanged. Only OK
@@ -412,7 +413,7 @@ Public Class FUserTemplateListPanel
 
         Dim iIndex As Integer
         For iIndex = 0 To lstTemplate.SelectedIndices.Count - 1
-            If m_Template.UserTemplateList.DefaultIndex = lstTemplate.SelectedIndices(iIndex) Then
+            If m_Template.UserTemplateList.DefaultIndex = CInt(lstTemplate.SelectedItems(iIndex).Tag) Then
                 Return True
             End If
         Next
@@ -425,7 +426,7 @@ Public Class FUserTemplateListPanel
 
         Dim iIndex As Integer
         For iIndex = 0 To lstTemplate.SelectedIndices.Count - 1
-            If m_Template.UserTemplateList.Item(lstTemplate.SelectedIndices(iIndex)).IsSystemTemplate Then
+            If m_Template.UserTemplateList.Item(CInt(lstTemplate.SelectedItems(iIndex).Tag)).IsSystemTemplate Then
                 Return True
             End If
         Next
@@ -447,15 +448,16 @@ Public Class FUserTemplateListPanel
 
     ''' <summary>
     ''' Rewrites only the number column, shown 1-based, and adds m_DefaultMark to the default row.
-    ''' For example, index 0 as default shows "1" followed by the mark. This assumes one list row
-    ''' per template, in template order.
+    ''' For example, index 0 as default shows "1" followed by the mark. Each row's template index
+    ''' is read from its Tag, so a sorted list is numbered right too.
     ''' </summary>
     Private Sub updateDafault()
-        For i As Integer = 0 To m_Template.UserTemplateList.Count - 1
-            If i = m_Template.UserTemplateList.DefaultIndex Then
-                lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(i + 1) & m_DefaultMark
+        For i As Integer = 0 To lstTemplate.Items.Count - 1
+            Dim index As Integer = CInt(lstTemplate.Items(i).Tag)
+            If index = m_Template.UserTemplateList.DefaultIndex Then
+                lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(index + 1) & m_DefaultMark
             Else
-                lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(i + 1)
+                lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(index + 1)
             End If
         Next
     End Sub
@@ -465,7 +467,7 @@ Public Class FUserTemplateListPanel
         If lstTemplate.SelectedIndices.Count = 0 Then Exit Sub
         ' Only the first selected row is used. The button is disabled when more than one row is
         ' selected.
-        index = lstTemplate.SelectedIndices.Item(0)
+        index = CInt(lstTemplate.SelectedItems(0).Tag)
         m_Template.UserTemplateList.DefaultIndex = index
         m_Template.Save()
         updateDafault()
@@ -489,12 +491,17 @@ Public Class FUserTemplateListPanel
         If CMessageBox.ShowYesNoWarning("Common.ConfirmDelete") = Windows.Forms.DialogResult.No Then
             Exit Sub
         End If
-        ' Selected indices are walked from highest to lowest, so removing one entry does not shift
-        ' the positions of entries still waiting to be removed. Both lists lose the same index,
-        ' which keeps them aligned.
-        For i = lstTemplate.SelectedIndices.Count - 1 To 0 Step -1
+        ' Selected template indices are sorted and walked from highest to lowest, so removing one
+        ' entry does not shift the positions of entries still waiting to be removed. Both lists
+        ' lose the same index, which keeps them aligned.
+        Dim indexList As New System.Collections.Generic.List(Of Integer)
+        For Each selItem As ListViewItem In lstTemplate.SelectedItems
+            indexList.Add(CInt(selItem.Tag))
+        Next
+        indexList.Sort()
+        For i = indexList.Count - 1 To 0 Step -1
             Dim index As Integer
-            index = lstTemplate.SelectedIndices(i)
+            index = indexList(i)
 
             m_Template.UserTemplateList.RemoveAt(index)
             m_Template.UserTemplateListV50.RemoveAt(index)
