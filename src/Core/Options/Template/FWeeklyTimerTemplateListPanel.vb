@@ -48,14 +48,15 @@ Public Class FWeeklyTimerTemplateListPanel
     End Sub
 
     ''' <summary>
-    ''' Rebuilds every row. Edit and delete use the row index as the list index, so rows must stay
-    ''' in list order. With bolKeepSelected False, no row is selected afterwards.
+    ''' Rebuilds every row. Each row's Tag holds its list index, which edit and delete use, so a
+    ''' sorted view still maps to the right entry. With bolKeepSelected False, no row is selected afterwards.
     ''' </summary>
     Private Sub updateList(Optional ByVal bolKeepSelected As Boolean = True)
         Dim intIndex As Integer = -1
 
-        ' Only the first selected row is remembered; any other selected rows are lost on rebuild.
-        If (Me.lstTemplate.SelectedIndices.Count > 0) Then intIndex = Me.lstTemplate.SelectedIndices(0)
+        ' Only the first selected row's list index is remembered; any other selected rows are lost
+        ' on rebuild.
+        If (Me.lstTemplate.SelectedIndices.Count > 0) Then intIndex = CInt(Me.lstTemplate.SelectedItems(0).Tag)
 
 
         Me.lstTemplate.BeginUpdate()
@@ -73,6 +74,7 @@ Public Class FWeeklyTimerTemplateListPanel
                 lvi = Me.lstTemplate.Items.Add((intNo + 1).ToString)
             End If
             lvi.SubItems.Add(m_Template.WeeklyTimerTemplateList(intNo).TemplateName)
+            lvi.Tag = intNo
         Next
 
 
@@ -113,7 +115,7 @@ Public Class FWeeklyTimerTemplateListPanel
 
         Dim intIndex As Integer
 
-        intIndex = Me.lstTemplate.SelectedIndices(0)
+        intIndex = CInt(Me.lstTemplate.SelectedItems(0).Tag)
         Dim oEdit As FWeeklyTimerTemplateEdit = New FWeeklyTimerTemplateEdit()
 
         Dim oTemp As CWeeklyTimerTemplate = m_Template.WeeklyTimerTemplateList(intIndex).Copy()
@@ -206,8 +208,13 @@ Public Class FWeeklyTimerTemplateListPanel
         Dim intIndex As Integer
         ' Removes from the highest selected index down, so earlier removals don't shift the
         ' indices still to be removed.
-        For intNo As Integer = Me.lstTemplate.SelectedIndices.Count - 1 To 0 Step -1
-            intIndex = Me.lstTemplate.SelectedIndices(intNo)
+        Dim lstRemove As New System.Collections.Generic.List(Of Integer)
+        For Each lviSel As ListViewItem In Me.lstTemplate.SelectedItems
+            lstRemove.Add(CInt(lviSel.Tag))
+        Next
+        lstRemove.Sort()
+        For intNo As Integer = lstRemove.Count - 1 To 0 Step -1
+            intIndex = lstRemove(intNo)
             m_Template.WeeklyTimerTemplateList.RemoveAt(intIndex)
         Next
         m_Template.Save()
