@@ -263,7 +263,7 @@ Partial Class OpenSettingForm
         Me.ctlBoxOptionSetting.Location = New System.Drawing.Point(5, 3)
         Me.ctlBoxOptionSetting.Name = "ctlBoxOptionSetting"
         Me.ctlBoxOptionSetting.rdoAutoBoxCreateOn = False
-        Me.ctlBoxOptionSetting.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.ctlBoxOptionSetting.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.HelpProvider1.SetShowHelp(Me.ctlBoxOptionSetting, True)
         Me.ctlBoxOptionSetting.Size = New System.Drawing.Size(200, 135)
         Me.ctlBoxOptionSetting.TabIndex = 0
