@@ -147,6 +147,7 @@ Public Class CDebugPluginFile
             End If
         Catch ex As Exception
             '失敗
+            Result = False
         End Try
 
         Return Result
