@@ -241,6 +241,7 @@ Public Class CPluginFile
             End If
         Catch ex As Exception
             '失敗
+            Result = False
         End Try
 
         Return Result
