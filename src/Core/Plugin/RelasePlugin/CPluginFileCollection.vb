@@ -38,9 +38,9 @@ Public Class CPluginFileCollection : Inherits AbstractPluginFileCollection
         End If
 
         Dim files() As String = IO.Directory.GetFiles(CConst.PLUGIN_PATH, "*.xml")
-        Dim strFath() As String = Nothing
-        ' Requires at least one *.xml file: otherwise strFath stays Nothing and the For Each below
-        ' throws NullReferenceException. For example, "X.xml" gives PLUGINS_PATH\X.dll.
+        Dim strFath() As String = New String() {}
+        ' Each *.xml file names a dll in PLUGINS_PATH; with no *.xml file strFath stays empty.
+        ' For example, "X.xml" gives PLUGINS_PATH\X.dll.
         For i As Integer = 0 To files.Length - 1
             If strFath Is Nothing Then
                 ReDim strFath(0)
@@ -94,7 +94,7 @@ Public Class CPluginFileCollection : Inherits AbstractPluginFileCollection
         End If
 
         Dim files As System.Array = System.IO.Directory.GetFiles(CConst.PLUGIN_PATH, "*.xml")
-        Dim strFath() As String = Nothing
+        Dim strFath() As String = New String() {}
         For Each item As String In files
             If strFath Is Nothing Then
                 ReDim strFath(0)
@@ -256,7 +256,8 @@ Public Class CPluginFileCollection : Inherits AbstractPluginFileCollection
                     End If
 
                     ' The key is accepted only if it ends like "1.2.3.*", "1.2.*5" or "1.2.3*".
-                    ' The part after the customer SysOID's last dot is not compared.
+                    ' Of the part after the customer SysOID's last dot, only the digits before the
+                    ' asterisk are compared.
                     If ((".".Equals(dkc.Item(indnex).SysObjectId.Substring(dkc.Item(indnex).SysObjectId.Length - 2, 1))) _
                         AndAlso ("*".Equals(dkc.Item(indnex).SysObjectId.Substring(dkc.Item(indnex).SysObjectId.Length - 1, 1)))) _
                         OrElse ((".".Equals(dkc.Item(indnex).SysObjectId.Substring(dkc.Item(indnex).SysObjectId.Length - 3, 1))) _
@@ -265,6 +266,10 @@ Public Class CPluginFileCollection : Inherits AbstractPluginFileCollection
                         AndAlso ("*".Equals(dkc.Item(indnex).SysObjectId.Substring(dkc.Item(indnex).SysObjectId.Length - 1, 1)))) Then
                         '最後の一文字がアスタリスク、且つ.の後の文字もアスタリスクでない場合がある(例.1.*.*)
                         '.1.* という文字の後のsysoidは文字列比較対象から外しているので.がsysoidの最後から3文字目に存在するかも
+                        Dim wildcardHead As String = dkc.Item(indnex).SysObjectId.Substring(dkc.Item(indnex).SysObjectId.LastIndexOf(".") + 1).Split("*"c)(0)
+                        If Not _sysOID.Substring(_sysOID.LastIndexOf(".") + 1).StartsWith(wildcardHead, StringComparison.Ordinal) Then
+                            Continue For
+                        End If
                     Else
                         Continue For
                     End If
