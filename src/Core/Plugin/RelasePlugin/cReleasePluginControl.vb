@@ -35,8 +35,8 @@ Namespace Core.Plugin.RelasePlugin
 
             Dim ret As Integer = String.Compare(targetX, targetY)
 
-            If ret = 1 Then Return 1
-            If ret = -1 Then Return -1
+            If ret > 0 Then Return 1
+            If ret < 0 Then Return -1
 
             ' Files with the same padded target are ordered by file name, so the order does not
             ' depend on the order the files were listed in.
@@ -195,6 +195,7 @@ Namespace Core.Plugin.RelasePlugin
                 m_PluginFileCollection.Add(pluginFile)
             Next
 
+            Return True
         End Function
 
         '---------------------------------------------------------------------------
@@ -279,10 +280,12 @@ Namespace Core.Plugin.RelasePlugin
                     Dim backupPolicyPuluginObj As InterfaceDefine.AbstractDevicePlugin = PolicyPuluginObj
 
                     Try
-                        Dim ping As System.Net.NetworkInformation.Ping = New System.Net.NetworkInformation.Ping
-                        ' If the ping fails, the plugin chosen from the files alone is kept, and
-                        ' no HTTP request is made.
-                        Dim reply As System.Net.NetworkInformation.PingReply = ping.Send(_DeviceManagementInfo.HostAddress, 1000)
+                        Dim reply As System.Net.NetworkInformation.PingReply
+                        Using ping As System.Net.NetworkInformation.Ping = New System.Net.NetworkInformation.Ping
+                            ' If the ping fails, the plugin chosen from the files alone is kept,
+                            ' and no HTTP request is made.
+                            reply = ping.Send(_DeviceManagementInfo.HostAddress, 1000)
+                        End Using
 
                         If reply.Status = Net.NetworkInformation.IPStatus.Success Then
 
