@@ -159,13 +159,13 @@ Public Class FPluginVersionInfo
             For i As Integer = 0 To ltvDllVersion.Items.Count - 1 Step 1
                 line = ""
                 For j As Integer = 0 To ltvDllVersion.Items(i).SubItems.Count - 1 Step 1
-                    If line = "" Then
+                    If j = 0 Then
                         line = ltvDllVersion.Items(i).SubItems(j).Text
                     Else
                         line = line + vbTab + ltvDllVersion.Items(i).SubItems(j).Text
                     End If
                 Next
-                If Not line Is Nothing AndAlso line <> "" Then
+                If Not line Is Nothing AndAlso line.Replace(vbTab, "") <> "" Then
                     sb.AppendLine(line)
                 End If
             Next
