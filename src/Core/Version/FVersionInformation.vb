@@ -32,9 +32,10 @@ Public Class FVersionInformation
     End Sub
 
     Private Sub btnVersion_Acs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVersion_Acs.Click
-        Dim dlgDLLVersion As New FPluginVersionInfo
-        CFormUtility.SetChildFormPosition(Me, dlgDLLVersion)
-        dlgDLLVersion.ShowDialog(Me)
+        Using dlgDLLVersion As New FPluginVersionInfo
+            CFormUtility.SetChildFormPosition(Me, dlgDLLVersion)
+            dlgDLLVersion.ShowDialog(Me)
+        End Using
     End Sub
 End Class
 End Namespace
