@@ -191,6 +191,9 @@ Namespace Library.GUI.ListPanel
             Dim tmpName As String = items(0)
             Dim TType As Type = target.GetType()
             Dim info As System.Reflection.PropertyInfo = TType.GetProperty(tmpName)
+            If info Is Nothing Then
+                Return False
+            End If
 
             If items.Length > 1 Then
                 Dim temp As Object = info.GetValue(target, Nothing)
