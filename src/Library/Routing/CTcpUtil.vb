@@ -41,8 +41,10 @@ Namespace Library.Routing
                 ''- WMI経由でNICの一覧を取得 **************************************************
                 ''-------------------------------------------------------------------------------
                 _object = New ManagementObjectSearcher("SELECT * FROM Win32_NetworkAdapterConfiguration WHERE MACAddress is not null")
+                Using _object
                 ' Adapters with no MAC address are already filtered out by the query.
                 _moCollection = _object.Get()
+                Using _moCollection
 
                 'Collectionのすべての要素を走査*****************************
                 For Each _manageObj In _moCollection
@@ -94,6 +96,8 @@ Namespace Library.Routing
                     End If
 
                 Next
+                End Using
+                End Using
                 '---*****************************************************************************
 
                 If _nicInfoSortList.Count > 0 Then
