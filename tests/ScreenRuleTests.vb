@@ -7,6 +7,7 @@ Imports DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.DeviceManagement
 Imports DRADEVIO.bt.psa.v4.Core
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.AccessControl
 Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.RegistGroup
+Imports DRADEVIO.bt.psa.v4.Core.DeviceManagement.UpdateDevice
 Imports DRADEVIO.bt.psa.v4.Core.Library
 Imports DRADEVIO.bt.psa.v4.Core.Library.VersionCheck
 Imports DRADEVIO.bt.psa.v4.Core.Main.Protect
@@ -142,6 +143,15 @@ Public Class ScreenRuleTests
         Finally
             If madeLaunchers Then Directory.Delete(launchers)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub OverlongAddressPartIsRefusedWithAnErrorBox()
+        Using f As New FAutoIpSetting, answers = PluginAppTests.AnswerDialogs(Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
+            Ctl(f, "txtIPAddress").Text = "192.168.0.12345678901"
+            Handle(f, "btnOK_Click")
+            Assert.NotEqual(DialogResult.OK, f.DialogResult)
+        End Using
     End Sub
 
     <Fact>

@@ -47,10 +47,10 @@ Namespace Library.Validate
             End If
 
             'IPアドレスの範囲チェック
-            If CInt(strSplitArray(0)) < 0 Or CInt(strSplitArray(0)) > 255 Or _
-               CInt(strSplitArray(1)) < 0 Or CInt(strSplitArray(1)) > 255 Or _
-               CInt(strSplitArray(2)) < 0 Or CInt(strSplitArray(2)) > 255 Or _
-               CInt(strSplitArray(3)) < 0 Or CInt(strSplitArray(3)) > 255 Then
+            If CDbl(strSplitArray(0)) < 0 Or CDbl(strSplitArray(0)) > 255 Or _
+               CDbl(strSplitArray(1)) < 0 Or CDbl(strSplitArray(1)) > 255 Or _
+               CDbl(strSplitArray(2)) < 0 Or CDbl(strSplitArray(2)) > 255 Or _
+               CDbl(strSplitArray(3)) < 0 Or CDbl(strSplitArray(3)) > 255 Then
                 Return 2
             End If
 
@@ -81,8 +81,8 @@ Namespace Library.Validate
             'ポート番号の範囲チェック
             If strPortNo.IndexOf("+"c) > -1 Or strPortNo.IndexOf(","c) > -1 Or _
             strPortNo.IndexOf("-"c) > -1 Or strPortNo.IndexOf("."c) > -1 Or _
-            CInt(strPortNo) < 1 Or CInt(strPortNo) > 65535 Then
-                ' Or does not short-circuit, so CInt also runs on "8.0" or "1,000". Results: "80"
+            CDbl(strPortNo) < 1 Or CDbl(strPortNo) > 65535 Then
+                ' Or does not short-circuit, so CDbl also runs on "8.0" or "1,000". Results: "80"
                 ' gives 0, "0" or "65536" gives 3, "abc" gives 2.
                 Return 3
             End If
@@ -226,11 +226,11 @@ Namespace Library.Validate
 
             'スペースチェック有無によりスペースの文字コードを設定
             If bInSpace Then
-                ' bSpaceChar is the single byte below '0' that the range test lets through. 32 is
-                ' space.
+                ' bSpaceChar is the lowest byte that the range test lets through. 32 is space;
+                ' 48 is '0', so no byte below '0' passes.
                 bSpaceChar = 32
             Else
-                bSpaceChar = 33
+                bSpaceChar = 48
             End If
 
             'ASCII文字をByteに変換
@@ -270,6 +270,7 @@ Namespace Library.Validate
             If _Password Is Nothing = True Then Return False
             ' Exactly 8 characters pass. Length counts UTF-16 code units.
             If _Password.Length < 8 Then Return False
+            If _Password(0) = " "c Then Return False
             ' The first character repeated to full length, e.g. "aaaaaaaa" matches and fails,
             ' while "aaaaaaab" passes.
             Dim _FirstLetterAsterisk = New String(_Password(0), _Password.Length)
