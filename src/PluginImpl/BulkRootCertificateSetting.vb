@@ -107,6 +107,8 @@ Namespace PluginImpl
                         Return False
                     End If
                 Catch ex As Exception
+                    SetErrorInfo(CConst.ErrorLvInfo.W, ex.Message)
+                    Return False
                 End Try
             Finally
                 ' Handlers are detached on every path so the wizard cannot call back into this
@@ -232,6 +234,10 @@ Namespace PluginImpl
         Public Sub OnSetDeviceAccess(ByVal targetInfo As CDeviceManagementInfo, ByVal isEnd As Boolean, ByVal nStatus As Integer, ByVal sMsg As String, ByVal sMsg2 As String)
             'Get accessInfoBean
             Dim accessInfoBean As Bean = DirectCast(m_AccessHistoryBeanList(targetInfo.MacAddress & targetInfo.HostAddress), Bean)
+            If accessInfoBean Is Nothing Then
+                accessInfoBean = CType(m_AccessInfo.Copy, Bean)
+                m_AccessHistoryBeanList(targetInfo.MacAddress & targetInfo.HostAddress) = accessInfoBean
+            End If
 
             ' The same bean gets StartDatetime on the first call and EndDatetime on the closing
             ' call, so the end notice carries both times.
