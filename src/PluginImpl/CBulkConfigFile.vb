@@ -206,8 +206,8 @@ Partial Public Class CBulkConfigFile
             Return False
         End If
         Dim oWizardControl As PluginFunction.BulkConfigFileSetting.GUI.CWizardControl = Nothing
-        ' An exception is caught and swallowed. The function then returns its default False, and
-        ' the error level and message keep the values they had before.
+        ' An exception is caught. The function then returns False, and the error level and
+        ' message report the exception.
         Try
             'オプションプリファレンスの取得
             Dim oAppOption As CAppOption = CAppOption.CreateInstance(CConst.APPOPTION_FILE_NAME)
@@ -253,6 +253,9 @@ Partial Public Class CBulkConfigFile
             End If
 
         Catch ex As Exception
+            m_ErrorMsg = ex.Message
+            m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
+            Return False
         Finally
             ' This runs on every exit path, early returns included, so the wizard holds no
             ' handlers into this action afterwards. oWizardControl is Nothing only when the wizard
