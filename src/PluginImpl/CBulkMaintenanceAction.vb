@@ -54,9 +54,9 @@ Partial Public Class CBulkMaintenanceAction
     ''' IsCitrineS matches both tables as regular expressions, not as literal prefixes.
     ''' </summary>
     Private mySysOidTblIsCitrineS() As String = New String() { _
-    "1.3.6.1.4.1.18334.1.1.1.1.1.31.1.*"}
+    "1\.3\.6\.1\.4\.1\.18334\.1\.1\.1\.1\.1\.31\.1(\.\d+)*"}
     Private mySysOidTblIsCitrineSGeneric() As String = New String() { _
-    "1.3.6.1.4.1.18334.1.2.1.1.1.31.1.*"}
+    "1\.3\.6\.1\.4\.1\.18334\.1\.2\.1\.1\.1\.31\.1(\.\d+)*"}
 
 #End Region ' Member's Declaration
 
@@ -226,7 +226,7 @@ Partial Public Class CBulkMaintenanceAction
     m_AccessInfo = accessInfoBean
 
     ' The list is created here, so MakeAccessHistoryBeanList and OnSetDeviceAccess need Init to
-    ' have run first. Execute without Init ends in the empty Catch and returns False.
+    ' have run first. Execute without Init ends in the Catch and returns False.
     Me.m_AccessHistoryBeanList = New Hashtable
     Return True
   End Function
@@ -409,7 +409,7 @@ Partial Public Class CBulkMaintenanceAction
           deviceService = New CTrackMaintenanceWizard(newDeviceManagementInfoColl, CConst.GUI_FORM_SETTING_PATH, _AppConfig)
       End Select
       ' deviceService is still Nothing for an unrecognised ActionId. The resulting exception lands
-      ' in the empty Catch, and Execute returns False with m_ErrorMsg unchanged.
+      ' in the Catch, and Execute returns False with the exception message recorded.
       AddHandler deviceService.OnFileImportExecute, AddressOf OnFileImportExecuteEvent
       AddHandler deviceService.OnChangeDeviceManagementEvent, AddressOf OnChangeDeviceManagement
       AddHandler deviceService.OnDeviceLockEvent, AddressOf OnSetDeviceLock
@@ -423,6 +423,8 @@ Partial Public Class CBulkMaintenanceAction
       RaiseEvent OnExit(Me, e)
       Return True
     Catch ex As Exception
+      m_ErrorMsg = ex.Message
+      m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
     Finally
       ' This runs after every exit, including the early Exit Function paths where deviceService is
       ' still Nothing. Detaching the handlers stops the wizard from calling back into this action
@@ -549,8 +551,8 @@ Partial Public Class CBulkMaintenanceAction
         Try
 
             For i = 0 To (mySysOidTblIsCitrineS.Length - 1)
-                ' Each table entry is used as a regular expression, so every "." matches any
-                ' character and the trailing ".*" accepts any suffix, including none. "^" and "$"
+                ' Each table entry is used as a regular expression with escaped dots, and the
+                ' trailing group accepts further OID components, including none. "^" and "$"
                 ' force the whole OID to match. A Nothing OID makes Regex.IsMatch throw, and the
                 ' Catch turns that into False.
                 If Regex.IsMatch(strOid, "^" & mySysOidTblIsCitrineS(i) & "$") Then
