@@ -56,8 +56,8 @@ Namespace PluginImpl
 
         ''' <summary>
         ''' Returns True only for "multidatetimesetting" when the wizard returns without an
-        ''' exception. Any other action id or a thrown exception gives False, and the error level
-        ''' and message stay as Init or New set them.
+        ''' exception. Any other action id gives False with the error level and message as Init or
+        ''' New set them; a thrown exception gives False with its message at warning level.
         ''' </summary>
         Public Function Execute(parent As Form) As Boolean Implements IMyAction.Execute
             Dim date_setting_wizard As PluginFunction.MultiDateSetting.UI.Wizard.CWizardControl = Nothing
@@ -110,7 +110,7 @@ Namespace PluginImpl
                     Return True
                 End If
             Catch ex As Exception
-
+                SetErrorInfo(CConst.ErrorLvInfo.W, ex.Message)
             Finally
                 ' The handlers come off on every exit path, including the Return True above, so
                 ' the wizard no longer points back to this action.
@@ -268,6 +268,10 @@ Namespace PluginImpl
 
             Dim AccessStatusEventArgs As pluginEvent.DeviceAccessEventArgs
             Dim AccessHistoryBean As Bean = CType(m_AccessHistoryBeanList(targetInfo.MacAddress + targetInfo.HostAddress), Bean)
+            If AccessHistoryBean Is Nothing Then
+                AccessHistoryBean = CType(m_AccessInfo.Copy, Bean)
+                m_AccessHistoryBeanList(targetInfo.MacAddress + targetInfo.HostAddress) = AccessHistoryBean
+            End If
             'Start や　Endの時刻設定
             If isEnd = True Then
                 AccessHistoryBean.SetValue("EndDatetime", Now())
