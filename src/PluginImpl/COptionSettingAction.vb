@@ -61,22 +61,25 @@ Namespace PluginImpl
                 ' The literal comes first so that a Nothing action id compares False instead of
                 ' throwing. Any id other than the two option ids opens the version dialog.
                 If "optionsetting1".Equals(m_actionid) Then
-                    Dim testForm As OpenSettingForm = New OpenSettingForm
-                    If testForm.ShowDialog(parent) = Windows.Forms.DialogResult.Cancel Then
-                        ' A Return inside Try still runs Finally, so OnExit is raised on cancel
-                        ' too.
-                        Return False
-                    End If
+                    Using testForm As OpenSettingForm = New OpenSettingForm
+                        If testForm.ShowDialog(parent) = Windows.Forms.DialogResult.Cancel Then
+                            ' A Return inside Try still runs Finally, so OnExit is raised on cancel
+                            ' too.
+                            Return False
+                        End If
+                    End Using
                 ElseIf "optionsetting2".Equals(m_actionid) Then
-                    Dim testForm As OpenSettingAdminForm = New OpenSettingAdminForm
-                    If testForm.ShowDialog(parent) = Windows.Forms.DialogResult.Cancel Then
-                        Return False
-                    End If
+                    Using testForm As OpenSettingAdminForm = New OpenSettingAdminForm
+                        If testForm.ShowDialog(parent) = Windows.Forms.DialogResult.Cancel Then
+                            Return False
+                        End If
+                    End Using
                 Else
-                    Dim frmPluginVersionInfo As New FPluginVersionInfo
-                    If frmPluginVersionInfo.ShowDialog(parent) = DialogResult.Cancel Then
-                        Return False
-                    End If
+                    Using frmPluginVersionInfo As New FPluginVersionInfo
+                        If frmPluginVersionInfo.ShowDialog(parent) = DialogResult.Cancel Then
+                            Return False
+                        End If
+                    End Using
                 End If
             Catch ex As Exception
                 bRet = False
