@@ -56,6 +56,43 @@ Public Class BulkActionTests
         Assert.Equal("changed by wizard", CDeviceManagementInfoCollection.CreateInstance(CConst.DEVICE_LIST_PATH).Single().SysLocation)
     End Sub
 
+    <Theory>
+    <InlineData("bulkmaintenanceaddress")>
+    <InlineData("bulkcopy")>
+    <InlineData("multidatetimesetting")>
+    <InlineData("bulkrootcertificatesetting")>
+    <InlineData("bulkconfigsetting")>
+    Public Sub FailedRunIsNoUserCancel(ByVal actionId As String)
+        Dim lab = PluginAppTests.Devices().Where(Function(d) d.GetValueAsString("Key") = "3").ToList()
+        Dim action = InitAction(PluginAppTests.StartPlugin(), actionId, lab)
+        Dim saved = If(File.Exists(CConst.APPOPTION_FILE_NAME), File.ReadAllBytes(CConst.APPOPTION_FILE_NAME), Nothing)
+        File.WriteAllText(CConst.APPOPTION_FILE_NAME, "not xml")
+        Try
+            Assert.False(action.Execute(Nothing))
+        Finally
+            If saved Is Nothing Then File.Delete(CConst.APPOPTION_FILE_NAME) Else File.WriteAllBytes(CConst.APPOPTION_FILE_NAME, saved)
+        End Try
+        Assert.Equal("W", action.GetLastErrorLevel())
+    End Sub
+
+    <Fact>
+    Public Sub EditorsThatDidNotOpenLeaveBulkActionsFree()
+        Dim hostDevices = PluginAppTests.Devices()
+        Dim unknown = CType(hostDevices(0).Copy(), Bean)
+        unknown.SetValue("Key", "9")
+        unknown.SetValue("MacAddress", "02:00:00:00:00:09")
+        unknown.SetValue("sysObjectID", "1.3.6.1.4.1.99999.9.9")
+        hostDevices.Add(unknown)
+        Dim plugin = PluginAppTests.StartPlugin()
+        Using PluginAppTests.AnswerDialogs(Sub(dialog) dialog.DialogResult = DialogResult.OK)
+            Assert.Null(plugin.GetAction("psdaextension", "AddressAndUser", hostDevices, PluginAppTests.Keys("1", "9")))
+        End Using
+
+        Dim action = InitAction(plugin, "bulkmaintenanceaddress", hostDevices.Where(Function(d) d.GetValueAsString("Key") = "3").ToList())
+        Assert.False(action.Execute(Nothing))
+        Assert.EndsWith("ErrorCannotOperateBatchFunction", action.GetLastErrorMessage())
+    End Sub
+
     <Fact>
     Public Sub BulkCopyRefusesWithOneBookConfigDevice()
         File.Delete(CConst.DEVICE_LIST_PATH)

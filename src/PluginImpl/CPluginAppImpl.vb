@@ -349,6 +349,7 @@ Public Class CPluginAppImpl
             Dim devsysid As String = ""
             Dim sSelectedKey As String
             Dim changesysoid As String
+            Dim addedKeys As New List(Of String)
 
             ' With a super restore pending and its device selected, only that device is processed.
             ' Clear and Add change the StringCollection held since ConfirmSelectedDevice in place
@@ -409,6 +410,9 @@ Public Class CPluginAppImpl
 
                 PI = CPluginControl.GetPlugin(deviceInfo, devsysid, sIoption, True, True)
                 If PI Is Nothing Then
+                    For Each sAddedKey As String In addedKeys
+                        m_LodingHashTbl.Remove(sAddedKey)
+                    Next
                     Return Nothing
                 End If
 
@@ -453,6 +457,7 @@ Public Class CPluginAppImpl
                     pluginInst_Admin.SetTargetDevice(CType(dc_Bean.Copy(), Bean))
                     ' The indexer adds or overwrites, so opening the same device and action again
                     ' does not throw.
+                    If Not m_LodingHashTbl.ContainsKey(strKey) Then addedKeys.Add(strKey)
                     m_LodingHashTbl(strKey) = sMac & sHostAddress
                     actionList.Add(pluginInst_Admin)
                 End If
@@ -1338,29 +1343,36 @@ Public Class CPluginAppImpl
         End If
 
         ''権限制限の型が変わったためかなり変更・・・
-        'UserとAddressは両方ないとAddressAndUser
+        'UserとAddressはそれぞれPsdaCore.User、PsdaCore.Addressとして出力
         '片方でも禁止に必要がある場合は権限なし
 
         With oAccessPermissionCollection
             For nIdx = 0 To .Count - 1
                 Select Case .Item(nIdx).FunctionKind
-                    Case CEnumDefine.EFunction.User, CEnumDefine.EFunction.Address
+                    Case CEnumDefine.EFunction.User
                         If .Item(nIdx).HavePermission = False Then
-                            If strAccessList.IndexOf("AddressAndUser") > -1 Then
+                            If strAccessList.IndexOf("PsdaCore.User") = -1 Then
                                 If strAccessList.Length > 0 Then strAccessList += ";"
-                                strAccessList += "AddressAndUser"
+                                strAccessList += "PsdaCore.User"
+                            End If
+                        End If
+                    Case CEnumDefine.EFunction.Address
+                        If .Item(nIdx).HavePermission = False Then
+                            If strAccessList.IndexOf("PsdaCore.Address") = -1 Then
+                                If strAccessList.Length > 0 Then strAccessList += ";"
+                                strAccessList += "PsdaCore.Address"
                             End If
                         End If
                     Case CEnumDefine.EFunction.Admin
                         If .Item(nIdx).HavePermission = False Then
-                            If strAccessList.IndexOf("Admin") > -1 Then
+                            If strAccessList.IndexOf("PsdaCore.Admin") = -1 Then
                                 If strAccessList.Length > 0 Then strAccessList += ";"
-                                strAccessList += "Admin"
+                                strAccessList += "PsdaCore.Admin"
                             End If
                         End If
                     Case CEnumDefine.EFunction.BulkCopy
                         If .Item(nIdx).HavePermission = False Then
-                            If strAccessList.IndexOf("bulkcopy") > -1 Then
+                            If strAccessList.IndexOf("bulkcopy") = -1 Then
                                 If strAccessList.Length > 0 Then strAccessList += ";"
                                 strAccessList += "bulkcopy"
                             End If
@@ -1795,7 +1807,7 @@ Public Class CPluginAppImpl
                 Dim hashByte As Byte() = md5.ComputeHash(fstream)
                 ' The hash bytes become a string only so two results can be compared with <>. The
                 ' text is not meant to be read.
-                Return System.Text.Encoding.Unicode.GetString(hashByte)
+                Return Convert.ToBase64String(hashByte)
             End Using
         End Using
     End Function
