@@ -119,7 +119,7 @@ Namespace PluginImpl
                 ' sysObjectID is read first with the user and context name. VB's = Nothing is also
                 ' true for an empty string, so an empty or missing reply makes the second query
                 ' use the community name instead.
-                oSOIDSysObject = oSdkSnmp.PingCheckOids(info.IPAddress, info.SnmpUserName, info.SnmpContextName, "1.3.6.1.2.1.1.2")
+                oSOIDSysObject = oSdkSnmp.PingCheckOids(info.IPAddress, info.SnmpUserName, info.SnmpContextName, "1.3.6.1.2.1.1.2.0")
                 If oSOIDSysObject = Nothing Then
                     oRetVal = True
                 End If
