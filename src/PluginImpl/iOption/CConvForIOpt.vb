@@ -211,8 +211,8 @@ Public Class CConvForIOpt
 
     Private Shared Sub SetArray()
 
-        ' If PLUGIN_PATH does not exist, GetFiles throws. SerchSysOID calls this outside its Try,
-        ' so the exception reaches the caller of ConvertToIOptionOid.
+        ' If PLUGIN_PATH does not exist, nothing is loaded and the built-in tables are used.
+        If Not System.IO.Directory.Exists(CConst.PLUGIN_PATH) Then Return
         Dim Files() As String = System.IO.Directory.GetFiles(CConst.PLUGIN_PATH, "*.xml")
         Dim str As String
 
@@ -319,7 +319,7 @@ Public Class CConvForIOpt
         End If
 
         Dim enType As EnumIOptionTypes = EnumIOptionTypes.E_UNDEFINE
-        If Not strSysOid.LastIndexOf(EXTENTION_IOPTION_SOID) = strSysOid.Length - EXTENTION_IOPTION_SOID.Length OrElse _
+        If Not strSysOid.LastIndexOf(EXTENTION_IOPTION_SOID) = strSysOid.Length - EXTENTION_IOPTION_SOID.Length AndAlso _
             Not strSysOid.LastIndexOf(EXTENTION_IOPTION2_SOID) = strSysOid.Length - EXTENTION_IOPTION2_SOID.Length Then
 
             Dim strWork As String = strSysOid
@@ -356,7 +356,9 @@ Public Class CConvForIOpt
                 End If
             End If
         Else
-            If sIoption.Equals("1") Then
+            ' Without an option the suffix decides: ".B" is E_IOPTION and ".C" is E_IOPTION2.
+            If "1".Equals(sIoption) OrElse (String.IsNullOrEmpty(sIoption) AndAlso _
+                strSysOid.LastIndexOf(EXTENTION_IOPTION_SOID) = strSysOid.Length - EXTENTION_IOPTION_SOID.Length) Then
                 enType = EnumIOptionTypes.E_IOPTION
             Else
                 enType = EnumIOptionTypes.E_IOPTION2
