@@ -58,7 +58,7 @@ Public Class LoadDeviceConfirmDialog
         If chkAddress_Acs.Checked = True Then
             ' LoadConfigList is indexed by the EFunction value here, so the entry at that position
             ' must be the ADDRESS config. OK_Button_Click matches entries by FunctionKind instead.
-            rdoAddressLoadFromFile_Acs.Enabled = Not m_DeviceManagement.LoadConfigList(EFunction.ADDRESS).IsNoAccess()
+            rdoAddressLoadFromFile_Acs.Enabled = Not (m_DeviceManagement.IsNoAccess() OrElse m_DeviceManagement.LoadConfigList(EFunction.ADDRESS).IsNoAccess())
         Else
             rdoAddressLoadFromFile_Acs.Enabled = False
         End If
@@ -72,7 +72,7 @@ Public Class LoadDeviceConfirmDialog
         If chkAdmin_Acs.Checked = True Then
             ' Indexed by the EFunction value, as in chkAddress_CheckedChanged, so the list order
             ' must follow the enum.
-            rdoAdminLoadFromFile_Acs.Enabled = Not m_DeviceManagement.LoadConfigList(EFunction.ADMINISTRATOR).IsNoAccess()
+            rdoAdminLoadFromFile_Acs.Enabled = Not (m_DeviceManagement.IsNoAccess() OrElse m_DeviceManagement.LoadConfigList(EFunction.ADMINISTRATOR).IsNoAccess())
         Else
             rdoAdminLoadFromFile_Acs.Enabled = False
         End If
@@ -84,7 +84,7 @@ Public Class LoadDeviceConfirmDialog
 
         'アクセスなしの場合は不可
         If chkAuthentication_Acs.Checked = True Then
-            rdoAuthenticationLoadFromFile_Acs.Enabled = Not m_DeviceManagement.LoadConfigList(EFunction.AUTHENTICATION).IsNoAccess()
+            rdoAuthenticationLoadFromFile_Acs.Enabled = Not (m_DeviceManagement.IsNoAccess() OrElse m_DeviceManagement.LoadConfigList(EFunction.AUTHENTICATION).IsNoAccess())
         Else
             rdoAuthenticationLoadFromFile_Acs.Enabled = False
         End If
