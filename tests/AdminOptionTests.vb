@@ -69,6 +69,42 @@ Public Class AdminOptionTests
             End Sub)
     End Sub
 
+    ''' <summary>Sorted twice by No. (descending), the added template "Own" is the first row.</summary>
+    <Theory>
+    <InlineData("ctlIpFilterTemplateList")>
+    <InlineData("ctlIpv6FilterTemplateList")>
+    <InlineData("ctlWeeklyTimerTemplateList")>
+    Public Sub SortedListDeletesTheChosenTemplate(ByVal panelName As String)
+        PluginAppTests.StartPlugin().GetAction("psdaextension", "optionsetting2", PluginAppTests.Devices(), PluginAppTests.Keys("1"))
+        Dim file = CConst.TEMPLATE_DATA_FILE_NAME
+        Dim original = IO.File.ReadAllBytes(file)
+        Try
+            Dim template = CTemplate.CreateInstance(file)
+            template.IPFilteringTemplateList.Add(New CIPFilteringTemplate With {.TemplateName = "Own"})
+            template.IPv6FilteringTemplateList.Add(New CIPv6FilteringTemplate With {.TemplateName = "Own"})
+            template.WeeklyTimerTemplateList.Add(New CWeeklyTimerTemplate With {.TemplateName = "Own"})
+            template.Save()
+            Using form As New OpenSettingAdminForm
+                form.Show()
+                Dim panel = Find(Of Control)(form, panelName)
+                Dim list = Find(Of ListView)(panel, "lstTemplate")
+                For times = 1 To 2
+                    GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {New ColumnClickEventArgs(0)})
+                Next
+                list.SelectedItems.Clear()
+                list.Items(0).Selected = True
+                Using AnswerDialogs(Sub(confirm) confirm.DialogResult = DialogResult.Yes)
+                    panel.GetType().GetMethod("btnTempateRemove_Acs_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(panel, {Nothing, EventArgs.Empty})
+                End Using
+            End Using
+            Dim saved = CTemplate.CreateInstance(file)
+            Dim names = saved.IPFilteringTemplateList.Select(Function(t) t.TemplateName).Concat(saved.IPv6FilteringTemplateList.Select(Function(t) t.TemplateName)).Concat(saved.WeeklyTimerTemplateList.Select(Function(t) t.TemplateName)).ToList()
+            Assert.Equal({5, 2}, {names.Count, names.Where(Function(n) n = "Own").Count()})
+        Finally
+            IO.File.WriteAllBytes(file, original)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub IpRangeEditRefusesBadAddressAndStoresGoodOne()
         PluginAppTests.StartPlugin()
@@ -106,6 +142,35 @@ Public Class AdminOptionTests
 
             Assert.Equal(DialogResult.OK, edit.DialogResult)
             Assert.Equal("::", edit.FilteringAddressRange.StartAddress)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ipv6TemplateListShowsEachRangesEnd()
+        PluginAppTests.StartPlugin()
+        Dim template As New CIPv6FilteringTemplate
+        template.Init(CConst.IP_FILTER_INI_COUNT)
+        template.Template.Admission.AddressRangeList(0).EndAddress = "fe80::9"
+        Using edit As New FIPv6FilterTemplateEdit With {.IPv6FilteringTemplate = template}
+            edit.Show()
+            Assert.Equal(":: - fe80::9", Find(Of ListView)(edit, "lstAdmissionRange").Items(0).SubItems(1).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Ipv6RangeEditRefusesAnEmptyAddress()
+        PluginAppTests.StartPlugin()
+        Dim template As New CIPv6FilteringTemplate
+        template.Init(CConst.IP_FILTER_INI_COUNT)
+        Using edit As New FIPv6FilterRangeEdit
+            edit.FilteringAddressRange = template.Template.Admission.AddressRangeList(0)
+            edit.Show()
+            Find(Of TextBox)(edit, "txtEndIP").Text = ""
+            Using AnswerDialogs(Sub(errorBox) errorBox.DialogResult = DialogResult.OK)
+                Find(Of Button)(edit, "btnOk").PerformClick()
+            End Using
+
+            Assert.Equal(DialogResult.None, edit.DialogResult)
         End Using
     End Sub
 

@@ -160,6 +160,38 @@ Public Class OptionSettingTests
         End Using
     End Sub
 
+    ''' <summary>Sorted twice by No. (descending), the added template "Own" is the first row.</summary>
+    <Theory>
+    <InlineData(2, "ctlAuthTemplateList", "lstAuthTemplate")>
+    <InlineData(3, "ctlUserTemplateList", "lstTemplate")>
+    <InlineData(4, "ctlTrackTemplateList", "lstTemplate")>
+    Public Sub SortedListJudgesAndDeletesTheChosenTemplate(ByVal node As Integer, ByVal panelName As String, ByVal listName As String)
+        Dim template = SavedTemplate()
+        template.AuthSettingTemplateList.Add(New CAuthSettingTemplate With {.TemplateName = "Own"})
+        template.UserTemplateList.Add(New CUserSettingTemplate With {.TemplateName = "Own"})
+        template.TrackTemplateList.Add(New CTrackSettingTemplate With {.TemplateName = "Own"})
+        template.Save()
+
+        Using form = OpenForm(node)
+            Dim panel As Control = Find(form, panelName)
+            Dim list As ListView = Find(panel, listName)
+            For times = 1 To 2
+                GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {New ColumnClickEventArgs(0)})
+            Next
+            list.SelectedItems.Clear()
+            list.Items(0).Selected = True
+            SendMouseUp(list)
+            Assert.True(Find(panel, "btnAuthTempateRemove_Acs").Enabled)
+
+            Using PluginAppTests.AnswerDialogs(Sub(confirm) confirm.DialogResult = DialogResult.Yes)
+                Click(panel, "btnAuthTempateRemove_Acs")
+            End Using
+        End Using
+        Dim saved = SavedTemplate()
+        Dim names = saved.AuthSettingTemplateList.Select(Function(t) t.TemplateName).Concat(saved.UserTemplateList.Select(Function(t) t.TemplateName)).Concat(saved.TrackTemplateList.Select(Function(t) t.TemplateName)).ToList()
+        Assert.Equal({9, 2}, {names.Count, names.Where(Function(n) n = "Own").Count()})
+    End Sub
+
     <Fact>
     Public Sub UserTemplateLimitStartsAtOneRefusesZeroAndReachesBothForms()
         Using edit As New FUserTemplateEdit With {.UserTemplate = New CUserSettingTemplate With {.TemplateName = "Limited"}}

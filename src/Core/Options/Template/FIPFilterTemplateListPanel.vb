@@ -86,7 +86,7 @@ Public Class FIPFilterTemplateListPanel
         Dim timSelectedIndex As Integer = -1
         ' Read the selected row before Clear, because Clear drops the selection.
         If (lstTemplate.SelectedIndices.Count > 0) Then
-            timSelectedIndex = lstTemplate.SelectedIndices(0)
+            timSelectedIndex = CInt(lstTemplate.SelectedItems(0).Tag)
         End If
 
         ' Suspends redrawing while the list is rebuilt, and EndUpdate below repaints once.
@@ -101,6 +101,8 @@ Public Class FIPFilterTemplateListPanel
             ' value.
             tmpItem = lstTemplate.Items.Add((i + 1).ToString)   'No.
             tmpItem.SubItems.Add(m_Template.IPFilteringTemplateList.Item(i).TemplateName)  'テンプレート名
+            ' The Tag keeps the template's list index, which still holds after the rows are sorted.
+            tmpItem.Tag = i
         Next i
 
         If (timSelectedIndex > -1) Then
@@ -140,7 +142,7 @@ Public Class FIPFilterTemplateListPanel
         Dim TemplateEdit As FIPFilterTemplateEdit
         TemplateEdit = New FIPFilterTemplateEdit
 
-        Dim index As Integer = lstTemplate.SelectedIndices(0)
+        Dim index As Integer = CInt(lstTemplate.SelectedItems(0).Tag)
 
         'index順のオブジェクトの保存、実体を渡す	
         TemplateEdit.IPFilteringTemplate = m_Template.IPFilteringTemplateList.Item(index).Copy()
@@ -252,12 +254,16 @@ Public Class FIPFilterTemplateListPanel
         End If
 
 
-        ' Walks the selection from the last entry down, so with indices in ascending order each
-        ' RemoveAt leaves the indices still to be removed unchanged; going forward would delete
-        ' the wrong rows.
-        For index = lstTemplate.SelectedIndices.Count - 1 To 0 Step -1
+        ' The rows' list indices are sorted and walked from the last down, so each RemoveAt leaves
+        ' the indices still to be removed unchanged; going forward would delete the wrong rows.
+        Dim indexList As New System.Collections.Generic.List(Of Integer)
+        For Each selItem As ListViewItem In lstTemplate.SelectedItems
+            indexList.Add(CInt(selItem.Tag))
+        Next
+        indexList.Sort()
+        For index = indexList.Count - 1 To 0 Step -1
             Dim tmpIndex As Integer
-            tmpIndex = lstTemplate.SelectedIndices(index)
+            tmpIndex = indexList(index)
             m_Template.IPFilteringTemplateList.RemoveAt(tmpIndex)
         Next
 

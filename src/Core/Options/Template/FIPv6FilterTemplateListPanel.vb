@@ -67,7 +67,7 @@ Public Class FIPv6FilterTemplateListPanel
         '現在選択しているテンプレートのインデックスを保存しておく
 
         If lstTemplate.SelectedIndices.Count > 0 Then
-            intSelectedIndex = lstTemplate.SelectedIndices(0)
+            intSelectedIndex = CInt(lstTemplate.SelectedItems(0).Tag)
         End If
 
         ' Redrawing is suspended while the list is cleared and refilled. It must be paired with
@@ -83,6 +83,8 @@ Public Class FIPv6FilterTemplateListPanel
             ' shows "3", and later rows renumber after a delete.
             lvi = lstTemplate.Items.Add((idx + 1).ToString)
             lvi.SubItems.Add(m_Template.IPv6FilteringTemplateList(idx).TemplateName)
+            ' The Tag keeps the template's list index, which still holds after the rows are sorted.
+            lvi.Tag = idx
         Next
 
         '選択しておいたIndexがあれば、それを選択する
@@ -125,7 +127,7 @@ Public Class FIPv6FilterTemplateListPanel
 
         fill_CtlList = New FIPv6FilterTemplateEdit
 
-        idx = lstTemplate.SelectedIndices(0)
+        idx = CInt(lstTemplate.SelectedItems(0).Tag)
 
         ' The dialog edits a copy, so Cancel leaves the stored template untouched. Only OK writes
         ' the dialog's object back at the same position.
@@ -249,14 +251,18 @@ Public Class FIPv6FilterTemplateListPanel
 
         End If
 
+        Dim indexList As New System.Collections.Generic.List(Of Integer)
+        For Each selItem As ListViewItem In lstTemplate.SelectedItems
+            indexList.Add(CInt(selItem.Tag))
+        Next
+        indexList.Sort()
         '逆順でリストしていく（逆順でカウントダウンしながら削除していけば、リストの詰まりを考えなくてもいい）
-        For idt = lstTemplate.SelectedIndices.Count - 1 To 0 Step -1
+        For idt = indexList.Count - 1 To 0 Step -1
 
-            ' SelectedIndices still refers to rows as displayed, which matched list positions
-            ' before this loop started. Removing from the highest index down keeps every lower
-            ' index pointing at the same template. For example, with rows 1 and 3 selected, index
-            ' 3 is removed before index 1.
-            idx = lstTemplate.SelectedIndices(idt)
+            ' The rows' Tags give list positions, sorted above. Removing from the highest index
+            ' down keeps every lower index pointing at the same template. For example, with
+            ' templates 1 and 3 selected, index 3 is removed before index 1.
+            idx = indexList(idt)
 
             m_Template.IPv6FilteringTemplateList.RemoveAt(idx)
         Next

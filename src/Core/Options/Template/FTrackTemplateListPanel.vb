@@ -88,7 +88,7 @@ Public Class FTrackTemplateListPanel
         If (nextSelectIndex > -1) Then
             selectIndex = nextSelectIndex
         ElseIf (lstTemplate.SelectedIndices.Count > 0) Then
-            selectIndex = lstTemplate.SelectedIndices(0)
+            selectIndex = CInt(lstTemplate.SelectedItems(0).Tag)
         End If
 
         ' Suspend painting while every row is cleared and rebuilt. EndUpdate comes only after the
@@ -130,6 +130,8 @@ Public Class FTrackTemplateListPanel
                 viewData = lstTemplate.Items.Add((i + 1).ToString)
             End If
 
+            ' The Tag keeps the template's list index, which still holds after the rows are sorted.
+            viewData.Tag = i
             viewData.SubItems.Add(m_Template.TrackTemplateList(i).TemplateName)
             viewData.SubItems.Add(Me.getLimitDisplayExpression(m_Template.TrackTemplateList(i)))
             viewData.SubItems.Add(Me.getFunctionLimitDisplayExpression(m_Template.TrackTemplateList(i), m_Template.TrackTemplateListV50(i)))
@@ -285,7 +287,7 @@ Public Class FTrackTemplateListPanel
         If (Me.lstTemplate.SelectedIndices.Count = 0) Then
             Return
         End If
-        Dim selectIndex As Int32 = Me.lstTemplate.SelectedIndices(0)
+        Dim selectIndex As Int32 = CInt(Me.lstTemplate.SelectedItems(0).Tag)
         Dim TrackEdit As New FTrackTemplateEdit
 
         'v20
@@ -431,9 +433,8 @@ Public Class FTrackTemplateListPanel
 
         For i As Int32 = 0 To Me.lstTemplate.SelectedIndices.Count - 1
 
-            ' The comparison is by position, so DefaultIndex must follow the row order of the list
-            ' view.
-            If (Me.m_Template.TrackTemplateList.DefaultIndex = Me.lstTemplate.SelectedIndices(i)) Then
+            ' Each row's Tag holds its list index, so the comparison holds after sorting.
+            If (Me.m_Template.TrackTemplateList.DefaultIndex = CInt(Me.lstTemplate.SelectedItems(i).Tag)) Then
                 Return True
             End If
         Next
@@ -452,9 +453,8 @@ Public Class FTrackTemplateListPanel
 
         For i As Int32 = 0 To Me.lstTemplate.SelectedIndices.Count - 1
 
-            ' The list view row index is used directly as the index into TrackTemplateList, so the
-            ' two must stay in the same order.
-            If (Me.m_Template.TrackTemplateList.Item(Me.lstTemplate.SelectedIndices(i)).IsSystemTemplate) Then
+            ' The row's Tag gives its index into TrackTemplateList, whatever the row order.
+            If (Me.m_Template.TrackTemplateList.Item(CInt(Me.lstTemplate.SelectedItems(i).Tag)).IsSystemTemplate) Then
                 Return True
             End If
         Next
@@ -479,7 +479,7 @@ Public Class FTrackTemplateListPanel
         If (Me.lstTemplate.SelectedIndices.Count = 0) Then
             Return
         End If
-        Dim newDefaultIndex As Int32 = Me.lstTemplate.SelectedIndices.Item(0)
+        Dim newDefaultIndex As Int32 = CInt(Me.lstTemplate.SelectedItems(0).Tag)
 
         Me.m_Template.TrackTemplateList.DefaultIndex = newDefaultIndex
 
@@ -494,16 +494,16 @@ Public Class FTrackTemplateListPanel
 
 #Region "デフォルトを更新する"
     ''' <summary>
-    ''' This assumes the list view holds one row per entry in TrackTemplateList. It must run after
-    ''' the rows are built.
+    ''' Each row's Tag gives its entry in TrackTemplateList, so sorted rows are numbered right. It
+    ''' must run after the rows are built.
     ''' </summary>
     Private Sub updateDafault()
-        For i As Int32 = 0 To Me.m_Template.TrackTemplateList.Count - 1
-
-            If (i = Me.m_Template.TrackTemplateList.DefaultIndex) Then
-                Me.lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(i + 1) + m_DefaultMark
+        For i As Int32 = 0 To Me.lstTemplate.Items.Count - 1
+            Dim index As Int32 = CInt(Me.lstTemplate.Items(i).Tag)
+            If (index = Me.m_Template.TrackTemplateList.DefaultIndex) Then
+                Me.lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(index + 1) + m_DefaultMark
             Else
-                Me.lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(i + 1)
+                Me.lstTemplate.Items(i).SubItems(0).Text = Convert.ToString(index + 1)
             End If
         Next
     End Sub
@@ -530,11 +530,15 @@ Public Class FTrackTemplateListPanel
 
         Dim selectIndex As Int32
 
-        ' Go from the highest selected index down so that removing a row never shifts the rows
-        ' still to be removed. SelectedIndices is not changed inside the loop, because only the
-        ' template lists are edited until updateList runs.
-        For i As Int32 = Me.lstTemplate.SelectedIndices.Count - 1 To 0 Step -1
-            selectIndex = Me.lstTemplate.SelectedIndices(i)
+        ' The rows' list indices are sorted and walked from the highest down so that removing an
+        ' entry never shifts the entries still to be removed.
+        Dim indexList As New System.Collections.Generic.List(Of Int32)
+        For Each selItem As ListViewItem In Me.lstTemplate.SelectedItems
+            indexList.Add(CInt(selItem.Tag))
+        Next
+        indexList.Sort()
+        For i As Int32 = indexList.Count - 1 To 0 Step -1
+            selectIndex = indexList(i)
             ' Remove the same index from both lists so that V20 and V50 entries stay paired by
             ' position.
             Me.m_Template.TrackTemplateList.RemoveAt(selectIndex)
