@@ -67,6 +67,8 @@ Partial Public Class CBulkCopyAction
                 End If
 
             Catch ex As Exception
+                m_ErrorMsg = ex.Message
+                m_ErrorInfo = CConst.ErrorLvInfo.W.ToString
             End Try
 
         Finally
