@@ -118,25 +118,25 @@ Public Class FIPv6FilterTemplateListPanel
     '編集
     Private Sub btnTempateEdit_Click(sender As System.Object, e As System.EventArgs) Handles btnTempateEdit_AcsD.Click
 
-        Dim fill_CtlList As FIPv6FilterTemplateEdit
+        Dim TemplateEdit As FIPv6FilterTemplateEdit
         Dim idx As Integer
 
         If lstTemplate.SelectedIndices.Count = 0 Then
             Return
         End If
 
-        fill_CtlList = New FIPv6FilterTemplateEdit
+        TemplateEdit = New FIPv6FilterTemplateEdit
 
         idx = CInt(lstTemplate.SelectedItems(0).Tag)
 
         ' The dialog edits a copy, so Cancel leaves the stored template untouched. Only OK writes
         ' the dialog's object back at the same position.
-        fill_CtlList.IPv6FilteringTemplate = CType(m_Template.IPv6FilteringTemplateList(idx).Copy, CIPv6FilteringTemplate)
-        CFormUtility.SetChildFormPosition(Me.ParentForm, fill_CtlList)
+        TemplateEdit.IPv6FilteringTemplate = m_Template.IPv6FilteringTemplateList(idx).Copy
+        CFormUtility.SetChildFormPosition(Me.ParentForm, TemplateEdit)
 
-        If fill_CtlList.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If TemplateEdit.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-            m_Template.IPv6FilteringTemplateList(idx) = CType(fill_CtlList.IPv6FilteringTemplate, CIPv6FilteringTemplate)
+            m_Template.IPv6FilteringTemplateList(idx) = TemplateEdit.IPv6FilteringTemplate
 
             '保存処理
             m_Template.Save()
@@ -153,24 +153,24 @@ Public Class FIPv6FilterTemplateListPanel
     '追加
     Private Sub btnTempateAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnTempateAdd_AcsD.Click
 
-        Dim fill_CtlList As FIPv6FilterTemplateEdit
-        Dim ITemplate As CIPv6FilteringTemplate
+        Dim TemplateEdit As FIPv6FilterTemplateEdit
+        Dim Template As CIPv6FilteringTemplate
 
-        fill_CtlList = New FIPv6FilterTemplateEdit
+        TemplateEdit = New FIPv6FilterTemplateEdit
 
-        ITemplate = New CIPv6FilteringTemplate
-        ITemplate.Init(CConst.IP_FILTER_INI_COUNT)
+        Template = New CIPv6FilteringTemplate
+        Template.Init(CConst.IP_FILTER_INI_COUNT)
 
-        ITemplate.TemplateName = CConst.LABEL_DEFAULT_NAME
+        Template.TemplateName = CConst.LABEL_DEFAULT_NAME
 
-        fill_CtlList.IPv6FilteringTemplate = CType(ITemplate, CIPv6FilteringTemplate)
-        CFormUtility.SetChildFormPosition(Me.ParentForm, fill_CtlList)
+        TemplateEdit.IPv6FilteringTemplate = Template
+        CFormUtility.SetChildFormPosition(Me.ParentForm, TemplateEdit)
 
-        If fill_CtlList.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If TemplateEdit.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
             ' A copy of the dialog's template is stored, so the list entry is separate from the
             ' dialog's object.
-            m_Template.IPv6FilteringTemplateList.Add(CType(fill_CtlList.IPv6FilteringTemplate.Copy, CIPv6FilteringTemplate))
+            m_Template.IPv6FilteringTemplateList.Add(TemplateEdit.IPv6FilteringTemplate.Copy)
 
             '保存処理
             m_Template.Save()
