@@ -255,7 +255,7 @@ Partial Public Class FGroupList
             enabledSetDefault = False
         End If
 
-        If lstGroup.Items.Count >= 100 Then
+        If lstGroup.Items.Count >= CConst.GROUP_MAX_COUNT Then
             enabledAdd = False
         End If
 

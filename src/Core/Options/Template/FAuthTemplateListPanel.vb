@@ -240,7 +240,7 @@ Public Class FAuthTemplateListPanel
         End If
 
         ' 追加できるテンプレート数は100まで 
-        If lstAuthTemplate.Items.Count >= 100 Then
+        If lstAuthTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT Then
             ' The limit is read from the row count, which matches the template count after
             ' UpdateList.
             bolAdd = False

@@ -217,7 +217,7 @@ Public Class FIPFilterTemplateListPanel
         End If
 
         'アイテムが100個以上
-        If lstTemplate.Items.Count >= 100 Then
+        If lstTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT Then
             bolAdd = False
         End If
 

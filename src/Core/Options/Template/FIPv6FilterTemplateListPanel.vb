@@ -214,7 +214,7 @@ Public Class FIPv6FilterTemplateListPanel
         End If
 
         '行がMax100件であれば、追加ボタンEnabledは無効
-        If lstTemplate.Items.Count >= 100 Then
+        If lstTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT Then
             AddEnabled = False
         End If
 

@@ -410,7 +410,7 @@ Public Class FTrackTemplateListPanel
         End If
 
         ' Adding is blocked once the list holds 100 rows.
-        If (Me.lstTemplate.Items.Count >= 100) Then
+        If (Me.lstTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT) Then
             ' 上限に達成
             add = False
         End If

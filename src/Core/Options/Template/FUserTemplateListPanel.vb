@@ -399,7 +399,7 @@ Public Class FUserTemplateListPanel
         End If
 
         ' At 100 or more templates, adding is disabled.
-        If lstTemplate.Items.Count >= 100 Then
+        If lstTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT Then
             bOKEnable = False
         End If
         btnAuthTempateEdit_AcsD.Enabled = bEditEnable

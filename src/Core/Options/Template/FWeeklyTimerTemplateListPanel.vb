@@ -178,7 +178,7 @@ Public Class FWeeklyTimerTemplateListPanel
             bolOrderChangeEnable = False
         End If
         ' The cap counts rows, which match the template list one to one.
-        If (lstTemplate.Items.Count >= 100) Then
+        If (lstTemplate.Items.Count >= CConst.TEMPLATE_MAX_COUNT) Then
             bolAddEnable = False
         End If
 
