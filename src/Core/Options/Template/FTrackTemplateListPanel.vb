@@ -1,9 +1,9 @@
 Imports DRADEVIO.bt.psa.v2.Library.GUI.ListViewLibrary
 Imports DRADEVIO.bt.psa.v4.Core.Library
-Imports kob_dao = DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth
+Imports UserAuth20 = DRADEVIO.bt.psa.v2.DataObject.Device.UserAuth
 Imports tpl = DRADEVIO.bt.psa.v2.Plugin.InterfaceDefine.Template
-Imports kod_u_a_p = DRADEVIO.bt.psa.v4.DataObjectV50.Device.UserAuth
-Imports kc_utl_u2u = DRADEVIO.bt.psa.v4.DataConvertV50.UnityToUnity
+Imports UserAuth50 = DRADEVIO.bt.psa.v4.DataObjectV50.Device.UserAuth
+Imports UnityToUnity = DRADEVIO.bt.psa.v4.DataConvertV50.UnityToUnity
 
 Namespace Core.Options.Template
 Public Class FTrackTemplateListPanel
@@ -108,7 +108,7 @@ Public Class FTrackTemplateListPanel
 
             For Each v20Tpl As tpl.CTrackSettingTemplate In m_Template.TrackTemplateList
                 v50Tpl = New tpl.CTrackSettingTemplateV50
-                kc_utl_u2u.V20toV50.UserAuth.CTrack.ConvertTrackSetting(v20Tpl.Template.TrackSetting, v50Tpl.Template.TrackSetting)
+                UnityToUnity.V20toV50.UserAuth.CTrack.ConvertTrackSetting(v20Tpl.Template.TrackSetting, v50Tpl.Template.TrackSetting)
                 v50Tpl.Index = v20Tpl.Index
                 v50Tpl.IsDefault = v20Tpl.IsDefault
                 v50Tpl.IsSystemTemplate = v20Tpl.IsSystemTemplate
