@@ -27,20 +27,20 @@ Public Class LoadDeviceConfirmDialog
     ''' <summary>ＯＫボタン押下時イベント処理</summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         '戻り値を設定
-        Dim infrmtn As CDeviceManagementInfo = m_DeviceManagement
+        Dim deviceInfo As CDeviceManagementInfo = m_DeviceManagement
         ' Only ADDRESS, ADMINISTRATOR and AUTHENTICATION entries are updated. Entries of any other
         ' kind keep their values. DeviceManagement must be set before OK is clicked.
-        For index As Integer = 0 To infrmtn.LoadConfigList.Count - 1
-            Dim infrmtnA As CLoadConfig = infrmtn.LoadConfigList(index)
-            Select Case infrmtnA.FunctionKind
+        For index As Integer = 0 To deviceInfo.LoadConfigList.Count - 1
+            Dim loadConfig As CLoadConfig = deviceInfo.LoadConfigList(index)
+            Select Case loadConfig.FunctionKind
                 Case EFunction.ADDRESS
                     ' Checked is read even when the panel is disabled or hidden, because disabled
                     ' controls keep their last state.
-                    setLoadData(infrmtn.LoadConfigList(index), Me.chkAddress_Acs.Checked, Me.rdoAddressLoadFromDevice_Acs.Checked)
+                    setLoadData(deviceInfo.LoadConfigList(index), Me.chkAddress_Acs.Checked, Me.rdoAddressLoadFromDevice_Acs.Checked)
                 Case EFunction.ADMINISTRATOR
-                    setLoadData(infrmtn.LoadConfigList(index), Me.chkAdmin_Acs.Checked, Me.rdoAdminLoadFromDevice_Acs.Checked)
+                    setLoadData(deviceInfo.LoadConfigList(index), Me.chkAdmin_Acs.Checked, Me.rdoAdminLoadFromDevice_Acs.Checked)
                 Case EFunction.AUTHENTICATION
-                    setLoadData(infrmtn.LoadConfigList(index), Me.chkAuthentication_Acs.Checked, Me.rdoAuthenticationLoadFromDevice_Acs.Checked)
+                    setLoadData(deviceInfo.LoadConfigList(index), Me.chkAuthentication_Acs.Checked, Me.rdoAuthenticationLoadFromDevice_Acs.Checked)
             End Select
         Next
         '### 戻り値を設定　終わり ###
@@ -160,7 +160,7 @@ Public Class LoadDeviceConfirmDialog
         '処理インデックス
         Dim i As Integer = 0
 
-        Dim infrmtn As CDeviceManagementInfo = m_DeviceManagement
+        Dim deviceInfo As CDeviceManagementInfo = m_DeviceManagement
 
         '管理者情報操作（初期状態）
         InitEnableControl(EFunction.ADMINISTRATOR, pnlAdminSetting_No, chkAdmin_Acs, rdoAdminLoadFromDevice_Acs, rdoAdminLoadFromFile_Acs)
@@ -173,7 +173,7 @@ Public Class LoadDeviceConfirmDialog
 
         ' This must run after InitEnableControl, or InitEnableControl would re-check chkAdmin_Acs.
         ' Unchecking it fires chkAdmin_CheckedChanged, which disables both admin radios.
-        If (infrmtn.IsLocalFileManagement = True) Then
+        If (deviceInfo.IsLocalFileManagement = True) Then
             '装置から取得を表示無し
             Me.lblLoadOption.Visible = False
             Me.rdoAuthenticationLoadFromDevice_Acs.Visible = False
@@ -191,24 +191,24 @@ Public Class LoadDeviceConfirmDialog
 
     End Sub
     Private Sub InitEnableControl(ByVal targetType As EFunction, ByVal pnlObject As Panel, ByVal chkEnable As CheckBox, ByVal rdoFromDevice As RadioButton, ByVal rdoFromFile As RadioButton)
-        Dim infrmtn As CDeviceManagementInfo = m_DeviceManagement
+        Dim deviceInfo As CDeviceManagementInfo = m_DeviceManagement
 
         ' The panel starts enabled only for operable functions, and the IsLoadFunction result then
         ' replaces it. A function that cannot be operated keeps the checkbox unchecked, so OK
         ' records DoLoad = False.
-        pnlObject.Enabled = infrmtn.CanOperate(targetType)
-        If infrmtn.CanOperate(targetType) Then
+        pnlObject.Enabled = deviceInfo.CanOperate(targetType)
+        If deviceInfo.CanOperate(targetType) Then
             'ロードにもあれば、選択可能とする
-            pnlObject.Enabled = infrmtn.IsLoadFunction(targetType)
+            pnlObject.Enabled = deviceInfo.IsLoadFunction(targetType)
             ' Setting Checked raises the CheckedChanged handler during Load. That handler
             ' recomputes the file radio's Enabled state from the per-function config.
-            chkEnable.Checked = infrmtn.IsLoadFunction(targetType)
+            chkEnable.Checked = deviceInfo.IsLoadFunction(targetType)
 
             '対象指定OFFの場合は、すべて選択不可
             If chkEnable.Checked Then
                 ' This tests the device-level IsNoAccess, while GetAccessTime below tests the
                 ' per-function config. Either one can disable the file radio.
-                If infrmtn.IsNoAccess() = True Then rdoFromFile.Enabled = False
+                If deviceInfo.IsNoAccess() = True Then rdoFromFile.Enabled = False
             Else
                 rdoFromDevice.Enabled = False
                 rdoFromFile.Enabled = False
@@ -216,7 +216,7 @@ Public Class LoadDeviceConfirmDialog
 
             ' The date or no-access suffix is appended to the radio text, so this must run only
             ' once per radio. Otherwise the suffix repeats.
-            Me.GetAccessTime(infrmtn.LoadConfigList(targetType), rdoFromFile)
+            Me.GetAccessTime(deviceInfo.LoadConfigList(targetType), rdoFromFile)
         End If
     End Sub
     Private Sub GetAccessTime(ByVal config As CLoadConfig, ByVal radio As RadioButton)
