@@ -228,28 +228,28 @@ Partial Public Class OpenSettingForm
         Dim boxOptionAppOption As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption = ctlBoxOptionSetting.GetAppOption
 
         Me.ctlBulkFunctionSetting.GetData()
-        Dim errorBulfctionAppOption1 As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption = ctlBulkFunctionSetting.GetAppOption
+        Dim bulkFunctionAppOption As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption = ctlBulkFunctionSetting.GetAppOption
         Me.ctlBulkFunctionSettingSub1.GetData()
-        Dim errorBulfctionAppOption2 As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption
+        Dim bulkFunctionSubAppOption As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption
 
         Dim iccardplugin As bt.psa.v2.Plugin.InterfaceDefine.AppOption.CAppOption = Me.ctlIcCardPluginOptionSettingPanel.GetAppOption()
         ' The box option object is the only one saved. Values from the other panels are copied
         ' onto it, and anything set only on their own objects is lost.
         boxOptionAppOption.PluginName = iccardplugin.PluginName
 
-        errorBulfctionAppOption2 = ctlBulkFunctionSettingSub1.GetAppOption
+        bulkFunctionSubAppOption = ctlBulkFunctionSettingSub1.GetAppOption
 
         '一括実行機能オプション書き込み
-        boxOptionAppOption.BulkFunctionLogNearFullGoNext = errorBulfctionAppOption1.BulkFunctionLogNearFullGoNext
+        boxOptionAppOption.BulkFunctionLogNearFullGoNext = bulkFunctionAppOption.BulkFunctionLogNearFullGoNext
         ' Only these three fields come from the bulk-function panel's option.
-        boxOptionAppOption.BulkFunctionCardType = errorBulfctionAppOption1.BulkFunctionCardType
-        boxOptionAppOption.BulkFunctionBioType = errorBulfctionAppOption1.BulkFunctionBioType
+        boxOptionAppOption.BulkFunctionCardType = bulkFunctionAppOption.BulkFunctionCardType
+        boxOptionAppOption.BulkFunctionBioType = bulkFunctionAppOption.BulkFunctionBioType
 
         '一括処理機能色変換オプション設定書き込み
-        boxOptionAppOption.BulkFunctionConvertBluckOnlyIsTrue = errorBulfctionAppOption2.BulkFunctionConvertBluckOnlyIsTrue
+        boxOptionAppOption.BulkFunctionConvertBluckOnlyIsTrue = bulkFunctionSubAppOption.BulkFunctionConvertBluckOnlyIsTrue
         ' Only these three colour-conversion fields come from the sub-panel's option.
-        boxOptionAppOption.BulkFunctionConvertTrueIsColor = errorBulfctionAppOption2.BulkFunctionConvertTrueIsColor
-        boxOptionAppOption.BulkFunctionConvertUserSelect = errorBulfctionAppOption2.BulkFunctionConvertUserSelect
+        boxOptionAppOption.BulkFunctionConvertTrueIsColor = bulkFunctionSubAppOption.BulkFunctionConvertTrueIsColor
+        boxOptionAppOption.BulkFunctionConvertUserSelect = bulkFunctionSubAppOption.BulkFunctionConvertUserSelect
 
         '保存
         boxOptionAppOption.Save()
