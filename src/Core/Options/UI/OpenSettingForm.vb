@@ -92,7 +92,7 @@ Partial Public Class OpenSettingForm
 
             ' Only indices 0 to 5 become top-level nodes. Index 6 is nested under the
             ' bulk-function node below, so a new top-level entry must go before it.
-            For f = 0 To 5
+            For f = 0 To FUNC_ICCARDPLUGIN_SETTING
                 .Nodes.Add(FunctionStringArray(f))
 
                 .Nodes(f).NodeFont = New System.Drawing.Font(treOptionFunc.Font, treOptionFunc.Font.Style)
@@ -100,11 +100,10 @@ Partial Public Class OpenSettingForm
                 .Nodes(f).Tag = CType(f, enmOptFuc)
             Next
 
-            ' Nodes(1) is the node for FUNC_BULKFUNC_SETTING, so this child becomes the
-            ' colour-conversion sub-panel.
-            .Nodes(1).Nodes.Add(FunctionStringArray(FUNC_BULKFUNC_SETTING_SUB1))
-            .Nodes(1).Nodes(0).NodeFont = New System.Drawing.Font(treOptionFunc.Font, treOptionFunc.Font.Style)
-            .Nodes(1).Nodes(0).Tag = enmOptFuc.BULKFUNC_SETTING_SUB
+            ' This child of the FUNC_BULKFUNC_SETTING node becomes the colour-conversion sub-panel.
+            .Nodes(FUNC_BULKFUNC_SETTING).Nodes.Add(FunctionStringArray(FUNC_BULKFUNC_SETTING_SUB1))
+            .Nodes(FUNC_BULKFUNC_SETTING).Nodes(0).NodeFont = New System.Drawing.Font(treOptionFunc.Font, treOptionFunc.Font.Style)
+            .Nodes(FUNC_BULKFUNC_SETTING).Nodes(0).Tag = enmOptFuc.BULKFUNC_SETTING_SUB
 
         End With
 
