@@ -447,9 +447,9 @@ Public Class CPluginAppImpl
 
                 Select Case actionID
                     Case "AddressAndUser"
-                        pluginInst_Admin = CType(CType(PI.GetDeviceInfoForm(), IAction), DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction)
+                        pluginInst_Admin = CType(PI.GetDeviceInfoForm(), DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction)
                     Case "Admin"
-                        pluginInst_Admin = CType(CType(PI.GetDeviceInfoForm(), IAction), DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction)
+                        pluginInst_Admin = CType(PI.GetDeviceInfoForm(), DRADEVIO.bt.psda.pluginAction.PluginImpl.pluginAction)
                 End Select
 
                 If pluginInst_Admin IsNot Nothing Then

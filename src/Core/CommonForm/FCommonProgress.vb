@@ -45,7 +45,7 @@ Public Class FCommonProgress
 
         ' The bar fills in about (processing time + 5) seconds: with the default 30, Maximum is 35
         ' * 10 * 10 = 3500, and 10 per 100 ms tick takes 350 ticks, or 35 s.
-        Me.ProgressBar1.Maximum = CType(m_ProcessingTime + 5, Integer) * PROGRESS_VALUE * PROGRESS_VALUE
+        Me.ProgressBar1.Maximum = (m_ProcessingTime + 5) * PROGRESS_VALUE * PROGRESS_VALUE
         Me.Timer1.Interval = TIMER_INTERVAL
         Me.Timer1.Start()
 

@@ -68,7 +68,7 @@ Public Class FInputCryptoKeyWithConfirm
             ' btnOK carries DialogResult.OK from the designer, so None is needed to keep the
             ' dialog open after an error.
             Me.DialogResult = System.Windows.Forms.DialogResult.None
-        ElseIf Convert.ToString(Me.txtEditPassword.Text).Equals("") Then
+        ElseIf Me.txtEditPassword.Text.Equals("") Then
             '必須入力をチェックする
             Me.txtEditPassword.Focus()
             CMessageBox.ShowError("Common.ErrorRequired")

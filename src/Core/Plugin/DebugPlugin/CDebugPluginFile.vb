@@ -101,7 +101,7 @@ Public Class CDebugPluginFile
 
         If (_sysOid Is Nothing) Then Return False
 
-        Return checkSysOid(_sysOid, CStr(m_SysOid))
+        Return checkSysOid(_sysOid, m_SysOid)
 
     End Function
     '    2019.01.10

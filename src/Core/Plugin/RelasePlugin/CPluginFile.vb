@@ -188,7 +188,7 @@ Public Class CPluginFile
 
         If (_sysOid Is Nothing) Then Return False
 
-        Return checkSysOid(_sysOid, CStr(TargetSysOid))
+        Return checkSysOid(_sysOid, TargetSysOid)
 
     End Function
     '     2019.01.10
