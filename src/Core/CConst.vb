@@ -97,7 +97,7 @@ Namespace Core
         Public Const ACTIONID_BULK_COPY As String = "bulkcopy"
         Public Const ACTIONID_OPTION_AUTH_ADDRESS As String = "optionsetting1"
         Public Const ACTIONID_OPTION_ADMIN As String = "optionsetting2"
-        '#3586 For Option About
+        'For Option About
         Public Const ACTIONID_OPTION_ABOUT As String = "about"
         Public Const ACTIONID_DATETIME_SETTIN As String = "multidatetimesetting"
         Public Const ACTIONID_CONFIG_SETTIN As String = "bulkconfigsetting"
@@ -105,9 +105,9 @@ Namespace Core
 #End Region
 
 #Region "Access Limit info"
-        Public Const ACCESS_LIMIT_ID_USER As String = "PsdaCore.User" '###1115
-        Public Const ACCESS_LIMIT_ID_ADDRESS As String = "PsdaCore.Address" '###1115
-        Public Const ACCESS_LIMIT_ID_ADMIN As String = "PsdaCore.Admin" '###1115
+        Public Const ACCESS_LIMIT_ID_USER As String = "PsdaCore.User"
+        Public Const ACCESS_LIMIT_ID_ADDRESS As String = "PsdaCore.Address"
+        Public Const ACCESS_LIMIT_ID_ADMIN As String = "PsdaCore.Admin"
 #End Region
 
 #Region "DeviceListプロパティ定数"

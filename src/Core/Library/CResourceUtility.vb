@@ -204,7 +204,6 @@ Public Class CResourceUtility
 		Next
 	End Sub
 
-	'#5399↓
 	Public Shared Sub SetResource(ByVal _form As Form, _
 	ByVal targetName As String, _
 	Optional ByVal _ToolTip As ToolTip = Nothing, _
@@ -253,7 +252,6 @@ Public Class CResourceUtility
 			ctrlName = ""
 		Next
 	End Sub
-	'#5399↑
 
 	'1ライン22・23の間に追加↓
 	Public Shared Sub SetResource(ByVal _form As Form, _

@@ -59,7 +59,7 @@ Public Class CFileImportBridge
     ''' <param name="oResult">アウトプットパラメータ</param>
     Private Shared Function setImportFile(ByVal parentForm As System.Windows.Forms.Form, ByVal objImportData As CImportData, ByVal _VersionKey As String, ByVal blnLdif As Boolean, ByVal oResult As CResult) As Boolean
 
-        Dim strFileName As String = "" '++ ADD START 2008.07.28 No.121
+        Dim strFileName As String = ""
         Dim strFileData As String = ""
         Dim strFileLine As String() = Nothing
 
