@@ -250,10 +250,8 @@ Public Class CPluginAppImpl
                 aInst = New CBulkMaintenanceAction(True)
             End If
 
-            Dim blm As CBulkMaintenanceAction = aInst
-
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
-            blm.DeviceKeyList = m_DeviceKeyList
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceKeyList = m_DeviceKeyList
             actionList.Add(aInst)
 
         End If
@@ -266,8 +264,7 @@ Public Class CPluginAppImpl
                 aInst = New CLocalFileSettingAction(True)
             End If
 
-            Dim blm As CLocalFileSettingAction = aInst
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
             actionList.Add(aInst)
         End If
 
@@ -279,10 +276,8 @@ Public Class CPluginAppImpl
                 aInst = New CBulkCopyAction(True)
             End If
 
-            Dim blm As CBulkCopyAction = aInst
-
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
-            blm.DeviceKeyList = m_DeviceKeyList
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceKeyList = m_DeviceKeyList
             actionList.Add(aInst)
 
         End If
@@ -294,10 +289,9 @@ Public Class CPluginAppImpl
             Else
                 aInst = New CMultiDateSetting(True)
             End If
-            Dim blm As CMultiDateSetting = aInst
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
-            blm.DeviceKeyList = m_DeviceKeyList
-            blm.DeviceList = DeviceList
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceKeyList = m_DeviceKeyList
+            aInst.DeviceList = DeviceList
             actionList.Add(aInst)
 
         End If
@@ -308,10 +302,9 @@ Public Class CPluginAppImpl
             Else
                 aInst = New CBulkRootCertificateSetting(True)
             End If
-            Dim blm As CBulkRootCertificateSetting = aInst
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
-            blm.DeviceKeyList = m_DeviceKeyList
-            blm.DeviceList = DeviceList
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceKeyList = m_DeviceKeyList
+            aInst.DeviceList = DeviceList
             actionList.Add(aInst)
 
         End If
@@ -323,10 +316,9 @@ Public Class CPluginAppImpl
                 aInst = New CBulkConfigFile(True)
             End If
 
-            Dim blm As CBulkConfigFile = aInst
-            blm.DeviceManagementInfoList = m_DeviceManagementInfoCollection
-            blm.DeviceKeyList = m_DeviceKeyList
-            blm.DeviceList = DeviceList
+            aInst.DeviceManagementInfoList = m_DeviceManagementInfoCollection
+            aInst.DeviceKeyList = m_DeviceKeyList
+            aInst.DeviceList = DeviceList
             actionList.Add(aInst)
 
         End If
