@@ -517,8 +517,7 @@ Public Class CPluginAppImpl
         m_AppContext = AppContext
         m_PluginID = m_AppContext.GetValueAsString("pluginid")
         myKeyIndex = 0
-        Dim retval As Boolean = InitConst()
-        Return retval
+        Return InitConst()
     End Function
 
     Private Function InitConst() As Boolean

@@ -617,8 +617,7 @@ Public Class CResourceUtility
 		'デフォルトの名前空間を省略
 		strResourceCode = sRootNamespace & "." & target.Name
 
-		Dim sResource As String = GetResource(strResourceCode)
-		Return sResource
+		Return GetResource(strResourceCode)
 
 	End Function
 

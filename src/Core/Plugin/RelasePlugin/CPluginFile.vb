@@ -75,9 +75,7 @@ Public Class CPluginFile
 
         ' Creates a new plugin instance on every call, so no state is shared between calls;
         ' _sysOid is ignored.
-        Dim plugin As AbstractDevicePlugin = GetPluginFileInstance(m_FullPath)
-
-        Return plugin
+        Return GetPluginFileInstance(m_FullPath)
     End Function
 
 

@@ -49,8 +49,7 @@ Namespace Library.GUI.ListPanel
         End Function
 
         Public Overrides Function GetDisplayValueString() As String
-            Dim d As String = ConvertDataValueToDisplayValue(Me.m_NewValueObject.LunchTime)
-            Return d
+            Return ConvertDataValueToDisplayValue(Me.m_NewValueObject.LunchTime)
         End Function
 
         Public Overrides Function GetNewDataValueString() As String

@@ -43,9 +43,7 @@ Namespace Library.GUI.ListPanel
 
 
         Public Overrides Function GetDisplayValueString() As String
-            Dim DisplayValue As String
-            DisplayValue = ConvertDataValueToDisplayValue(m_NewValueObject)
-            Return DisplayValue
+            Return ConvertDataValueToDisplayValue(m_NewValueObject)
         End Function
 
         Public Overrides Function GetNewDataValueString() As String

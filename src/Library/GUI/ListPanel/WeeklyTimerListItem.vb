@@ -57,9 +57,7 @@ Public Class WeeklyTimerListItem
     End Function
 
     Public Overrides Function GetDisplayValueString() As String
-        Dim Value As String
-        Value = ConvertDataValueToDisplayValue(m_NewValueObject.WeeklyTimerSettingList.Item(m_WeekIndex))
-        Return Value
+        Return ConvertDataValueToDisplayValue(m_NewValueObject.WeeklyTimerSettingList.Item(m_WeekIndex))
     End Function
 
 
