@@ -327,6 +327,19 @@ Namespace Core.Library
         End Sub
 
         ''' <summary>
+        ''' The list indices that the selected rows keep in their Tags, in ascending order, so a
+        ''' sorted view still names the right entries.
+        ''' </summary>
+        Public Shared Function GetSelectedTagIndices(ByVal target As ListView) As System.Collections.Generic.List(Of Integer)
+            Dim indexList As New System.Collections.Generic.List(Of Integer)
+            For Each selItem As ListViewItem In target.SelectedItems
+                indexList.Add(CInt(selItem.Tag))
+            Next
+            indexList.Sort()
+            Return indexList
+        End Function
+
+        ''' <summary>
         ''' ヘルプ用リンクをクリックした場合に発生
         ''' </summary>
         ''' <param name="sender">発信オブジェクト</param>

@@ -312,12 +312,8 @@ Public Class FAuthTemplateListPanel
         Dim index As Integer
         ' Indices are taken from the ListView before the model changes. The rows are rebuilt only
         ' after saving.
-        Dim indices(CInt(lstAuthTemplate.SelectedIndices.Count) - 1) As Integer
-        For lnt As Integer = 0 To indices.Length - 1
-            indices(lnt) = GetTemplateIndex(lstAuthTemplate.SelectedIndices(lnt))
-        Next
-        Array.Sort(indices)
-        For lnt As Integer = indices.Length - 1 To 0 Step -1
+        Dim indices As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(lstAuthTemplate)
+        For lnt As Integer = indices.Count - 1 To 0 Step -1
             index = indices(lnt)
             m_AuthTemplate.AuthSettingTemplateList.RemoveAt(index)
         Next

@@ -256,11 +256,7 @@ Public Class FIPFilterTemplateListPanel
 
         ' The rows' list indices are sorted and walked from the last down, so each RemoveAt leaves
         ' the indices still to be removed unchanged; going forward would delete the wrong rows.
-        Dim indexList As New System.Collections.Generic.List(Of Integer)
-        For Each selItem As ListViewItem In lstTemplate.SelectedItems
-            indexList.Add(CInt(selItem.Tag))
-        Next
-        indexList.Sort()
+        Dim indexList As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(lstTemplate)
         For index = indexList.Count - 1 To 0 Step -1
             Dim tmpIndex As Integer
             tmpIndex = indexList(index)

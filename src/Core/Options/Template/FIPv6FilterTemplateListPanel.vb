@@ -251,11 +251,7 @@ Public Class FIPv6FilterTemplateListPanel
 
         End If
 
-        Dim indexList As New System.Collections.Generic.List(Of Integer)
-        For Each selItem As ListViewItem In lstTemplate.SelectedItems
-            indexList.Add(CInt(selItem.Tag))
-        Next
-        indexList.Sort()
+        Dim indexList As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(lstTemplate)
         '逆順でリストしていく（逆順でカウントダウンしながら削除していけば、リストの詰まりを考えなくてもいい）
         For idt = indexList.Count - 1 To 0 Step -1
 

@@ -532,11 +532,7 @@ Public Class FTrackTemplateListPanel
 
         ' The rows' list indices are sorted and walked from the highest down so that removing an
         ' entry never shifts the entries still to be removed.
-        Dim indexList As New System.Collections.Generic.List(Of Int32)
-        For Each selItem As ListViewItem In Me.lstTemplate.SelectedItems
-            indexList.Add(CInt(selItem.Tag))
-        Next
-        indexList.Sort()
+        Dim indexList As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(Me.lstTemplate)
         For i As Int32 = indexList.Count - 1 To 0 Step -1
             selectIndex = indexList(i)
             ' Remove the same index from both lists so that V20 and V50 entries stay paired by

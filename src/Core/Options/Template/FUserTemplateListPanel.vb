@@ -494,11 +494,7 @@ Public Class FUserTemplateListPanel
         ' Selected template indices are sorted and walked from highest to lowest, so removing one
         ' entry does not shift the positions of entries still waiting to be removed. Both lists
         ' lose the same index, which keeps them aligned.
-        Dim indexList As New System.Collections.Generic.List(Of Integer)
-        For Each selItem As ListViewItem In lstTemplate.SelectedItems
-            indexList.Add(CInt(selItem.Tag))
-        Next
-        indexList.Sort()
+        Dim indexList As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(lstTemplate)
         For i = indexList.Count - 1 To 0 Step -1
             Dim index As Integer
             index = indexList(i)

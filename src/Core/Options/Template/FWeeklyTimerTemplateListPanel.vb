@@ -208,11 +208,7 @@ Public Class FWeeklyTimerTemplateListPanel
         Dim intIndex As Integer
         ' Removes from the highest selected index down, so earlier removals don't shift the
         ' indices still to be removed.
-        Dim lstRemove As New System.Collections.Generic.List(Of Integer)
-        For Each lviSel As ListViewItem In Me.lstTemplate.SelectedItems
-            lstRemove.Add(CInt(lviSel.Tag))
-        Next
-        lstRemove.Sort()
+        Dim lstRemove As System.Collections.Generic.List(Of Integer) = CFormUtility.GetSelectedTagIndices(Me.lstTemplate)
         For intNo As Integer = lstRemove.Count - 1 To 0 Step -1
             intIndex = lstRemove(intNo)
             m_Template.WeeklyTimerTemplateList.RemoveAt(intIndex)
