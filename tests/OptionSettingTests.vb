@@ -71,6 +71,17 @@ Public Class OptionSettingTests
     End Sub
 
     <Fact>
+    Public Sub ColourConversionDescriptionsStandInTheirOwnGroups()
+        Using form = OpenForm()
+            Dim panel = DirectCast(Find(form, "ctlBulkFunctionSettingSub1"), DRADEVIO.bt.psa.v4.Core.Option.BulkFunction.FBulkFunctionSettingSubPanel)
+            panel.DiscriptionBlackOnlyToYes = "black only"
+            panel.DiscriptionYesToColor = "yes to colour"
+            Assert.Equal("black only", DirectCast(Find(form, "grpBulkFuncBlackOnlyToYes"), GroupBox).Controls.OfType(Of Label).Single().Text)
+            Assert.Equal("yes to colour", DirectCast(Find(form, "grpBulkFuncYesToColor"), GroupBox).Controls.OfType(Of Label).Single().Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CancelRestoresTheTemplateFileThePanelsSaved()
         Using form = OpenForm(3)
             Find(form, "chkDefaultAutoApply_Acs").Checked = True

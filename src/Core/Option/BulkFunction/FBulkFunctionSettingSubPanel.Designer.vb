@@ -43,7 +43,7 @@ Partial Class FBulkFunctionSettingSubPanel
         Me.grpBulkFuncBlackOnlyToYes.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.grpBulkFuncBlackOnlyToYes.Controls.Add(Me.rdo_BulkFunctionBlackOnlyToYes_Acs)
-        Me.grpBulkFuncBlackOnlyToYes.Controls.Add(Me.lblFuctionDetail)
+        Me.grpBulkFuncBlackOnlyToYes.Controls.Add(Me.lblInfomation)
         Me.grpBulkFuncBlackOnlyToYes.Controls.Add(Me.rdo_BulkFunctionBlackOnlyToNo_Acs)
         Me.grpBulkFuncBlackOnlyToYes.Location = New System.Drawing.Point(8, 6)
         Me.grpBulkFuncBlackOnlyToYes.Name = "grpBulkFuncBlackOnlyToYes"
@@ -102,7 +102,7 @@ Partial Class FBulkFunctionSettingSubPanel
         '
         Me.grpBulkFuncYesToColor.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.grpBulkFuncYesToColor.Controls.Add(Me.lblInfomation)
+        Me.grpBulkFuncYesToColor.Controls.Add(Me.lblFuctionDetail)
         Me.grpBulkFuncYesToColor.Controls.Add(Me.rdo_BulkFunctionYesToColor_Acs)
         Me.grpBulkFuncYesToColor.Controls.Add(Me.rdo_BulkFunctionYesToBlack_Acs)
         Me.grpBulkFuncYesToColor.Location = New System.Drawing.Point(8, 131)

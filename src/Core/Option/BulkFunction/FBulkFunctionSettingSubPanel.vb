@@ -181,7 +181,6 @@ Public Class FBulkFunctionSettingSubPanel
     '''</history>
     Public Property DiscriptionBlackOnlyToYes() As String
         Get
-            ' lblInfomation sits inside grpBulkFuncYesToColor, not inside the black-only group.
             Return Me.lblInfomation.Text
         End Get
         Set(strValue As String)
@@ -215,7 +214,6 @@ Public Class FBulkFunctionSettingSubPanel
     '''</history>
     Public Property DiscriptionYesToColor() As String
         Get
-            ' lblFuctionDetail sits inside grpBulkFuncBlackOnlyToYes.
             Return Me.lblFuctionDetail.Text
         End Get
         Set(strValue As String)
