@@ -139,6 +139,14 @@ Public Class ScreenRuleTests
                         Assert.Equal(77, columns(1).Width)
                         Assert.Equal(hostTitle, columns(3).Text)
                     End Using
+
+                    ' The plug-in's start saves the default layout, TypeOfNetwork included; the list drops that column.
+                    File.Delete(CConst.GUI_FORM_SETTING_PATH)
+                    Dim started As New DRADEVIO.bt.psa.v4.PluginImpl.CPluginAppImpl
+                    Using third As New MainDeviceList
+                        third.Show()
+                        Assert.Equal(9, DirectCast(Ctl(third, "lstDevice"), ListView).Columns.Count)
+                    End Using
                 End Sub)
         Finally
             If madeLaunchers Then Directory.Delete(launchers)

@@ -48,7 +48,8 @@ Namespace Core.DeviceManagement
                 m_ListViewControl.ListViewColumnDefineCollection.Add(New CListViewColumnDefine("ShowOnList", columnTitleList(9), 90, HorizontalAlignment.Left, CListViewControl.EComparerMode.Text))
 
                 ' The full layout, TypeOfNetwork included, is saved before the removal below. The
-                ' removal changes only the in-memory control, not the settings file.
+                ' removal changes only the in-memory control, not the settings file, so a saved
+                ' layout loses that column in the other branch.
                 If (Not guiSetting Is Nothing) Then
                     guiSetting.DeviceRegistListSetting = m_ListViewControl.Copy()
                     guiSetting.Save()
@@ -60,6 +61,7 @@ Namespace Core.DeviceManagement
                 ' Titles are refreshed from resources on every call, so a saved layout shows
                 ' current text. These indices skip TypeOfNetwork, so SysName takes title 2, as in
                 ' the default branch.
+                m_ListViewControl.ListViewColumnDefineCollection.Remove(m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("TypeOfNetwork"))
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("GroupName").Title = columnTitleList(0)
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("RegisterName").Title = columnTitleList(1)
                 m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("SysName").Title = columnTitleList(2)

@@ -792,7 +792,8 @@ Public Class MainDeviceList
                                     HorizontalAlignment.Left, CListViewControl.EComparerMode.ToString))
 
             ' The full ten-column default, TypeOfNetwork included, is saved before that column is
-            ' removed from the in-memory copy, so this session shows nine columns.
+            ' removed from the in-memory copy. A saved layout loses it below, so every session shows nine
+            ' columns.
             If oAppGuiSetting IsNot Nothing Then
                 oAppGuiSetting.DeviceListListSetting = m_ListViewControl.Copy()
                 oAppGuiSetting.Save()
@@ -805,6 +806,7 @@ Public Class MainDeviceList
         Else
             ' Titles are reapplied by column name from the resource list, so stored layouts pick
             ' up the current resource text and keep their own order and widths.
+            m_ListViewControl.ListViewColumnDefineCollection.Remove(m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("TypeOfNetwork"))
             m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("GroupName").Title = listTitleList(0)
             m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("RegisterName").Title = listTitleList(1)
             m_ListViewControl.ListViewColumnDefineCollection.ItemByColumnName("SysName").Title = listTitleList(2)
